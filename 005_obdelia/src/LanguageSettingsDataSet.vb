@@ -1,0 +1,2 @@
+Partial Class LanguageSettingsDataSet
+End Class

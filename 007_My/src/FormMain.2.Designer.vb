@@ -1,0 +1,51 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxOpenEventLog As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenLogFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxOpenFromSD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplicateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PortSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportProfileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewLanguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxItaliano As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxInglese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxSpagnolo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxPortoghese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxTedesco As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UseAdvancedToolBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CPUUsersManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommunicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalibrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetVersionFirmwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SequenzaSendToCPUToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SequenzaReceiveFromCPUToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadEventLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents uxChangeSerialPwd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintableReportsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ChannelConfigurationREportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RelaysConfigurationReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FullSystemReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EventsLogToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExportToFileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExportChannelConfigurationMenuItem As ToolStripMenuItem
+End Class
