@@ -90,7 +90,7 @@ Partial Public Class FormCommunication
 
         risp = MessageBox.Show(My.Resources.strAskAbort, My.Resources.strWarning, MessageBoxButtons.YesNo)
         If risp = Windows.Forms.DialogResult.Yes Then
-            Logger.Log(DALRITRO.Logger.LogType.WARNING, "User aborted", CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTWarning, "User aborted", CurrentUser.Name, "Serial-COM")
             ' This only sets flags. The running operation stops at its next abort check, because
             ' this handler can run only inside the DoEvents call in AddFeedbackText.
             _abort = True
@@ -122,7 +122,7 @@ Partial Public Class FormCommunication
             End Select
 
             ' The log line records the caption text rather than the enum name.
-            Logger.Log(DALRITRO.Logger.LogType.INFO, "Communication type set to " & uxAmbito.Text, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Communication type set to " & uxAmbito.Text, CurrentUser.Name, "Serial-COM")
         End Set
     End Property
 #End Region
@@ -259,7 +259,7 @@ Partial Public Class FormCommunication
                 _text = My.Resources.strWarning & "! " & _text
                 uxStatus.ForeColor = Color.Blue
         End Select
-        Logger.Log(DALRITRO.Logger.LogType.INFO, _text, CurrentUser.Name, "Serial-COM")
+        Logger.Log(DALRITRO.Logger.LogType.LTInfo, _text, CurrentUser.Name, "Serial-COM")
         uxStatus.Text = _text
         ' The operation runs synchronously on the UI thread. This call is where the form repaints
         ' and where an Abort click gets handled. Start and Close are disabled beforehand so they
@@ -274,7 +274,7 @@ Partial Public Class FormCommunication
         ' With a cached password, a successful test adds five feedback lines, which at this step
         ' fills the bar early.
         uxProgress.Step = 30
-        Logger.Log(DALRITRO.Logger.LogType.INFO, "Start Test Command", CurrentUser.Name, "Serial-COM")
+        Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start Test Command", CurrentUser.Name, "Serial-COM")
 
         Try
             If Not DoLogin() Then

@@ -14,7 +14,7 @@ Partial Public Class FormCommunication
     Private Function PerformDownloadConfiguration(Optional avoidLogin As Boolean = False, Optional only_zip As Boolean = False)
         uxProgress.Step = 4
 
-        Logger.Log(DALRITRO.Logger.LogType.Info, "Start download configuration from CPU", CurrentUser.Name, "Serial-COM")
+        Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start download configuration from CPU", CurrentUser.Name, "Serial-COM")
         DownloadedConfigFileName = ""
 
         Dim co As String = Path.GetTempPath & System.Guid.NewGuid().ToString
@@ -60,7 +60,7 @@ Partial Public Class FormCommunication
 
             Directory.CreateDirectory(co)
 
-            Logger.Log(DALRITRO.Logger.LogType.Info, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
 
             If Not only_zip Then
                 If Not DownloadFile(FileTransferMode.Detectors, co, 0) Then Return False
@@ -191,14 +191,14 @@ Partial Public Class FormCommunication
     End Function
 
     Private Function PerformUploadConfiguration() As Boolean
-        Logger.Log(DALRITRO.Logger.LogType.Info, "Start download configuration to CPU", CurrentUser.Name, "Serial-COM")
+        Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start download configuration to CPU", CurrentUser.Name, "Serial-COM")
 
         uxProgress.Step = 4
 
         Dim tempDir As String = Path.GetTempPath & System.Guid.NewGuid.ToString()
         Try
             Directory.CreateDirectory(tempDir)
-            Logger.Log(DALRITRO.Logger.LogType.Info, "Temp folder is " & tempDir, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & tempDir, CurrentUser.Name, "Serial-COM")
 
             ' Units with a hardware key skip the password prompt.
             If TipoCentrale.Item("HardwareKey") = False Then
@@ -334,7 +334,7 @@ Partial Public Class FormCommunication
 
 #Region "PerformDownloadEventLog"
     Public Function PerformDownloadEventLog() As Boolean
-        Logger.Log(DALRITRO.Logger.LogType.Info, "Start download event log from CPU", CurrentUser.Name, "Serial-COM")
+        Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start download event log from CPU", CurrentUser.Name, "Serial-COM")
 
         Dim co As String = Path.GetTempPath & System.Guid.NewGuid().ToString
 
@@ -365,7 +365,7 @@ Partial Public Class FormCommunication
             If co.EndsWith("\") Then
                 co = co.Substring(0, co.Length - 1)
             End If
-            Logger.Log(DALRITRO.Logger.LogType.Info, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
 
             If elSize = 0 Then
                 ' A size of 0 means either a mini unit, which is never asked for its size, or a

@@ -38,13 +38,13 @@ Partial Public Class FormCommunication
             ' matches, e.g. "0" or "0,3,7".
             Dim outIDTipoMods As String = "0"
             Dim rsTemp As DataView
-            rsTemp = New DataView(GALDALOR.Globali.CurrentData.DatasetConfig.Tables("lkp_TipiMod"), "ModType='OUT'", "", DataViewRowState.CurrentRows)
+            rsTemp = New DataView(Globali.CurrentData.DatasetConfig.Tables("lkp_TipiMod"), "ModType='OUT'", "", DataViewRowState.CurrentRows)
             For zz = 0 To rsTemp.Count - 1
                 outIDTipoMods = outIDTipoMods & "," & rsTemp.Item(zz)("IDTipoMod").ToString
             Next
 
 
-            rsTemp = New DataView(GALDALOR.Globali.CurrentData.DatasetConfig.Tables("tab_Moduli"), "IDTipoMod in (" & outIDTipoMods & ")", "Address", DataViewRowState.CurrentRows)
+            rsTemp = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Moduli"), "IDTipoMod in (" & outIDTipoMods & ")", "Address", DataViewRowState.CurrentRows)
             Dim outMods As String = "0"
 
             For zz = 0 To rsTemp.Count - 1
@@ -54,13 +54,13 @@ Partial Public Class FormCommunication
             Dim rs As DataTable
             ' Excludes channels on OUT modules and keeps only Status above 1. ToTable works on a
             ' copy, so the address remapping below leaves tab_Channels unchanged.
-            rs = New DataView(GALDALOR.Globali.CurrentData.DatasetConfig.Tables("tab_Channels"), "ModAddr not in (" & outMods & ") and Status>1", "ModAddr, Address", DataViewRowState.CurrentRows).ToTable
+            rs = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Channels"), "ModAddr not in (" & outMods & ") and Status>1", "ModAddr, Address", DataViewRowState.CurrentRows).ToTable
 
             For Each r As DataRow In rs.Rows
                 ' Select(...)(0) throws when no module has this address. The exception becomes the
                 ' -97 result.
-                Dim mod1 As DataRow = GALDALOR.Globali.CurrentData.DatasetConfig.Tables("tab_Moduli").Select("Address=" & Globali.Nz(r("ModAddr"), 0))(0)
-                Dim tm As DataRow = GALDALOR.Globali.CurrentData.DatasetConfig.Tables("lkp_TipiMod").Select("IDTipoMod = " & Globali.Nz(mod1("IDTipoMod"), 0))(0)
+                Dim mod1 As DataRow = Globali.CurrentData.DatasetConfig.Tables("tab_Moduli").Select("Address=" & Globali.Nz(r("ModAddr"), 0))(0)
+                Dim tm As DataRow = Globali.CurrentData.DatasetConfig.Tables("lkp_TipiMod").Select("IDTipoMod = " & Globali.Nz(mod1("IDTipoMod"), 0))(0)
                 If tm("ModType").ToString = "SENS" AndAlso tm("NumAddr") = 2 AndAlso r("Address") = 2 Then
                     r("ModAddr") = r("ModAddr") + 1
                     r("Address") = 1
@@ -246,7 +246,7 @@ Partial Public Class FormCommunication
 
                 ' The gas name comes from DatasetProfile, not DatasetConfig. An unknown IDGas
                 ' writes the fixed placeholder text instead.
-                Dim rsGas As New DataView(GALDALOR.Globali.CurrentData.DatasetProfile.Tables("lkp_Gas"), "IDGas= " & r("IDGas"), "", DataViewRowState.CurrentRows)
+                Dim rsGas As New DataView(Globali.CurrentData.DatasetProfile.Tables("lkp_Gas"), "IDGas= " & r("IDGas"), "", DataViewRowState.CurrentRows)
                 If rsGas.Count > 0 Then AddByte(ItemBuffer, Get12ByteString(rsGas(0)("DescGas").ToString)) Else AddByte(ItemBuffer, Get12ByteString("**GAS  ERR**"))
                 AddByte(ItemBuffer, Get12ByteString(r("UM").ToString))
                 AddByte(ItemBuffer, Get12ByteString(r("DescChan").ToString))

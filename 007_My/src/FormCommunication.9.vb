@@ -504,17 +504,17 @@ Partial Public Class FormCommunication
     Private Sub _serialComm_CommEvent(ByVal evtType As SerialCommunicator.CommEvtType, ByVal description As String, ByVal retry As Boolean) Handles _serialComm.CommEvent
         Select Case evtType
             Case SerialCommunicator.CommEvtType.Err
-                Logger.Log(DALRITRO.Logger.LogType.Error, description, "", "")
+                Logger.Log(DALRITRO.Logger.LogType.LTError, description, "", "")
                 Me.uxStatus.Text = description
                 ' Only an error that will not be retried marks the whole operation as aborted.
                 If Not retry Then
                     _systemAborted = True
                 End If
             Case SerialCommunicator.CommEvtType.OK
-                Logger.Log(DALRITRO.Logger.LogType.Normal, description, "", "")
+                Logger.Log(DALRITRO.Logger.LogType.LTInfo, description, "", "")
 
             Case SerialCommunicator.CommEvtType.Info
-                Logger.Log(DALRITRO.Logger.LogType.Info, description, "", "")
+                Logger.Log(DALRITRO.Logger.LogType.LTInfo, description, "", "")
 
             ' Warnings are neither logged nor shown.
             Case SerialCommunicator.CommEvtType.Warning

@@ -89,7 +89,7 @@ Partial Public Class FormMain
 
         Logger = New Logger()
         Logger.AbilitaLogSuFile(GetApplicationVariable("LOGPATH") & "\mslog.txt")
-        Logger.Log(LogType.Log, "Multisystem starting", "", "")
+        Logger.Log(LogType.LTInfo, "Multisystem starting", "", "")
 
         'SerialSettings table initialization
         DatasetSerialSettings = New SerialSettingsDataSet
@@ -271,7 +271,7 @@ Partial Public Class FormMain
             Exit Sub
         End If
 
-        Logger.Log(LogType.Log, "Open file " & fileName, CurrentUser.Name, "")
+        Logger.Log(LogType.LTInfo, "Open file " & fileName, CurrentUser.Name, "")
         SaveLastFileName(FileName)
 
         ' Old-format files are converted through profile.xml, while current ones load directly.

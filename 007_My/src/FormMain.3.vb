@@ -369,7 +369,7 @@ Partial Public Class FormMain
             If save.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 SaveLastFileName(save.FileName)
                 CurrentData.SaveConfig(save.FileName, False)
-                Logger.Log(DALRITRO.Logger.LogType.Info, "Config saved in " & save.FileName, CurrentUser.Name, "")
+                Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Config saved in " & save.FileName, CurrentUser.Name, "")
                 Return save.FileName
             Else
                 Return ""
@@ -377,7 +377,7 @@ Partial Public Class FormMain
 
         Else
 
-            Logger.Log(DALRITRO.Logger.LogType.Info, "Config saved", CurrentUser.Name, "")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Config saved", CurrentUser.Name, "")
 
             ' An existing file is saved under its current name, with no dialog.
             CurrentData.SaveConfig("", False)

@@ -38,7 +38,7 @@ Public Class FormUserManager
         _dtUsers = _dsUsers.Users
 
         For Each r As DataRow In _dsUsers.Users.Rows
-            r!Password = Encryption.DecryptString(r!Password.ToString, "ENCRYPTION_KEY_PLACEHOLDER")
+            r!Password = DALRITRO.Encryption.Encryption.DecryptString(r!Password.ToString, "ENCRYPTION_KEY_PLACEHOLDER")
         Next
 
         uxGrid1.AutoGenerateColumns = False
@@ -70,7 +70,7 @@ Public Class FormUserManager
             End If
         Next
         For Each row As DataRow In _dsUsers.Users.Rows
-            row!Password = Encryption.EncryptString(row!Password.ToString, "ENCRYPTION_KEY_PLACEHOLDER")
+            row!Password = DALRITRO.Encryption.Encryption.EncryptString(row!Password.ToString, "ENCRYPTION_KEY_PLACEHOLDER")
         Next
 
         Dim id As Integer = 0

@@ -74,7 +74,7 @@ Public Class MLogWriter
             xmlTempFile = System.IO.Path.GetDirectoryName(resultFileName) & "\~" & System.IO.Path.GetFileName(resultFileName)
 
             dsEvt.WriteXml(xmlTempFile)
-            Encryption.EncryptFile(xmlTempFile, resultFileName, "ENCRYPTION_KEY_PLACEHOLDER")
+            DALRITRO.Encryption.Encryption.EncryptFile(xmlTempFile, resultFileName, "ENCRYPTION_KEY_PLACEHOLDER")
             Return True
 
         Catch ex As Exception

@@ -37,7 +37,7 @@ Public Class userObject
 
     Dim rec() As DataRow = UsersDataSet.Users.Select("UserName='" & Replace(UserName, "'", "''") & "'")
     If rec.Length = 0 Then
-      Logger.Log(Logger.LogType.Warning, "Invalid login: User=" & UserName, "", "")
+      Logger.Log(DALRITRO.Logger.LogType.LTWarning, "Invalid login: User=" & UserName, "", "")
       Return LoginResult.Rejected
     End If
     If DALRITRO.Encryption.Encryption.DecryptString(rec(0)("Password").ToString, "ENCRYPTION_KEY_PLACEHOLDER") = password Then
@@ -53,10 +53,10 @@ Public Class userObject
       SurName = rec(0)("SurName").ToString
       Me.UserName = rec(0)("Username").ToString
 
-      Logger.Log(Logger.LogType.Info, "Login accepted: User=" & UserName, UserName, "")
+      Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Login accepted: User=" & UserName, UserName, "")
       Return LoginResult.Accepted
     Else
-      Logger.Log(Logger.LogType.Warning, "Invalid login: User=" & UserName, "", "")
+      Logger.Log(DALRITRO.Logger.LogType.LTWarning, "Invalid login: User=" & UserName, "", "")
       Return LoginResult.Rejected
     End If
 
