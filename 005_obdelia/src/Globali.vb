@@ -7,7 +7,7 @@ Imports System.runtime.InteropServices
 ''' <summary>
 ''' Throws if the note lacks SensorCode or its value isn't numeric.
 ''' </summary>
-Module Globali
+Public Module Globali
 
     Public CPU_TYPE As Integer
 
