@@ -340,7 +340,8 @@ public class CRC
 
                 break;
 
-            // ISO_13239.Init uses 0x8408 with reflection, init 0xFFFF and xorout 0xFFFF.
+            // ISO_13239.Init uses the reflected poly 0x8408 in its right-shifting register (no extra
+            // reflection), init 0xFFFF and xorout 0xFFFF.
             case CRCalgorithm.CRC16_ISO_13239:
 
                 bCcittIsUsed = false;

@@ -52,7 +52,7 @@ class ISO_13239
 
     private void InitISO_13239()
     {
-        InitCustom(16, 0x8408, true, true, 0xffff, 0xffff);
+        InitCustom(16, 0x8408, false, false, 0xffff, 0xffff);
     }
 
 
