@@ -3,7 +3,7 @@
 ' only Jet's @@IDENTITY, which SQLite cannot parse, is read as last_insert_rowid().
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbCommand
+    Friend Class OleDbCommand
         Inherits Common.DbCommand
 
         Friend ReadOnly Inner As New SQLite.SQLiteCommand()

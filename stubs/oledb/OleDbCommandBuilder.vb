@@ -3,7 +3,7 @@
 ' select command's schema, with the quoting the caller sets and named SQLite parameters.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbCommandBuilder
+    Friend Class OleDbCommandBuilder
         Inherits Common.DbCommandBuilder
 
         Public Sub New(adapter As OleDbDataAdapter)

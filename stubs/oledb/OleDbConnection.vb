@@ -4,7 +4,7 @@
 ' lacks, is registered with SQLite on every Open.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbConnection
+    Friend Class OleDbConnection
         Inherits Common.DbConnection
 
         Friend ReadOnly Inner As New SQLite.SQLiteConnection()

@@ -3,7 +3,7 @@
 ' OleDbCommandBuilder can write the commands Update needs.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbDataAdapter
+    Friend Class OleDbDataAdapter
         Inherits Common.DbDataAdapter
 
         Public Event RowUpdating As EventHandler(Of Common.RowUpdatingEventArgs)

@@ -3,7 +3,7 @@
 ' through an unnamed SQLite parameter of the matching type.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbParameter
+    Friend Class OleDbParameter
         Friend ReadOnly Inner As New SQLite.SQLiteParameter()
 
         Public Sub New(name As String, type As OleDbType)
@@ -27,7 +27,7 @@ Namespace Global.System.Data.OleDb
         End Property
     End Class
 
-    Public Class OleDbParameterCollection
+    Friend Class OleDbParameterCollection
         Private ReadOnly _inner As SQLite.SQLiteParameterCollection
 
         Friend Sub New(inner As SQLite.SQLiteParameterCollection)

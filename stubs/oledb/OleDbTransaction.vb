@@ -2,7 +2,7 @@
 ' DALRITRO off Windows: a transaction of the SQLite connection behind an OleDbConnection.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbTransaction
+    Friend Class OleDbTransaction
         Inherits Common.DbTransaction
 
         Friend ReadOnly Inner As SQLite.SQLiteTransaction
