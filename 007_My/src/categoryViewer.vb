@@ -10,7 +10,7 @@ Public Class categoryViewer
     Public categoryFile As String
     Private Sub categoryViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' server locations
-        Key_AppDataPath = obdelia.Configuration.GetApplicationVariable("AppDataPath")
+        Key_AppDataPath = Configuration.GetApplicationVariable("AppDataPath")
         ' client location
         DocumentsFolder = Key_AppDataPath
         ' file location
