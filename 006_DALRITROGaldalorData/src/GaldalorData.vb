@@ -272,7 +272,7 @@ Public Class GaldalorData
 
     Dim record As DataRowView = RecordCentrale(tipo)
     Dim supported As String() = GetSupportedModules(record("IDTipoCent"))
-    For Each val In supported
+    For Each val As String In supported
       ' True when the supported list contains module type 4.
       If val = 4 Then
         res = True
@@ -300,7 +300,7 @@ Public Class GaldalorData
 
   Public Function GetSensorTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     ' The module-type filter is built from the panel's supported list. Example: "2,4,42" gives
@@ -312,7 +312,7 @@ Public Class GaldalorData
 
   Public Function GetINModuleTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     ' CPU types and the type with CodFw 38 are never offered as input modules.
@@ -323,7 +323,7 @@ Public Class GaldalorData
 
   Public Function GetOUTModuleTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     Dim data As New DataView(DatasetConfig.Tables("lkp_TipiMod"), "ModType = 'OUT' and IDTipoMod in (" & String.Join(",", list.ToArray) & ")" & " AND DescTipoMod NOT LIKE 'CPU%' AND CodFw <> 38", "DescTipoMod", DataViewRowState.CurrentRows)
