@@ -153,9 +153,9 @@ Public Class CheckConfiguration
                 ' Force non-latching relays have their events ignored; digital relays only need
                 ' the event's module to exist; any other type needs an existing input channel that
                 ' is itself set. A relay with no events passes this loop.
-                If CurrentData.GetTipoRelay(rowChan.Row) = TipoRelayEnum.IN_ForceRelayNonLatching Then
+                If CurrentData.GetTipoRelay(rowChan.Row) = TipoRelayEnum.RelayGenerico Then
                     ' Non ci sono eventi
-                ElseIf CurrentData.GetTipoRelay(rowChan.Row) = TipoRelayEnum.IN_Digital Then
+                ElseIf CurrentData.GetTipoRelay(rowChan.Row) = TipoRelayEnum.RelayDiModulo Then
                     If CurrentData.GetModule(CInt(rowEvent("ModAddr"))) Is Nothing Then
                         SetError(String.Format("Module {0} Channel {1} Event {2}: Invalid input module", rowChan("ModAddr"), rowChan("Address"), rowEvent("IDEvt")))
                         Return False

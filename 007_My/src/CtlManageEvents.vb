@@ -296,7 +296,7 @@ Public Class CtlManageEvents
             pnlRelayModule.Visible = False
             pnlRelayGeneric.Visible = False
             If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.Sensore)
+                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayDiSensore)
                 ApplicaModificheARidondante()
             End If
 
@@ -306,7 +306,7 @@ Public Class CtlManageEvents
             pnlRelayModule.Visible = True
             pnlRelayGeneric.Visible = False
             If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.Modulo)
+                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayDiModulo)
                 ApplicaModificheARidondante()
             End If
 
@@ -316,7 +316,7 @@ Public Class CtlManageEvents
             pnlRelayModule.Visible = False
             pnlRelayGeneric.Visible = True
             If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.EventoGenerico)
+                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayGenerico)
                 ApplicaModificheARidondante()
             End If
         End If
