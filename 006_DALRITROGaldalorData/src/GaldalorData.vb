@@ -158,7 +158,7 @@ Public Class GaldalorData
     End If
 
     ' The text format is the dataset XML with its schema, encrypted and prefixed with "GALDALOR".
-    ' ImportOldConfig recognises this prefix and strips its three characters before decrypting.
+    ' ImportOldConfig recognises this prefix and strips it before decrypting.
     If saveTextVersion Then
       Dim sb As New StringBuilder()
       Dim sw As New StringWriter(sb)
@@ -2036,7 +2036,7 @@ Public Class GaldalorData
   Public Sub ImportOldConfig(path As String, pathToOldProfile As String)
     Dim text As String = File.ReadAllText(path)
     If text.StartsWith("GALDALOR") Then
-      Dim txtContent As String = Encryption.Encryption.DecryptString(text.Substring(3), "YOUR_ENCRYPTION_KEY")
+      Dim txtContent As String = Encryption.Encryption.DecryptString(text.Substring(8), "YOUR_ENCRYPTION_KEY")
       Dim sr As New StringReader(txtContent)
       Me.DatasetConfig = New DataSet()
       Me.DatasetConfig.ReadXml(sr)

@@ -397,6 +397,7 @@ Public Class ImporterVecchiaConfig
                 gmsd.DatasetConfig.Tables("tab_Eventi").Rows.Add(nr2)
                 elem += 1
             Next
+            gmsd.DatasetConfig.Tables("tab_Channels").Rows.Add(nr)
         Next
         ' Called once, after channels of all three kinds and their events are in tab_Channels and
         ' tab_Eventi.
