@@ -11,6 +11,7 @@ Public Class ImporterVecchiaConfig
     Dim _ds As MultiSystemDataSet
     Dim _profile As DataTable = New DataTable
     Private _pathToOldProfile As String
+    Private _oldProfile As dsProfiles
 
     ''' <summary>
     ''' Only stores the two paths. No file is read until Import.
@@ -30,7 +31,7 @@ Public Class ImporterVecchiaConfig
         _ds = New MultiSystemDataSet
         _ds.LoadData(_fileName)
         _profile = gmsd.DatasetProfile.Tables("tab_ProfilesOld")
-        Dim _oldProfile = New dsProfiles
+        _oldProfile = New dsProfiles
         _oldProfile.ReadXml(_pathToOldProfile, XmlReadMode.ReadSchema)
 
         ' Zones and modules are filled before channels, whose rows refer to them through IDZona
@@ -185,9 +186,9 @@ Public Class ImporterVecchiaConfig
                 nr("DisableBuzzForThr1") = chanAIM.DisableBuzzer
 
                 If detrow IsNot Nothing Then
-                    ' The same detector is read again as a typed row. The Loop channel branch
+                    ' The same detector is read again as a typed row of the older profile. The Loop channel branch
                     ' below uses the untyped detrow for the same fields.
-                    Dim r2 As dsProfiles.dtDetectorRow = gmsd.DatasetProfile.Tables("lkp_Rivelatori").Select("IDRiv = " & chanAIM.DetectorID)(0)
+                    Dim r2 As dsProfiles.dtDetectorRow = _oldProfile.dtDetector.Select("DetectorID = " & chanAIM.DetectorID)(0)
                     nr("UseInstantThr") = r2.useIstant
                     nr("UseAveThr") = r2.useAverage
                     nr("StepValue") = r2.StepValue

@@ -96,6 +96,9 @@ Public Class GaldalorDataTests
     AddRow(old.ModulesLoop, "Address", 5, "Area", 3, "Prefix", 30, "Description", "CH4 sensor", "NumBus", 1)
     AddRow(old.ChannelLoop, "ModuleAddress", 5, "ChannelAddress", 1, "Status", 3, "ProfileID", 1, "GasID", 1,
            "Area", 3, "DetectorID", 1, "Threshold1", 10, "Threshold2", 20, "Threshold3", 30, "Description", "Garage CH4")
+    AddRow(old.ModulesAIM, "Address", 7, "Area", 1, "Prefix", 20, "Description", "AIM", "NumBus", 1)
+    AddRow(old.ChannelAIM, "ModuleAddress", 7, "ChannelAddress", 1, "Status", 3, "ProfileID", 2, "GasID", 2,
+           "DetectorID", 2, "Threshold1", 30, "LowerScale", "0", "Description", "Boiler CO")
     AddRow(old.ModulesRelay, "Address", 20, "Area", 1, "Prefix", 10, "Description", "Relays", "NumBus", 1)
     AddRow(old.ChannelRelay, "ModuleAddress", 20, "ChannelAddress", 1, "Status", 3, "Area", 1, "RelayType", 0,
            "EventCombination", "OR", "operationMode", 1)
@@ -104,7 +107,9 @@ Public Class GaldalorDataTests
     Dim file As String = Path.Combine(_dir, "old.cfg")
     old.SaveData(file)
     Dim oldProfile As String = Path.Combine(_dir, "profile.xml")
-    Call New obdelia.dsProfiles().WriteXml(oldProfile, XmlWriteMode.WriteSchema)
+    Dim profiles As New obdelia.dsProfiles
+    AddRow(profiles.dtDetector, "DetectorID", 2, "useIstant", 1, "FullScale", 300, "MiuFullScale", "ppm", "AverageTimeBlk", "0", "hideAvgThreshold1", "0")
+    profiles.WriteXml(oldProfile, XmlWriteMode.WriteSchema)
 
     Dim gd = Init(4)
     gd.ImportOldConfig(file, oldProfile)
@@ -116,6 +121,9 @@ Public Class GaldalorDataTests
     Dim chan = gd.GetChannel(5, 1)
     Assert.Equal({1, 30}, {CInt(chan("IDRiv")), CInt(chan("Thr3"))})
     Assert.True(CBool(chan("UseInstantThr")))
+    Dim aim = gd.GetChannel(7, 1)
+    Assert.Equal({2, 30, 300}, {CInt(aim("IDRiv")), CInt(aim("Thr1")), CInt(aim("FullScale"))})
+    Assert.Equal("ppm", aim("UM"))
     Assert.Equal(4, CInt(gd.GetChannel(20, 1)("IDTipoEvtRelay")))
     Assert.Equal(8, gd.GetChannels(20).Count)
     Assert.Equal(1, gd.GetEvents(gd.GetChannel(20, 1)).Count)
