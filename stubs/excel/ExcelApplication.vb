@@ -11,7 +11,6 @@ Namespace ExcelStub
   <ProgId("Excel.Application"), ComVisible(True)>
   Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
-    Private _activeSheet As Worksheet
 
     Public Function Sheets(name As String) As Worksheet
       Return Workbooks.Last.Worksheets(name)
