@@ -14,7 +14,7 @@ Module Panel
 
     Dim dir As String
     Dim slave As Integer = 1, password As Integer = 1234, mode As Integer = -1, status As Integer = 1
-    Dim fw As Integer = 80, hw As Integer = 2, protocol As Integer = 29, version As Integer = &H100, signature As Integer = &H4C47
+    Dim fw As Integer = 110, hw As Integer = 1, protocol As Integer = 29, version As Integer = &H100, signature As Integer = &H4753
     Dim badCrc As Boolean, loggedIn As Boolean, dateSet As String = ""
     Dim holding(1023) As UInt16, inputs(1023) As UInt16
     Dim events As New List(Of Byte())

@@ -39,7 +39,7 @@ Public Class GaldalorDataTests
     Dim gd = Init(5)
     Assert.True(gd.IsNew)
     Assert.Equal(5, CInt(gd.GetCentrale()("IDTipoCent")))
-    Assert.Equal("Multiscan Park 8", gd.RecordCentrale(5)("DescTipoCent"))
+    Assert.Equal("Park panel 8", gd.RecordCentrale(5)("DescTipoCent"))
     Assert.Equal("Zone 1", gd.GetZone(1)("DescZona"))
   End Sub
 
@@ -70,7 +70,7 @@ Public Class GaldalorDataTests
     back.ImportOldConfig(file, "")
     Assert.Equal("Acme Gas", back.GetCentrale()("Company"))
     Assert.Equal(1, back.GetEvents(back.GetChannel(20, 1)).Count)
-    Assert.Equal("Multiscan++ 16 Rack", back.RecordCentrale(4)("DescTipoCent"))
+    Assert.Equal("Rack panel 16", back.RecordCentrale(4)("DescTipoCent"))
   End Sub
 
   ' Fills every column of a new row with its type's empty value, then sets the given pairs.
@@ -134,9 +134,9 @@ Public Class GaldalorDataTests
   Public Sub GetCentralUnitsAppliesFormMainsFilter()
     Dim gd = Init(4)
     Dim names = Function(filter As String) gd.GetCentralUnits(filter).ToTable().AsEnumerable().Select(Function(r) r("DescTipoCent").ToString).ToArray()
-    Assert.Equal({"Multiscan Park 8"}, names("Disabled = False AND SIL = 1 AND FormatoConfig = 'PARK'"))
-    Assert.Equal({"Multiscan++ 16 Rack"}, names("Disabled = False AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
-    Assert.Equal({"Multiscan++ 16 Rack", "Multisystem 32"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
+    Assert.Equal({"Park panel 8"}, names("Disabled = False AND SIL = 1 AND FormatoConfig = 'PARK'"))
+    Assert.Equal({"Rack panel 16"}, names("Disabled = False AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
+    Assert.Equal({"Rack panel 16", "Multisystem 32"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
   End Sub
 
   <Fact>
@@ -181,7 +181,7 @@ Public Class GaldalorDataTests
     Dim file As String = Path.Combine(_dir, "plant.xls")
     gd.ExportToExcel(file)
     Dim sheets = IO.File.ReadAllText(file)
-    For Each expected In {"Multiscan++ 16 Rack", "Acme Gas", "2" & vbTab & "Boiler room", "Gas rack", "01001", "02001", "Fault", "01001 Fault"}
+    For Each expected In {"Rack panel 16", "Acme Gas", "2" & vbTab & "Boiler room", "Gas rack", "01001", "02001", "Fault", "01001 Fault"}
       Assert.Contains(expected, sheets)
     Next
   End Sub
