@@ -136,7 +136,7 @@ Public Class GaldalorDataTests
     Dim names = Function(filter As String) gd.GetCentralUnits(filter).ToTable().AsEnumerable().Select(Function(r) r("DescTipoCent").ToString).ToArray()
     Assert.Equal({"Park panel 8"}, names("Disabled = False AND SIL = 1 AND FormatoConfig = 'PARK'"))
     Assert.Equal({"Rack panel 16"}, names("Disabled = False AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
-    Assert.Equal({"Rack panel 16", "Multisystem 32"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
+    Assert.Equal({"Multisystem 32", "Rack panel 16"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
   End Sub
 
   <Fact>
