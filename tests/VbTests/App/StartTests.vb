@@ -3,7 +3,9 @@ Imports System.Linq
 ''' <summary>
 ''' The program's start path: FormMain, created as My.MyApplication creates it, over the App_Data
 ''' files copied beside App.exe, opens at its login panel, where only the right password gets in.
+''' It runs alone: the program's globals and its message boxes would meet other tests' windows.
 ''' </summary>
+<Collection("App start")>
 Public Class StartTests
 
     ''' <summary>
@@ -60,4 +62,8 @@ Public Class StartTests
             Assert.True(Find(f, "PanelLogin").Visible)
         End Using
     End Sub
+End Class
+
+<CollectionDefinition("App start", DisableParallelization:=True)>
+Public Class AppStartCollection
 End Class
