@@ -2,12 +2,12 @@ Imports System.Drawing.Printing
 
 ''' <summary>
 ''' Prints a DataGridView through a PrintDocument: the title on the first page, the column
-''' headers on every page, then as many rows as fit between the page margins. DrawDataGridView
-''' draws one page and returns True while rows remain for another page.
+''' headers on every page, then as many rows as fit in the area the page's Graphics draws on (the
+''' printable area when printing). DrawDataGridView draws one page and returns True while rows
+''' remain for another page.
 ''' </summary>
 Public Class DataGridViewPrinter
     Private _grid As DataGridView
-    Private _doc As PrintDocument
     Private _center As Boolean
     Private _withTitle As Boolean
     Private _title As String
@@ -18,7 +18,6 @@ Public Class DataGridViewPrinter
 
     Public Sub New(ByVal grid As DataGridView, ByVal doc As PrintDocument, ByVal centerOnPage As Boolean, ByVal withTitle As Boolean, ByVal title As String, ByVal titleFont As Font, ByVal titleColor As Color, ByVal withBorder As Boolean)
         _grid = grid
-        _doc = doc
         _center = centerOnPage
         _withTitle = withTitle
         _title = title
@@ -28,11 +27,11 @@ Public Class DataGridViewPrinter
     End Sub
 
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
-        Dim ps As PageSettings = _doc.DefaultPageSettings
-        Dim left As Single = ps.Margins.Left
-        Dim top As Single = ps.Margins.Top
-        Dim pageWidth As Single = If(ps.Landscape, ps.PaperSize.Height, ps.PaperSize.Width) - ps.Margins.Left - ps.Margins.Right
-        Dim bottom As Single = If(ps.Landscape, ps.PaperSize.Width, ps.PaperSize.Height) - ps.Margins.Bottom
+        Dim page As RectangleF = g.VisibleClipBounds
+        Dim left As Single = page.Left
+        Dim top As Single = page.Top
+        Dim pageWidth As Single = page.Width
+        Dim bottom As Single = page.Bottom
 
         Dim cols As New List(Of DataGridViewColumn)
         Dim tableWidth As Single = 0
@@ -45,7 +44,7 @@ Public Class DataGridViewPrinter
 
         If _withTitle AndAlso _nextRow = 0 Then
             Dim titleSize As SizeF = g.MeasureString(_title, _titleFont)
-            Dim titleLeft As Single = If(_center, ps.Margins.Left + (pageWidth - titleSize.Width) / 2, left)
+            Dim titleLeft As Single = If(_center, page.Left + (pageWidth - titleSize.Width) / 2, left)
             Using b As New SolidBrush(_titleColor)
                 g.DrawString(_title, _titleFont, b, titleLeft, top)
             End Using
