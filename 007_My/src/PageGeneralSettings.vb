@@ -96,6 +96,10 @@ Partial Public Class PageGeneralSettings
             ' An empty selection is reset to the first item before the value is written to the
             ' row.
             If IDTipoBus.SelectedIndex = -1 Then IDTipoBus.SelectedIndex = 0
+            ' Mono raises this event again, with the bus type unchanged, when the data set
+            ' accepts its changes (SaveConfig); writing it back would leave the panel row edited
+            ' where SaveConfig needs it unchanged.
+            If Nz(CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoBus"), 0) = Nz(IDTipoBus.SelectedValue, 1) Then Return
             CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoBus") = Nz(IDTipoBus.SelectedValue, 1)
             CurrentData.FixModulesForLoopChanged()
         End If
