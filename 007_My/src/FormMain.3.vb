@@ -650,7 +650,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click, DuplicateToolStripMenuItem.Click, ToolStripButtonDuplicate.Click
         Dim filename As String = SalvaConfig(True)
         If filename <> "" Then
             ' Reopening from the new path makes the current configuration follow the Save As name.

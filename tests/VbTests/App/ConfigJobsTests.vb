@@ -49,6 +49,64 @@ Public Class ConfigJobsTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' Clicks the button; the modal dialog of type T that it opens gets <paramref name="fill"/>
+    ''' (which ends with its OK), every other window it opens is closed.
+    ''' </summary>
+    Private Shared Sub ClickWithDialog(Of T As Form)(main As Form, button As Button, fill As Action(Of T))
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If TypeOf o Is T Then
+                                       tm.Stop()
+                                       fill(CType(o, T))
+                                   ElseIf o IsNot main Then
+                                       o.Close()
+                                   End If
+                               Next
+                           End Sub
+        tm.Start()
+        button.PerformClick()
+        tm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ZoneAndInputModuleAreAddedThroughTheirDialogsAndTheZoneDeletedWithItsModule()
+        Using f As FormMain = NewConfiguration(False)
+            Dim tabs As TabControl = Find(Of TabControl)(f, "TabControlMain")
+            tabs.SelectedTab = Find(Of TabPage)(f, "TabPageAreas")
+            Dim zones As DataGridView = Find(Of DataGridView)(f, "uxGrid1")
+            ClickWithDialog(Of AddZone)(f, Find(Of Button)(f, "ButtonAddZone"),
+                                        Sub(d)
+                                            Find(Of ComboBox)(d, "ComboBoxNumber").SelectedValue = 2
+                                            Find(Of ComboBox)(d, "ComboBoxZoneName").Text = "Boiler room"
+                                            Find(Of Button)(d, "OK_Button").PerformClick()
+                                        End Sub)
+            Assert.Equal(2, zones.Rows.Count)
+            Assert.Equal("Boiler room", Data().GetZone(2)("DescZona"))
+
+            tabs.SelectedTab = Find(Of TabPage)(f, "TabPageModuli")
+            ClickWithDialog(Of AddModule)(f, Find(Of Button)(f, "ButtonAddModuleAim"),
+                                          Sub(d)
+                                              Find(Of ComboBox)(d, "uxZona").SelectedValue = 2
+                                              Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = 1
+                                              Find(Of Button)(d, "OK_Button").PerformClick()
+                                          End Sub)
+            Assert.Equal(1, Data().GetModulesByZone(2).Count)
+            Assert.Equal(8, Data().DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1").Length)
+
+            tabs.SelectedTab = Find(Of TabPage)(f, "TabPageAreas")
+            zones.CurrentCell = zones.Rows(1).Cells(1)
+            ClickWithDialog(Of DeleteChangeAreaModule)(f, Find(Of Button)(f, "ButtonDeleteZone"),
+                                                       Sub(d)
+                                                           Find(Of RadioButton)(d, "RadioButtonDelete").Checked = True
+                                                           Find(Of Button)(d, "OK_Button").PerformClick()
+                                                       End Sub)
+            Assert.Null(Data().GetZone(2))
+            Assert.Equal(0, Data().DatasetConfig.Tables("tab_Moduli").Select("Address = 1").Length)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
@@ -59,10 +117,10 @@ Public Class ConfigJobsTests
             Assert.Equal(If(park, "PARK", ""), CType(Glob("TipoCentrale"), DataRow)("FormatoConfig").ToString())
             Find(Of TextBox)(f, "Distributor").Text = "ACME"
             Find(Of TextBox)(f, "Distributor").DataBindings(0).WriteValue()
-            Dim ds As DataSet = Data().DatasetConfig
             Data().SaveConfig(file)
             f.OpenConfig(file)
             Assert.Equal("ACME", Data().DatasetConfig.Tables("tab_Centrale").Rows(0)("Distributor"))
+            Assert.False(Data().DatasetConfig.HasChanges())
         End Using
         IO.File.Delete(file)
     End Sub
