@@ -124,4 +124,43 @@ Public Class ConfigJobsTests
         End Using
         IO.File.Delete(file)
     End Sub
+    ''' <summary>Selects the item whose value is <paramref name="value"/>, as a click on it does.</summary>
+    Private Shared Sub Pick(combo As ComboBox, value As Integer)
+        For i As Integer = 0 To combo.Items.Count - 1
+            If CInt(CType(combo.Items(i), DataRowView)(combo.ValueMember)) = value Then combo.SelectedIndex = i : Return
+        Next
+        Throw New ArgumentException(combo.Name & " has no " & value)
+    End Sub
+
+    <Fact>
+    Public Sub ChannelSetOnItsPageDrivesARelayAndTheConfigurationPassesTheCheck()
+        Using f As FormMain = NewConfiguration(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = Data()
+            d.AddAimModule(CType(Glob("TipoCentrale"), DataRow), 1, 1, "Gate", 1, "", 6)
+            d.SistemaCanali()
+            Dim relay As DataRow = d.GetChannel(1001, 2)
+            d.SetTipoRelay(relay, DALRITRO.GaldalorData.TipoRelayEnum.RelayDiSensore)
+            d.AddEventChannel(relay, d.GetChannel(1, 1), 1)
+            Assert.False(CheckConfiguration.Check())
+            Assert.Contains("Input channel not set", CheckConfiguration.ErrorString)
+
+            ' The channel page, as the user picks profile, gas, full scale and detector model.
+            Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, "TabPageCanaliIn")
+            Application.DoEvents()
+            f.SetCurrentChannel(1, 1)
+            Application.DoEvents()
+            Pick(Find(Of ComboBox)(f, "ComboBoxProfile"), 2)
+            Pick(Find(Of ComboBox)(f, "ComboBoxGasType"), 2)
+            Pick(Find(Of ComboBox)(f, "ComboBoxFullscales"), 300)
+            Dim detector As ComboBox = Find(Of ComboBox)(f, "ComboBoxDetectorModel")
+            Pick(detector, 2)
+            Dim page As Control = Find(Of UserControl)(f, "PageCanali1")
+            page.GetType().GetMethod("ComboBoxDetectorModel_SelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {detector, EventArgs.Empty})
+
+            Dim chan As DataRow = d.GetChannel(1, 1)
+            Assert.Equal(2, CInt(chan("IDProf")))
+            Assert.Equal(30.0, CDbl(chan("Thr1")))
+            Assert.True(CheckConfiguration.Check(), CheckConfiguration.ErrorString)
+        End Using
+    End Sub
 End Class
