@@ -30,6 +30,7 @@ INSERT INTO lkp_TipiMod VALUES
  (8, 'Gas Sensor', 'SENS', 30, 1, 1),
  (9, 'Gas Sensor Dual', 'SENS', 31, 2, 2),
  (42, 'Monitor', 'IN', 42, 1, 1),
+ (43, 'Monitor control', 'OUT', 43, 1, 1),
  (45, 'Analog Input Thermal 6', 'IN', 45, 6, 1),
  (49, 'Analog Input Thermal Relays', 'OUT', 49, 4, 1);
 

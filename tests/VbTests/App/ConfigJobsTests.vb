@@ -54,20 +54,24 @@ Public Class ConfigJobsTests
     ''' (which ends with its OK), every other window it opens is closed.
     ''' </summary>
     Private Shared Sub ClickWithDialog(Of T As Form)(main As Form, button As Button, fill As Action(Of T))
+        Dim filled As Boolean = False
         Dim tm As New Timer With {.Interval = 200}
         AddHandler tm.Tick, Sub()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If TypeOf o Is T Then
-                                       tm.Stop()
-                                       fill(CType(o, T))
-                                   ElseIf o IsNot main Then
-                                       o.Close()
-                                   End If
-                               Next
-                           End Sub
+                                For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    If TypeOf o Is T AndAlso Not filled Then
+                                        filled = True
+                                        Dim dialog As T = CType(o, T)
+                                        dialog.BeginInvoke(Sub() fill(dialog))
+                                    ElseIf o IsNot main Then
+                                        ' A message box, or the dialog still open after its OK.
+                                        o.Close()
+                                    End If
+                                Next
+                            End Sub
         tm.Start()
         button.PerformClick()
         tm.Dispose()
+        Assert.True(filled, button.Name & " opened no " & GetType(T).Name)
     End Sub
 
     <Fact>
@@ -124,6 +128,31 @@ Public Class ConfigJobsTests
         End Using
         IO.File.Delete(file)
     End Sub
+    <Fact>
+    Public Sub RelayModuleAndRemoteMonitorAreAddedThroughTheirDialogs()
+        Using f As FormMain = NewConfiguration(False)
+            Dim relays As Integer = Data().GetRelayModules().Count
+            For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}}
+                Dim button As Button = Find(Of Button)(f, {"AddRelay", "AddMonitor"}(b(0)))
+                ' The tabs the button sits on are brought to the front, as the user does.
+                Dim c As Control = button
+                Do While c.Parent IsNot Nothing
+                    If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+                    c = c.Parent
+                Loop
+                ClickWithDialog(Of AddModule)(f, button,
+                                              Sub(d)
+                                                  Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = b(1)
+                                                  Find(Of Button)(d, "OK_Button").PerformClick()
+                                              End Sub)
+            Next
+            Assert.Equal(relays + 1, Data().GetRelayModules().Count)
+            Dim channels As DataTable = Data().DatasetConfig.Tables("tab_Channels")
+            Assert.Single(channels.Select("ModAddr = 2006"))
+            Assert.Single(channels.Select("ModAddr = 3006"))
+        End Using
+    End Sub
+
     ''' <summary>Selects the item whose value is <paramref name="value"/>, as a click on it does.</summary>
     Private Shared Sub Pick(combo As ComboBox, value As Integer)
         For i As Integer = 0 To combo.Items.Count - 1
