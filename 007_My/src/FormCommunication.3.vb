@@ -381,7 +381,6 @@ Partial Public Class FormCommunication
                     ' UInt16 written to the header.
                     elSize = 3000
                     DownloadEventLog(co & "\log.log", elSize)
-                End If
 
                 Dim ms As System.IO.MemoryStream = New IO.MemoryStream()
                 Dim bw As IO.BinaryWriter = New IO.BinaryWriter(ms)
@@ -406,6 +405,7 @@ Partial Public Class FormCommunication
                 bw.Write(CType(0, UShort))
                 bw.Write(System.IO.File.ReadAllBytes(co & "\log.log"))
                 System.IO.File.WriteAllBytes(co & "\log.log", ms.ToArray)
+                End If
             End If
 
 

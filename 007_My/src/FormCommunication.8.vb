@@ -522,9 +522,9 @@ Partial Public Class FormCommunication
         Dim tmpFile1 As String = My.Computer.FileSystem.GetTempFileName
         Try
             CurrentData.SaveConfig(tmpFile, True)
-            ' Only the text after the first three characters is decrypted, and that plain text is
-            ' what gets archived.
-            Dim cs As String = DALRITRO.Encryption.Encryption.DecryptString(File.ReadAllText(tmpFile).Substring(3), "ZIP_PASSWORD_PLACEHOLDER")
+            ' The text after the "GALDALOR" prefix of SaveConfig is decrypted with SaveConfig's key,
+            ' and that plain text is what gets archived.
+            Dim cs As String = DALRITRO.Encryption.Encryption.DecryptString(File.ReadAllText(tmpFile).Substring(8), "YOUR_ENCRYPTION_KEY")
             File.WriteAllText(tmpFile1, cs)
             SevenZip(tmpFile1, dest, True)
 

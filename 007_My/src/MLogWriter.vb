@@ -243,7 +243,7 @@ Public Class MLogWriter
             If MsgEn.EndsWith("""") Then MsgEn = MsgEn.Substring(0, MsgEn.Length - 1)
             If MsgIt.StartsWith("""") Then MsgIt = MsgIt.Substring(1)
             If MsgIt.EndsWith("""") Then MsgIt = MsgIt.Substring(0, MsgIt.Length - 1)
-            dt.Rows.Add(Numero, MsgEn, MsgIt)
+            dt.Rows.Add(Numero, MsgIt, MsgEn)
         Next
         Return dt
     End Function

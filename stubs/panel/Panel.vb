@@ -15,7 +15,7 @@ Module Panel
     Dim dir As String
     Dim slave As Integer = 1, password As Integer = 1234, mode As Integer = -1, status As Integer = 1
     Dim fw As Integer = 110, hw As Integer = 1, protocol As Integer = 29, version As Integer = &H100, signature As Integer = &H4753
-    Dim badCrc As Boolean, loggedIn As Boolean, dateSet As String = ""
+    Dim badCrc As Boolean, bigEndian As Boolean, loggedIn As Boolean, dateSet As String = ""
     Dim holding(1023) As UInt16, inputs(1023) As UInt16
     Dim events As New List(Of Byte())
     Dim readFile As Byte() = {}, readPos As Integer
@@ -26,6 +26,7 @@ Module Panel
         For i As Integer = 2 To args.Length - 1
             Select Case args(i)
                 Case "--bad-crc" : badCrc = True
+                Case "--big-endian" : bigEndian = True
                 Case "--password" : i += 1 : password = CInt(args(i))
                 Case "--mode" : i += 1 : mode = CInt(args(i))
                 Case "--status" : i += 1 : status = CInt(args(i))
@@ -218,15 +219,16 @@ Module Panel
 
     ''' <summary>
     ''' The Log file (mode 4) is made from the event log: a header of signature, record count and
-    ''' two zero words, big-endian, then the records. The others are files/MODE.bin.
+    ''' two zero words in the panel's byte order (little-endian, or big-endian with --big-endian),
+    ''' then the records. The others are files/MODE.bin.
     ''' </summary>
     Function FileBytes(ByVal ftm As Integer) As Byte()
         NeedLogin()
         If ftm = 4 Then
             Dim ms As New MemoryStream
             For Each w As Integer In New Integer() {signature, events.Count, 0, 0}
-                ms.WriteByte(w >> 8)
-                ms.WriteByte(w And 255)
+                ms.WriteByte(IIf(bigEndian, w >> 8, w And 255))
+                ms.WriteByte(IIf(bigEndian, w And 255, w >> 8))
             Next
             For Each r As Byte() In events
                 ms.Write(r, 0, r.Length)

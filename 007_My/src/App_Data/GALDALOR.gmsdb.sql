@@ -5,7 +5,7 @@
 CREATE TABLE lkp_TipiCentrale (
   IDTipoCent INT NOT NULL PRIMARY KEY, DescTipoCent TEXT, CodFw INT, ModSupported TEXT,
   ModuliLoop BIT, SensoriSuLoop BIT, FlagMini BIT, Kinetis BIT, Rack BIT, Disabled BIT,
-  HardwareKey BIT, Zone BIT, LatchEventi BIT, SIL TINYINT, FormatoConfig TEXT, NumBus TINYINT,
+  HardwareKey BIT, Zone BIT, LatchEventi BIT, SIL INT, FormatoConfig TEXT, NumBus TINYINT,
   MaxInputMod INT, MaxOutputMod INT, MaxNumEquazioni INT, MaxConfigSize INT,
   EventLogSignature INT, FileExt TEXT, RS232Settings TEXT,
   DefaultConfigFolder TEXT, DefaultLogFolder TEXT);

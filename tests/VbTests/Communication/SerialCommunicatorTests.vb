@@ -51,7 +51,7 @@ Public Class SerialCommunicatorTests
     Public Sub EventLogGivesThePanelsRecords()
         Dim log(3 * SerialCommunicator.RECORD_SIZE - 1) As Byte
         Call New Random(3).NextBytes(log)
-        Using panel As New PanelStandIn("--signature 4660", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), log))
+        Using panel As New PanelStandIn("--signature 4660 --big-endian", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), log))
             Dim sc As SerialCommunicator = Connect(panel)
             Assert.True(sc.Login("1234"))
             Assert.Equal(3, sc.GetEventLogSize())
