@@ -158,7 +158,7 @@ Public Class GaldalorData
     End If
 
     ' The text format is the dataset XML with its schema, encrypted and prefixed with "GALDALOR".
-    ' ImportOldConfig recognises this prefix and strips its three characters before decrypting.
+    ' ImportOldConfig recognises this prefix and strips it before decrypting.
     If saveTextVersion Then
       Dim sb As New StringBuilder()
       Dim sw As New StringWriter(sb)
@@ -272,7 +272,7 @@ Public Class GaldalorData
 
     Dim record As DataRowView = RecordCentrale(tipo)
     Dim supported As String() = GetSupportedModules(record("IDTipoCent"))
-    For Each val In supported
+    For Each val As String In supported
       ' True when the supported list contains module type 4.
       If val = 4 Then
         res = True
@@ -300,7 +300,7 @@ Public Class GaldalorData
 
   Public Function GetSensorTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     ' The module-type filter is built from the panel's supported list. Example: "2,4,42" gives
@@ -312,7 +312,7 @@ Public Class GaldalorData
 
   Public Function GetINModuleTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     ' CPU types and the type with CodFw 38 are never offered as input modules.
@@ -323,7 +323,7 @@ Public Class GaldalorData
 
   Public Function GetOUTModuleTypes() As DataView
     Dim list As New List(Of String)
-    For Each val In GetSupportedModules(Me.IDTipoCent)
+    For Each val As String In GetSupportedModules(Me.IDTipoCent)
       list.Add(val)
     Next
     Dim data As New DataView(DatasetConfig.Tables("lkp_TipiMod"), "ModType = 'OUT' and IDTipoMod in (" & String.Join(",", list.ToArray) & ")" & " AND DescTipoMod NOT LIKE 'CPU%' AND CodFw <> 38", "DescTipoMod", DataViewRowState.CurrentRows)
@@ -2036,7 +2036,7 @@ Public Class GaldalorData
   Public Sub ImportOldConfig(path As String, pathToOldProfile As String)
     Dim text As String = File.ReadAllText(path)
     If text.StartsWith("GALDALOR") Then
-      Dim txtContent As String = Encryption.Encryption.DecryptString(text.Substring(3), "YOUR_ENCRYPTION_KEY")
+      Dim txtContent As String = Encryption.Encryption.DecryptString(text.Substring(8), "YOUR_ENCRYPTION_KEY")
       Dim sr As New StringReader(txtContent)
       Me.DatasetConfig = New DataSet()
       Me.DatasetConfig.ReadXml(sr)
