@@ -1,5 +1,6 @@
 Imports obdelia
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PageRelay
     Inherits System.Windows.Forms.UserControl
 
