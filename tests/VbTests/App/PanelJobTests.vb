@@ -196,12 +196,16 @@ Public Class PanelJobTests
             db.Write("insert into tab_UtentiCentrale values (@n, @s, @s, @n)", i, "user" & i, i & i & i & i, i)
         Next
         db.Connection.Close()
-        Using panel As New PanelStandIn("")
+        Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), New Byte(63) {}))
             Using f As New FormMain()
                 Start(f, panel.Port)
                 f.OpenConfig(cfg)
                 Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
                 Assert.StartsWith("Logout", _status)
+                ' The event log is reset and the date set before the files are sent; the end of
+                ' configuration puts the panel back in normal mode.
+                Assert.Equal("0", panel.State("events"))
+                Assert.NotEqual("", panel.State("date"))
                 Assert.Equal("0", panel.State("mode"))
             End Using
             _windows.Clear()
