@@ -134,12 +134,14 @@ Public Class PanelJobTests
         UsePort(port)
     End Sub
 
-    <Fact>
-    Public Sub DetectFromThePanelPicksItsModel()
-        Using panel As New PanelStandIn(""), f As New FormMain()
+    <Theory>
+    <InlineData("", "Rack panel 16")>
+    <InlineData("--fw 111", "Park panel 8")>
+    Public Sub DetectFromThePanelPicksItsModel(options As String, model As String)
+        Using panel As New PanelStandIn(options), f As New FormMain()
             Start(f, panel.Port, True)
             Assert.Empty(_windows)
-            Assert.Equal("Rack panel 16", f.Text)
+            Assert.Equal(model, f.Text)
             ' Config mode for the query, then back to SCADA: still not configured.
             Assert.Equal("3", panel.State("mode"))
         End Using
