@@ -28,7 +28,7 @@ Public Class FormUserLog
                 ' Fixed-width layout: timestamp at 0-18, severity at 20-24, user at 26-35, event
                 ' type at 37-46, message from 48. A line shorter than 48 characters throws and is
                 ' dropped.
-                dr.Item("data") = DateTime.ParseExact(line.Substring(0, 19), "dd\/MM\/yyyy HH\.mm\.ss", CultureInfo.InvariantCulture)
+                dr.Item("data") = DateTime.ParseExact(line.Substring(0, 19), "dd/MM/yyyy HH:mm:ss", CultureInfo.CurrentCulture)
                 dr.Item("user") = line.Substring(26, 10).Trim()
                 dr.Item("evttype") = line.Substring(37, 10).Trim()
                 dr.Item("event") = line.Substring(48).Trim()
@@ -64,8 +64,11 @@ Public Class FormUserLog
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The file the Logger writes: FormMain_Load enables it while no panel model is chosen (GALDALOR_0).
+    ''' </summary>
     Private Function FindMSLogPath() As String
-        Return Path.Combine(Configuration.GetApplicationVariable("LOGPATH"), "mslog.txt")
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Miroza\GALDALOR_0\mslog.txt")
     End Function
 
     Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs) Handles Panel1.Paint

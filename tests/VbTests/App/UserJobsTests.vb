@@ -1,0 +1,178 @@
+Imports System.IO
+Imports System.Linq
+
+''' <summary>
+''' The user, permission and settings jobs, walked through FormMain as the program runs them. They
+''' write the user files in ~/.config/Miroza/GALDALOR_0 and put them back afterwards; they run
+''' with the start tests, alone.
+''' </summary>
+<Collection("App start")>
+Public Class UserJobsTests
+
+    Private Shared ReadOnly UserFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Miroza", "GALDALOR_0")
+
+    Private Shared Function Find(f As Control, name As String) As Control
+        Return f.Controls.Find(name, True).Single()
+    End Function
+
+    Private Shared Function MenuItem(f As FormMain, name As String) As ToolStripItem
+        Dim found = CType(Find(f, "MenuMain"), ToolStrip).Items.Find(name, True)
+        Return If(found.Length > 0, found(0), CType(Find(f, "ToolStrip1"), ToolStrip).Items.Find(name, True)(0))
+    End Function
+
+    ''' <summary>
+    ''' Runs the action while a timer hands each other window it opens to onWindow (message boxes
+    ''' are closed when onWindow is Nothing).
+    ''' </summary>
+    Private Shared Sub WithWindows(main As Form, action As Action, Optional onWindow As Action(Of Form) = Nothing)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If w IsNot main Then
+                                       If onWindow Is Nothing Then w.Close() Else onWindow(w)
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        t.Dispose()
+    End Sub
+
+    Private Shared Sub LogIn(f As FormMain, user As String, password As String, chooseModel As Boolean)
+        Find(f, "TextBoxUserName").Text = user
+        Find(f, "TextBoxPassword").Text = password
+        WithWindows(f, Sub() CType(Find(f, "ButtonLogin"), Button).PerformClick())
+        If chooseModel Then
+            CType(Find(f, "cmbCU"), ComboBox).SelectedIndex = 1
+            CType(Find(f, "btnOk"), Button).PerformClick()
+        End If
+    End Sub
+
+    Private Shared Function StartedAs(user As String, password As String, chooseModel As Boolean) As FormMain
+        Dim f As New FormMain()
+        f.Show()
+        Application.DoEvents()
+        LogIn(f, user, password, chooseModel)
+        Return f
+    End Function
+
+    ''' <summary>Keeps the files and puts them back after the job.</summary>
+    Private Shared Sub KeepingFiles(job As Action, ParamArray files As String())
+        Dim kept = files.ToDictionary(Function(n) n, Function(n) File.ReadAllBytes(n))
+        Try
+            job()
+        Finally
+            For Each k In kept
+                File.WriteAllBytes(k.Key, k.Value)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddedUserWithCategoryDefaultsLogsInWithRestrictedMenusAndLogoutHidesThem()
+        Using f = StartedAs("admin", "admin123", True)
+            Assert.True(MenuItem(f, "UserManagerToolStripButton").Enabled)
+            KeepingFiles(
+                Sub()
+                    Using um As New FormUserManager()
+                        um.Show()
+                        Dim users = CType(CType(Find(um, "uxGrid1"), DataGridView).DataSource, DataTable)
+                        Dim r = users.NewRow()
+                        r("UserName") = "tom" : r("Password") = "tompw" : r("Category") = 2 : r("Name") = "Tom"
+                        users.Rows.Add(r)
+
+                        Using perm As New FormNewPermissions()
+                            perm.UsersDataSet = CType(users.DataSet, obdelia.UserManagerDataSet)
+                            perm.LoadUser("tom")
+                            perm.Show()
+                            CType(Find(perm, "uxSetDef"), Button).PerformClick()
+                            CType(Find(perm, "uxConfirm"), Button).PerformClick()
+                        End Using
+                        CType(Find(um, "Button1"), Button).PerformClick()
+                        Assert.Equal(DialogResult.OK, um.DialogResult)
+                    End Using
+
+                    WithWindows(f, Sub() MenuItem(f, "LogoutToolStripButton").PerformClick())
+                    Assert.True(Find(f, "PanelLogin").Visible)
+                    Assert.False(MenuItem(f, "LogoutToolStripButton").Available)
+                    Assert.False(MenuItem(f, "NewToolStripButton").Available)
+
+                    LogIn(f, "tom", "tompw", True)
+                    Assert.True(f.isLoggedIn)
+                    Assert.False(MenuItem(f, "UserManagerToolStripButton").Enabled)
+                    Assert.False(Find(f, "LinkLabelAUM").Enabled)
+                    Assert.True(MenuItem(f, "NewToolStripButton").Enabled)
+                    Assert.True(MenuItem(f, "NewToolStripButton").Available)
+                End Sub, Path.Combine(UserFolder, "Users.xml"), Path.Combine(UserFolder, "newuserperm.xml"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccessLogListsTheLoginsAfterThePanelModelIsChosen()
+        Using f = StartedAs("admin", "admin123", True), log As New FormUserLog()
+            log.Show()
+            Dim rows = CType(CType(Find(log, "uxGrid1"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)
+            Dim last = rows.Last(Function(r) r("event").ToString().StartsWith("Login accepted"))
+            Assert.Equal("admin", last("user"))
+            Assert.InRange(DateTime.Now - CDate(last("data")), TimeSpan.Zero, TimeSpan.FromMinutes(5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PortSettingsAreSavedToTheirXml()
+        Using f = StartedAs("admin", "admin123", False), s As New SerialSettings()
+            Dim settings As String = Path.Combine(Configuration.GetApplicationVariable("AppDataPath"), "SerialSettings.xml")
+            KeepingFiles(
+                Sub()
+                    s.Show()
+                    Dim port = CType(Find(s, "cmbSerialPort"), ComboBox)
+                    port.SelectedIndex = port.Items.Add("COM3")
+                    CType(Find(s, "cmbSerialSpeed"), ComboBox).SelectedItem = "19200"
+                    CType(Find(s, "btnOk"), Button).PerformClick()
+                    Assert.Equal(DialogResult.OK, s.DialogResult)
+
+                    Dim saved As New obdelia.SerialSettingsDataSet()
+                    saved.ReadXml(settings)
+                    Assert.Equal("3", saved.Settings(0).PortName)
+                    Assert.Equal("19200", saved.Settings(0).BoundRate)
+                End Sub, settings)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PanelUsersPasswordsOfAllThreeTypesClearPasswordsMissing()
+        Using f = StartedAs("admin", "admin123", True)
+            MenuItem(f, "NewToolStripButton").PerformClick()
+            Assert.True(MenuItem(f, "CPUPasswordToolStripLabel").Available)
+
+            Dim users As DataTable = Nothing
+            WithWindows(f, Sub() MenuItem(f, "CPUPasswordToolStripButton").PerformClick(),
+                        Sub(w)
+                            If users IsNot Nothing Then Return
+                            users = CType(CType(Find(w, "uxGrid"), DataGridView).DataSource, DataTable)
+                            For t As Integer = 1 To 3
+                                Dim r = users.NewRow()
+                                r("IDUtenteCent") = t * 16 : r("Nome") = "User " & t : r("Password") = "12" & t : r("IDTipoUtente") = t
+                                users.Rows.Add(r)
+                            Next
+                            CType(Find(w, "ButtonOk"), Button).PerformClick()
+                        End Sub)
+            Assert.Equal(3, users.Rows.Count)
+            Assert.False(MenuItem(f, "CPUPasswordToolStripLabel").Available)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SerialPasswordNeedsSixDigits()
+        Using f As New FormSerialPwd()
+            f.Show()
+            f.Password = "12345"
+            WithWindows(f, Sub() CType(Find(f, "Button1"), Button).PerformClick())
+            Assert.Equal(DialogResult.None, f.DialogResult)
+            f.Password = "123456"
+            CType(Find(f, "Button1"), Button).PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+    End Sub
+End Class
