@@ -1,8 +1,9 @@
 Imports System.IO
 Imports DALRITRO.GaldalorData
 
-' GaldalorData driven as FormMain drives it: Init with the three App_Data databases (copied into a
-' fresh folder per test, since NewConfig writes the panel row into Config.base).
+' GaldalorData driven as FormMain drives it: Init with the three App_Data databases, built afresh
+' from their SQL text into a folder per test, as the build does (the copies beside the test assembly
+' are written by the tests that start FormMain, and NewConfig writes the panel row into Config.base).
 Public Class GaldalorDataTests
 
   Private ReadOnly _dir As String
@@ -11,8 +12,16 @@ Public Class GaldalorDataTests
     Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en")
     _dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
     Directory.CreateDirectory(_dir)
-    For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App_Data"))
-      File.Copy(f, Path.Combine(_dir, Path.GetFileName(f)))
+    Dim src As String = AppDomain.CurrentDomain.BaseDirectory
+    Do Until Directory.Exists(Path.Combine(src, "007_My"))
+      src = Path.GetDirectoryName(src.TrimEnd(Path.DirectorySeparatorChar))
+    Loop
+    For Each sql As String In Directory.GetFiles(Path.Combine(src, "007_My", "src", "App_Data"), "*.sql")
+      Dim p As New Process With {.StartInfo = New ProcessStartInfo("sqlite3", """" & Path.Combine(_dir, Path.GetFileNameWithoutExtension(sql)) & """") With {.UseShellExecute = False, .RedirectStandardInput = True}}
+      p.Start()
+      p.StandardInput.Write(File.ReadAllText(sql))
+      p.StandardInput.Close()
+      p.WaitForExit()
     Next
   End Sub
 
