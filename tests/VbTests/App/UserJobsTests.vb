@@ -108,6 +108,43 @@ Public Class UserJobsTests
         End Using
     End Sub
 
+    ''' <summary>User > Manage users as the menu opens it: act on its users' table, then Save.</summary>
+    Private Shared Sub ManageUsers(f As FormMain, act As Action(Of DataTable))
+        Dim done As Boolean = False
+        WithWindows(f, Sub() MenuItem(f, "UserManagerToolStripButton").PerformClick(),
+                    Sub(w)
+                        If done OrElse TypeOf w IsNot FormUserManager Then Return
+                        done = True
+                        act(CType(CType(Find(w, "uxGrid1"), DataGridView).DataSource, DataTable))
+                        CType(Find(w, "Button1"), Button).PerformClick()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UserGetsANewPasswordAndIsDeleted()
+        Using f = StartedAs("admin", "admin123", True)
+            KeepingFiles(
+                Sub()
+                    ManageUsers(f, Sub(users)
+                                       Dim r = users.NewRow()
+                                       r("UserName") = "ann" : r("Password") = "annpw" : r("Category") = 3
+                                       users.Rows.Add(r)
+                                   End Sub)
+                    ManageUsers(f, Sub(users) users.Select("UserName = 'ann'")(0)("Password") = "newpw")
+                    WithWindows(f, Sub() MenuItem(f, "LogoutToolStripButton").PerformClick())
+                    LogIn(f, "ann", "annpw", False)
+                    Assert.False(f.isLoggedIn)
+                    LogIn(f, "ann", "newpw", False)
+                    Assert.True(f.isLoggedIn)
+
+                    ManageUsers(f, Sub(users) users.Select("UserName = 'ann'")(0).Delete())
+                    Dim saved As New obdelia.UserManagerDataSet()
+                    saved.Users.ReadXml(Path.Combine(UserFolder, "Users.xml"))
+                    Assert.Equal({"admin"}, saved.Users.Select(Function(u) u.UserName).ToArray())
+                End Sub, Path.Combine(UserFolder, "Users.xml"), Path.Combine(UserFolder, "newuserperm.xml"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AccessLogListsTheLoginsAfterThePanelModelIsChosen()
         Using f = StartedAs("admin", "admin123", True), log As New FormUserLog()
@@ -160,6 +197,20 @@ Public Class UserJobsTests
                         End Sub)
             Assert.Equal(3, users.Rows.Count)
             Assert.False(MenuItem(f, "CPUPasswordToolStripLabel").Available)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutNamesThePanelModelAndTheUser()
+        Using f = StartedAs("admin", "admin123", True)
+            Dim title As String = Nothing, user As String = Nothing
+            WithWindows(f, Sub() MenuItem(f, "InfoToolStripButton").PerformClick(),
+                        Sub(w)
+                            title = Find(w, "ApplicationTitle").Text : user = Find(w, "UserLabelInfo").Text
+                            w.Close()
+                        End Sub)
+            Assert.Equal(f.Text, title)
+            Assert.Contains("Administrator", user)
         End Using
     End Sub
 
