@@ -385,10 +385,11 @@ Partial Public Class FormCommunication
                 Dim ms As System.IO.MemoryStream = New IO.MemoryStream()
                 Dim bw As IO.BinaryWriter = New IO.BinaryWriter(ms)
                 ' The 8-byte header is signature, record count and two zero UInt16 words, matching
-                ' the 8 bytes ConvertiEventLog skips. On a little-endian host each value is
-                ' byte-reversed before BinaryWriter writes it little-endian, so the file holds it
-                ' high byte first. For example, a count of 3000 (0x0BB8) is stored as 0B B8.
-                If BitConverter.IsLittleEndian Or Not _isBigEndian Then
+                ' the 8 bytes ConvertiEventLog skips, in the panel's byte order as ConvertiEventLog
+                ' reads them. Where the host's order differs, each value is byte-reversed before
+                ' BinaryWriter writes it: for a big-endian panel a count of 3000 (0x0BB8) is stored
+                ' as 0B B8.
+                If BitConverter.IsLittleEndian = _isBigEndian Then
                     Dim ar(1) As Byte
                     ar = BitConverter.GetBytes(CType(TipoCentrale.Item("EventLogSignature"), UInt16))
                     Array.Reverse(ar)

@@ -159,17 +159,23 @@ Public Class PanelJobTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub EventLogReadFromThePanelShowsItsRecords()
+    ''' <summary>
+    ''' Up to 3000 records come as the panel's Log file (its own header), more are capped to the
+    ''' newest 3000, read record by record under a header the program writes.
+    ''' </summary>
+    <Theory>
+    <InlineData(3)>
+    <InlineData(3001)>
+    Public Sub EventLogReadFromThePanelShowsItsNewestRecords(count As Integer)
         Dim t0 As Integer = CInt((Date.Now.AddHours(-1) - New Date(1970, 1, 1)).TotalSeconds)
         Dim log As New List(Of Byte)
-        For i As Integer = 1 To 3
+        For i As Integer = 1 To count
             log.AddRange(BitConverter.GetBytes(i).Reverse())
-            log.AddRange(BitConverter.GetBytes(t0 + 60 * i).Reverse())
+            log.AddRange(BitConverter.GetBytes(t0 + i).Reverse())
             log.AddRange(Encoding.ASCII.GetBytes(("Alarm " & i).PadRight(32, ChrW(0))))
             log.AddRange(Encoding.ASCII.GetBytes("12.5".PadRight(8, ChrW(0)) & "ppm" & ChrW(0)))
             ' CPU, user, event type, device type, zone, module, channel, spare, loop, 3 spare.
-            log.AddRange({1, 0, 2, 2, 1, 5, CByte(i), 0, AscW("A"), 0, 0, 0})
+            log.AddRange({1, 0, 2, 2, 1, 5, CByte(i Mod 10), 0, AscW("A"), 0, 0, 0})
         Next
         Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), log.ToArray())), f As New FormMain()
             Start(f, panel.Port)
@@ -177,11 +183,13 @@ Public Class PanelJobTests
             ' No message box: the header's signature is the model's.
             Assert.DoesNotContain("MessageBoxForm", _windows)
             Assert.Contains("FormEventLog", _windows)
-            Assert.Equal({1, 2, 3}, _logRows.Select(Function(r) CInt(r("IDEvento"))))
-            Assert.Equal("Alarm 3", _logRows(2)("Evento"))
-            Assert.Equal("ppm", _logRows(2)("UM"))
-            Assert.Equal("00503", _logRows(2)("Channel"))
-            Assert.Equal(New Date(1970, 1, 1).AddSeconds(t0 + 180), _logRows(2)("Data"))
+            Dim shown As Integer = Math.Min(count, 3000)
+            Assert.Equal(Enumerable.Range(count - shown + 1, shown), _logRows.Select(Function(r) CInt(r("IDEvento"))))
+            Dim last As DataRowView = _logRows(shown - 1)
+            Assert.Equal("Alarm " & count, last("Evento"))
+            Assert.Equal("ppm", last("UM"))
+            Assert.Equal("005" & (count Mod 10).ToString("00"), last("Channel"))
+            Assert.Equal(New Date(1970, 1, 1).AddSeconds(t0 + count), last("Data"))
         End Using
     End Sub
 
