@@ -22,19 +22,20 @@ Public Class FormResources1Tests
             Application.DoEvents()
             Find(Main, "TextBoxUserName").Text = "admin"
             Find(Main, "TextBoxPassword").Text = "admin123"
-            ClickClosingMessages(CType(Find(Main, "ButtonLogin"), Button))
+            ClosingMessages(AddressOf CType(Find(Main, "ButtonLogin"), Button).PerformClick)
             Dim cu = CType(Find(Main, "cmbCU"), ComboBox)
             cu.SelectedIndex = 1
-            ClickClosingMessages(CType(Find(Main, "btnOk"), Button))
+            ClosingMessages(AddressOf CType(Find(Main, "btnOk"), Button).PerformClick)
             ' A new configuration, from the toolbar.
             For Each strip In All(Main).OfType(Of ToolStrip)()
                 For Each item In strip.Items.Find("NewToolStripButton", True)
-                    item.PerformClick()
+                    ClosingMessages(AddressOf item.PerformClick)
                 Next
             Next
         End Sub
 
-        Private Sub ClickClosingMessages(button As Button)
+        ''' <summary>Runs the click, closing every other window it opens (message boxes).</summary>
+        Private Sub ClosingMessages(click As Action)
             Dim t As New Timer With {.Interval = 300}
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -42,7 +43,7 @@ Public Class FormResources1Tests
                                    Next
                                End Sub
             t.Start()
-            button.PerformClick()
+            click()
             t.Stop()
             t.Dispose()
         End Sub
