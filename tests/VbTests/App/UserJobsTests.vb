@@ -215,6 +215,23 @@ Public Class UserJobsTests
     End Sub
 
     <Fact>
+    Public Sub ExitClosesTheProgramWithNoMessage()
+        Using f As New FormMain()
+            f.Show()
+            Application.DoEvents()
+            Dim messages As Integer = 0
+            Dim exitItem = CType(MenuItem(f, "FileToolStripMenuItem"), ToolStripMenuItem).DropDownItems("ExitToolStripMenuItem")
+            WithWindows(f, Sub() exitItem.PerformClick(),
+                        Sub(w)
+                            messages += 1
+                            w.Close()
+                        End Sub)
+            Assert.Equal(0, messages)
+            Assert.True(f.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SerialPasswordNeedsSixDigits()
         Using f As New FormSerialPwd()
             f.Show()
