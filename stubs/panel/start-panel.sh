@@ -8,11 +8,10 @@ set -eu
 here="$(cd "$(dirname "$0")" && pwd)"
 dir="$(cd "$1" && pwd)"; n="$2"; shift 2
 exe="$(ls "$here"/bin/*/net48/Panel.exe 2>/dev/null | head -1 || true)"
-if [ -z "$exe" ]; then
+if [ -z "$exe" ] || [ ! -f "$(dirname "$exe")/libptyioctl.so" ]; then
   dotnet build "$here/Panel.vbproj" >&2
   exe="$(ls "$here"/bin/*/net48/Panel.exe | head -1)"
 fi
-[ -f "$(dirname "$exe")/libptyioctl.so" ] || gcc -shared -fPIC -O2 -o "$(dirname "$exe")/libptyioctl.so" "$here/ptyioctl.c" -ldl
 pids=""
 trap 'kill $pids 2>/dev/null || true' EXIT
 trap 'exit 143' TERM INT
