@@ -60,10 +60,13 @@ Public Class GaldalorData
     End Get
   End Property
 
-  Public ReadOnly Property ConfigurationChanged As Boolean
+  Public Property ConfigurationChanged As Boolean
     Get
       Return _configChanged
     End Get
+    Set(value As Boolean)
+      _configChanged = value
+    End Set
   End Property
 
   Public ReadOnly Property IDTipoCent As Integer
@@ -1856,7 +1859,7 @@ Public Class GaldalorData
       Dim eventiString As New StringBuilder
 
       For i As Integer = 0 To eventi.Count - 1
-        Dim EventoAttuale As String = Nz(ConfigLookup("DescTipoEvtRelay" & Nz(My.Application.UICulture.TwoLetterISOLanguageName.ToLower, "en"), "lkp_TipiEvtRelay", "IDTipoEvtRelay = " & Nz(rowCanali("IDTipoEvtRelay"), 0)), "")
+        Dim EventoAttuale As String = Nz(ConfigLookup("DescTipoEvtRelay" & Nz(My.Application.UICulture.TwoLetterISOLanguageName.ToLower, "en"), "lkp_TipiEvtRelay", "CodFw = " & eventi(i)("CodEvento")), "")
         eventiString.AppendFormat("{0:000}{1:00} {2}", eventi(i)("ModAddr"), eventi(i)("ChanAddr"), EventoAttuale)
         If i < eventi.Count - 1 Then
           eventiString.Append(" - ")

@@ -49,6 +49,7 @@ Public Class ImporterVecchiaConfig
         Dim r2 As DataRow = _ds.Tables("SystemInformation").Rows(0)
         Dim r3 As DataRow = _ds.Tables("GeneralSettings").Rows(0)
 
+        r("IDTipoCent") = gmsd.IDTipoCent
         r("Distributor") = r2("Distributor")
         r("ContactDetails") = r2("ContactDetails")
         r("PanelType") = r2("PanelType")
@@ -360,12 +361,12 @@ Public Class ImporterVecchiaConfig
                 End If
             End If
             ' EventCombination holds either "OR" or the number of events that must agree, so "2"
-            ' becomes AND with Voting 2.
+            ' becomes VOTING with Voting 2.
             If chanRelay.EventCombination = "OR" Then
                 nr("Gestione") = "OR"
                 nr("Voting") = 0
             Else
-                nr("Gestione") = "AND"
+                nr("Gestione") = "VOTING"
                 nr("Voting") = chanRelay.EventCombination
             End If
             nr("NormalmenteEccitato") = chanRelay.NormalEnerg

@@ -226,6 +226,7 @@ Partial Public Class FormMain
         ' Accepting here means the freshly built defaults do not count as changes, so CloseAction
         ' will not ask to save an untouched configuration.
         CurrentData.DatasetConfig.AcceptChanges()
+        CurrentData.ConfigurationChanged = False
 
         If CurrentData.FileName = "" Then
             lblMultisystem.Text = Text
@@ -675,8 +676,9 @@ Partial Public Class FormMain
         PageSystemInfo1.bsConfig.EndEdit()
         PageGeneralSettings1.bsConfig.EndEdit()
 
-        ' ConfigurationChanged covers changes that the dataset's HasChanges does not track.
-        If CurrentData.DatasetConfig.HasChanges OrElse ConfigurationChanged Then
+        ' ConfigurationChanged covers the edits that GaldalorData accepts itself (zones, modules,
+        ' channels, relays), which HasChanges no longer shows.
+        If CurrentData.DatasetConfig.HasChanges OrElse CurrentData.ConfigurationChanged Then
 
             Dim r As DialogResult = MessageBox.Show(My.Resources.Resources.strConfigChanged, Text, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
 
@@ -692,6 +694,7 @@ Partial Public Class FormMain
         ' Once accepted, a second CloseAction (for example from FormClosing after the Close menu)
         ' does not prompt again.
         CurrentData.DatasetConfig.AcceptChanges()
+        CurrentData.ConfigurationChanged = False
 
         TabControlMain.Visible = False
 

@@ -45,7 +45,7 @@ Partial Public Class FormMain
         End If
 
         ' Salvo la configurazione
-        If CurrentData.DatasetConfig.HasChanges OrElse ConfigurationChanged Then
+        If CurrentData.DatasetConfig.HasChanges OrElse CurrentData.ConfigurationChanged Then
             ' Answering No does not cancel; the upload dialog still opens.
             If MsgBox(My.Resources.Resources.strSaveDownload, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 SalvaConfig(False)
@@ -620,15 +620,26 @@ Partial Public Class FormMain
         ' must hold at least the used input and relay channel counts and share the current SIL and
         ' configuration format.
         Dim dtCentrali As DataTable = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("MaxInputMod >= " & inputChannels.Length & " AND MaxOutputMod >= " & relayChannels.Length & " AND NOT Disabled AND SIL = " & sil & formatoFilter).CopyToDataTable()
+        ' The list is filled, showing the current model, with the pick handler off: only a model
+        ' the user picks converts.
+        RemoveHandler ConvertConfigToolStripComboBox.SelectedIndexChanged, AddressOf ConvertConfigToolStripComboBox_SelectedIndexChanged
         ConvertConfigToolStripComboBox.ComboBox.BindingContext = Me.BindingContext
         ConvertConfigToolStripComboBox.ComboBox.DataSource = dtCentrali
         ConvertConfigToolStripComboBox.ComboBox.ValueMember = "IDTipoCent"
         ConvertConfigToolStripComboBox.ComboBox.DisplayMember = "DescTipoCent"
+        ConvertConfigToolStripComboBox.ComboBox.SelectedValue = TIPO_CENTRALE
+        AddHandler ConvertConfigToolStripComboBox.SelectedIndexChanged, AddressOf ConvertConfigToolStripComboBox_SelectedIndexChanged
     End Sub
 
-    Private Sub ConvertConfigToolStripComboBox_Click(sender As Object, e As EventArgs) Handles ConvertConfigToolStripComboBox.Click
-        CPU_TYPE = CInt(cmbCU.SelectedValue)
+    Private Sub ConvertConfigToolStripComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ConvertConfigToolStripComboBox.SelectedIndexChanged
+        ' setWorkingCU gives the picked model a new, empty CurrentData: the open configuration
+        ' moves into it and takes the picked model.
+        Dim ds As DataSet = CurrentData.DatasetConfig
+        CPU_TYPE = CInt(ConvertConfigToolStripComboBox.ComboBox.SelectedValue)
         setWorkingCU()
+        CurrentData.DatasetConfig = ds
+        StartConfig()
+        ds.Tables("tab_Centrale").Rows(0)("IDTipoCent") = TIPO_CENTRALE
         SetupMenus()
     End Sub
 

@@ -61,6 +61,9 @@ Partial Public Class PageGeneralSettings
                 IDTipoBus.DataSource = New DataView(CurrentData.DatasetConfig.Tables("lkp_TipiBus"), "LoopAperti = False AND NumLoop = 1", "Pos", DataViewRowState.CurrentRows)
             End If
         End If
+        ' Under Mono a combo on a view of the data set loses its selection, with no event, each
+        ' time the data set accepts its changes (StartConfig, SaveConfig); a copy of the rows keeps it.
+        If TypeOf IDTipoBus.DataSource Is DataView Then IDTipoBus.DataSource = CType(IDTipoBus.DataSource, DataView).ToTable()
 
         ' Poi creo i bindings
         WarmupTime.DataBindings.Add(New Binding("Text", bsConfig, "WarmupTime", True))
@@ -69,7 +72,8 @@ Partial Public Class PageGeneralSettings
         SlaveAddr.DataBindings.Add(New Binding("Text", bsConfig, "SlaveAddr", True))
         MaintenanceTime.DataBindings.Add(New Binding("Text", bsConfig, "MaintenanceTime", True))
         BuzzerReactTime.DataBindings.Add(New Binding("Text", bsConfig, "BuzzerReactTime", True))
-        IDTipoBus.SelectedIndex = 0
+        ' The stored bus type stays shown; the first item only stands in for one the list lacks.
+        If IDTipoBus.SelectedIndex = -1 Then IDTipoBus.SelectedIndex = 0
         ' The row write and FixModulesForLoopChanged are done here because the handler skipped
         ' them while _loading was True.
         CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoBus") = Nz(CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoBus"), IDTipoBus.SelectedValue)
@@ -105,9 +109,9 @@ Partial Public Class PageGeneralSettings
         End If
     End Sub
 
-    Private Sub WarmupTime_LostFocus(sender As Object, e As EventArgs) Handles WarmupTime.LostFocus
-        ' Clamps to 2..10, so 15 becomes 10 and 1 becomes 2. The comparison converts the text
-        ' implicitly.
+    Private Sub WarmupTime_Validating(sender As Object, e As EventArgs) Handles WarmupTime.Validating
+        ' Clamps to 2..10, so 15 becomes 10 and 1 becomes 2, before the binding writes the text to
+        ' the row. The comparison converts the text implicitly.
         If WarmupTime.Text > 10 Then
             WarmupTime.Text = 10
         ElseIf WarmupTime.Text < 2 Then
@@ -115,7 +119,7 @@ Partial Public Class PageGeneralSettings
         End If
     End Sub
 
-    Private Sub MaintenanceTime_LostFocus(sender As Object, e As EventArgs) Handles MaintenanceTime.LostFocus
+    Private Sub MaintenanceTime_Validating(sender As Object, e As EventArgs) Handles MaintenanceTime.Validating
         ' Clamps to 10..60.
         If MaintenanceTime.Text > 60 Then
             MaintenanceTime.Text = 60
@@ -127,7 +131,7 @@ Partial Public Class PageGeneralSettings
     ''' <summary>
     ''' Clamps to 20..120.
     ''' </summary>
-    Private Sub BuzzerReactTime_LostFocus(sender As Object, e As EventArgs) Handles BuzzerReactTime.LostFocus
+    Private Sub BuzzerReactTime_Validating(sender As Object, e As EventArgs) Handles BuzzerReactTime.Validating
         If BuzzerReactTime.Text > 120 Then
             BuzzerReactTime.Text = 120
         ElseIf BuzzerReactTime.Text < 20 Then

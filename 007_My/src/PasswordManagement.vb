@@ -21,7 +21,6 @@ Public Class PasswordManagement
 
     Private Sub ButtonOk_Click(sender As Object, e As EventArgs) Handles ButtonOk.Click
         uxGrid.EndEdit()
-        ConfigurationChanged = True
     End Sub
 
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click

@@ -14,6 +14,8 @@ INSERT INTO lkp_TipiCentrale VALUES
   64, 64, 255, 262144, 18259, 'gms', '115200|N|8|1', 'Configurations', 'Logs'),
  (5, 'Park panel 8', 111, '1,2,5,6,8,9,42', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, 'PARK', 4,
   32, 32, 128, 262144, 18259, 'gmp', '115200|N|8|1', 'Park Configurations', 'Park Logs'),
+ (6, 'Rack panel 32', 112, '1,2,3,4,5,6,7,8,9,42,45,49', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, NULL, 2,
+  128, 128, 255, 262144, 18259, 'gms', '115200|N|8|1', 'Configurations', 'Logs'),
  (7, 'Multisystem 32', 74, '1,3,5,6', 0, 0, 0, 0, 1, 1, 0, 1, 0, 1, NULL, 1,
   32, 32, 64, 131072, 18258, 'gmm', '115200|N|8|1', 'Multisystem Configurations', 'Multisystem Logs');
 

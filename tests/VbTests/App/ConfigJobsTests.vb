@@ -121,10 +121,18 @@ Public Class ConfigJobsTests
             Assert.Equal(If(park, "PARK", ""), CType(Glob("TipoCentrale"), DataRow)("FormatoConfig").ToString())
             Find(Of TextBox)(f, "Distributor").Text = "ACME"
             Find(Of TextBox)(f, "Distributor").DataBindings(0).WriteValue()
+            Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, "TabPageGeneralSettings")
+            Dim bus As ComboBox = Find(Of ComboBox)(f, "IDTipoBus")
+            Pick(bus, 4)
             Data().SaveConfig(file)
             f.OpenConfig(file)
             Assert.Equal("ACME", Data().DatasetConfig.Tables("tab_Centrale").Rows(0)("Distributor"))
+            Assert.Equal(4, bus.SelectedValue)
             Assert.False(Data().DatasetConfig.HasChanges())
+            ' Saved twice in a row, after the bus type is written back as a click in it does.
+            bus.DataBindings(0).WriteValue()
+            Data().SaveConfig()
+            Data().SaveConfig()
         End Using
         IO.File.Delete(file)
     End Sub
@@ -190,6 +198,65 @@ Public Class ConfigJobsTests
             Assert.Equal(2, CInt(chan("IDProf")))
             Assert.Equal(30.0, CDbl(chan("Thr1")))
             Assert.True(CheckConfiguration.Check(), CheckConfiguration.ErrorString)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub TimesTypedOnGeneralSettingsAreStoredClamped()
+        Using f As FormMain = NewConfiguration(True)
+            Dim tabs As TabControl = Find(Of TabControl)(f, "TabControlMain")
+            tabs.SelectedTab = Find(Of TabPage)(f, "TabPageGeneralSettings")
+            Application.DoEvents()
+            For Each box In {"MaintenanceTime", "BuzzerReactTime"}
+                Find(Of TextBox)(f, box).Focus()
+                Find(Of TextBox)(f, box).Text = If(box = "MaintenanceTime", "5", "150")
+            Next
+            tabs.SelectedTab = Find(Of TabPage)(f, "TabPageSystemInformation")
+            Application.DoEvents()
+            Assert.Equal({10, 120}, {CInt(Data().GetCentrale()("MaintenanceTime")), CInt(Data().GetCentrale()("BuzzerReactTime"))})
+        End Using
+    End Sub
+    ''' <summary>Runs the Close of the toolbar; tells whether it asked anything (the question is closed, i.e. cancelled).</summary>
+    Private Shared Function CloseAsks(f As FormMain) As Boolean
+        Dim asked As Boolean = False
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If o IsNot f Then asked = True : o.Close()
+                               Next
+                           End Sub
+        t.Start()
+        f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        t.Dispose()
+        Return asked
+    End Function
+
+    <Fact>
+    Public Sub CloseAsksToSaveOnlyWhenTheConfigurationHasUnsavedChanges()
+        Using f As FormMain = NewConfiguration(False)
+            Using p As New PasswordManagement
+                p.Show()
+                Find(Of Button)(p, "ButtonOk").PerformClick()
+            End Using
+            Assert.False(CloseAsks(f))
+
+            f.GetType().GetMethod("LinkLabelNewMultiscan_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Find(Of LinkLabel)(f, "LinkLabelNewMultiscan"), Nothing})
+            Data().InsertZone(2, "Boiler room")
+            Assert.True(CloseAsks(f))
+            Assert.NotNull(Data().GetZone(2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConvertConfigMovesTheOpenConfigurationToThePickedModel()
+        Using f As FormMain = NewConfiguration(False)
+            Data().InsertZone(2, "Boiler room")
+            Dim item = Function(name As String) f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+            CType(item("ConvertConfigToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Equal(4, Glob("TIPO_CENTRALE"))
+            Pick(CType(item("ConvertConfigToolStripComboBox"), ToolStripComboBox).ComboBox, 6)
+            Assert.Equal("Rack panel 32", CType(Glob("TipoCentrale"), DataRow)("DescTipoCent"))
+            Assert.Equal(6, Data().GetCentrale()("IDTipoCent"))
+            Assert.Equal("Boiler room", Data().GetZone(2)("DescZona"))
         End Using
     End Sub
 End Class

@@ -144,8 +144,8 @@ Public Class GaldalorDataTests
     Dim gd = Init(4)
     Dim names = Function(filter As String) gd.GetCentralUnits(filter).ToTable().AsEnumerable().Select(Function(r) r("DescTipoCent").ToString).ToArray()
     Assert.Equal({"Park panel 8"}, names("Disabled = False AND SIL = 1 AND FormatoConfig = 'PARK'"))
-    Assert.Equal({"Rack panel 16"}, names("Disabled = False AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
-    Assert.Equal({"Multisystem 32", "Rack panel 16"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
+    Assert.Equal({"Rack panel 16", "Rack panel 32"}, names("Disabled = False AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
+    Assert.Equal({"Multisystem 32", "Rack panel 16", "Rack panel 32"}, names("(Disabled = False OR CodFw = 74) AND SIL = 1 AND (FormatoConfig Is NULL OR FormatoConfig <> 'PARK')"))
   End Sub
 
   <Fact>
@@ -193,6 +193,38 @@ Public Class GaldalorDataTests
     For Each expected In {"Rack panel 16", "Acme Gas", "2" & vbTab & "Boiler room", "Gas rack", "01001", "02001", "Fault", "01001 Fault"}
       Assert.Contains(expected, sheets)
     Next
+  End Sub
+
+  <Fact>
+  Public Sub ExportNamesEachRelayEventByItsOwnEvent()
+    Dim gd = EditedConfig()
+    Dim relay = gd.GetChannel(20, 2)
+    gd.AddEventChannel(relay, gd.GetChannel(10, 1), 2)
+    gd.AddEventGeneric(relay, 10)
+    Dim file As String = Path.Combine(_dir, "plant.xls")
+    gd.ExportToExcel(file)
+    Assert.Contains("01001 Alarm 2 - 00000 General fault", IO.File.ReadAllText(file))
+  End Sub
+
+  <Fact>
+  Public Sub OldFormatFileGetsThePanelModelAndItsVotingRelay()
+    Dim old As New obdelia.MultiSystemDataSet
+    AddRow(old.SystemInformation, "ConfigType", 110)
+    AddRow(old.GeneralSettings, "HeatUpTime", "3", "NumBus", "2", "MaintenanceInterval", "12", "ReactivationTime", "0")
+    AddRow(old.ModulesRelay, "Address", 20, "Area", 1, "Prefix", 10, "Description", "Relays", "NumBus", 1)
+    AddRow(old.ChannelRelay, "ModuleAddress", 20, "ChannelAddress", 1, "Status", 3, "Area", 1, "RelayType", 0,
+           "EventCombination", "2", "operationMode", 1)
+    Dim file As String = Path.Combine(_dir, "old.cfg")
+    old.SaveData(file)
+    Dim oldProfile As String = Path.Combine(_dir, "profile.xml")
+    Call New obdelia.dsProfiles().WriteXml(oldProfile, XmlWriteMode.WriteSchema)
+
+    ' FormMain's first Init, before a model is picked, leaves Config.base a panel row of model 0.
+    Init(0)
+    Dim gd = Init(4)
+    gd.ImportOldConfig(file, oldProfile)
+    Assert.Equal(4, CInt(gd.GetCentrale()("IDTipoCent")))
+    Assert.Equal({"VOTING", "2"}, {gd.GetChannel(20, 1)("Gestione").ToString, gd.GetChannel(20, 1)("Voting").ToString})
   End Sub
 
 End Class
