@@ -43,6 +43,7 @@ Public Class FormUserManager
 
         uxGrid1.AutoGenerateColumns = False
         uxGrid1.DataSource = _dtUsers
+        KeepGridEdits(uxGrid1, _dtUsers)
     End Sub
 
 
@@ -68,6 +69,9 @@ Public Class FormUserManager
                 MessageBox.Show(My.Resources.strSameUser, My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If
+        Next
+        For Each row As DataRow In _dsUsers.Users.Select("username is null")
+            row.Delete()
         Next
         For Each row As DataRow In _dsUsers.Users.Rows
             row!Password = DALRITRO.Encryption.Encryption.EncryptString(row!Password.ToString, "ENCRYPTION_KEY_PLACEHOLDER")

@@ -17,10 +17,14 @@ Public Class PasswordManagement
         uxGrid.Columns.Add(New DataGridViewComboBoxColumn With {.DataPropertyName = "IDTipoUtente", .HeaderText = "Type", .Width = 110,
                            .DataSource = CurrentData.DatasetConfig.Tables("lkp_TipiUtente"), .ValueMember = "IDTipoUtente", .DisplayMember = "DescTipoUtente"})
         uxGrid.DataSource = _users
+        KeepGridEdits(uxGrid, _users)
     End Sub
 
     Private Sub ButtonOk_Click(sender As Object, e As EventArgs) Handles ButtonOk.Click
         uxGrid.EndEdit()
+        For Each row As DataRow In _users.Select("Password is null")
+            row.Delete()
+        Next
         ConfigurationChanged = True
     End Sub
 

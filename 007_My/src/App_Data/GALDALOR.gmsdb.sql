@@ -36,26 +36,28 @@ INSERT INTO lkp_TipiMod VALUES
 
 CREATE TABLE lkp_TipiEvtRelay (
   IDTipoEvtRelay INT NOT NULL PRIMARY KEY, CodFw INT, TipoEvt TEXT, Sensore BIT, Modulo BIT,
-  DescTipoEvtRelay TEXT, DescTipoEvtRelayen TEXT, DescTipoEvtRelayit TEXT);
+  DescTipoEvtRelay TEXT, DescTipoEvtRelayen TEXT, DescTipoEvtRelayit TEXT,
+  DescTipoEvtRelayes TEXT, DescTipoEvtRelaypt TEXT, DescTipoEvtRelayde TEXT);
 INSERT INTO lkp_TipiEvtRelay VALUES
- (1, 1, 'ALARM1', 1, 0, 'Alarm 1', 'Alarm 1', 'Allarme 1'),
- (2, 2, 'ALARM2', 1, 0, 'Alarm 2', 'Alarm 2', 'Allarme 2'),
- (3, 3, 'ALARM3', 1, 0, 'Alarm 3', 'Alarm 3', 'Allarme 3'),
- (4, 4, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto'),
- (5, 5, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala'),
- (6, 6, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo'),
- (10, 10, 'GENERIC', 0, 0, 'General fault', 'General fault', 'Guasto generale'),
- (13, 13, 'GENERIC', 0, 0, 'Power failure', 'Power failure', 'Mancanza rete'),
- (20, 20, 'ALARM3', 1, 0, 'Alarm 3 persistent', 'Alarm 3 persistent', 'Allarme 3 persistente');
+ (1, 1, 'ALARM1', 1, 0, 'Alarm 1', 'Alarm 1', 'Allarme 1', 'Alarma 1', 'Alarme 1', 'Alarm 1'),
+ (2, 2, 'ALARM2', 1, 0, 'Alarm 2', 'Alarm 2', 'Allarme 2', 'Alarma 2', 'Alarme 2', 'Alarm 2'),
+ (3, 3, 'ALARM3', 1, 0, 'Alarm 3', 'Alarm 3', 'Allarme 3', 'Alarma 3', 'Alarme 3', 'Alarm 3'),
+ (4, 4, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto', 'Avería', 'Falha', 'Störung'),
+ (5, 5, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala', 'Fuera de escala', 'Fora de escala', 'Messbereichsüberschreitung'),
+ (6, 6, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo', 'Entrada activa', 'Entrada ativa', 'Eingang aktiv'),
+ (10, 10, 'GENERIC', 0, 0, 'General fault', 'General fault', 'Guasto generale', 'Avería general', 'Falha geral', 'Sammelstörung'),
+ (13, 13, 'GENERIC', 0, 0, 'Power failure', 'Power failure', 'Mancanza rete', 'Fallo de red', 'Falha de rede', 'Netzausfall'),
+ (20, 20, 'ALARM3', 1, 0, 'Alarm 3 persistent', 'Alarm 3 persistent', 'Allarme 3 persistente', 'Alarma 3 persistente', 'Alarme 3 persistente', 'Alarm 3 dauerhaft');
 
 CREATE TABLE lkp_TipiBus (
   IDTipoBus INT NOT NULL PRIMARY KEY, CodFw INT, NumLoop INT, LoopAperti BIT, Pos INT,
-  DescTipoBus TEXT, DescTipoBusen TEXT, DescTipoBusit TEXT);
+  DescTipoBus TEXT, DescTipoBusen TEXT, DescTipoBusit TEXT,
+  DescTipoBuses TEXT, DescTipoBuspt TEXT, DescTipoBusde TEXT);
 INSERT INTO lkp_TipiBus VALUES
- (1, 1, 1, 0, 1, '1 closed loop', '1 closed loop', '1 loop chiuso'),
- (2, 2, 2, 0, 2, '2 closed loops', '2 closed loops', '2 loop chiusi'),
- (3, 3, 1, 1, 3, '1 open bus', '1 open bus', '1 bus aperto'),
- (4, 4, 2, 1, 4, '2 open buses', '2 open buses', '2 bus aperti');
+ (1, 1, 1, 0, 1, '1 closed loop', '1 closed loop', '1 loop chiuso', '1 lazo cerrado', '1 laço fechado', '1 geschlossene Schleife'),
+ (2, 2, 2, 0, 2, '2 closed loops', '2 closed loops', '2 loop chiusi', '2 lazos cerrados', '2 laços fechados', '2 geschlossene Schleifen'),
+ (3, 3, 1, 1, 3, '1 open bus', '1 open bus', '1 bus aperto', '1 bus abierto', '1 barramento aberto', '1 offener Bus'),
+ (4, 4, 2, 1, 4, '2 open buses', '2 open buses', '2 bus aperti', '2 buses abiertos', '2 barramentos abertos', '2 offene Busse');
 
 CREATE TABLE lkp_TipiBus_old (IDTipoBus INT NOT NULL PRIMARY KEY, CodFw INT, DescTipoBus TEXT);
 INSERT INTO lkp_TipiBus_old VALUES (1, 1, '1 loop'), (2, 2, '2 loops'), (3, 3, '1 bus'), (4, 4, '2 buses');
@@ -66,10 +68,11 @@ INSERT INTO lkp_TipiDev VALUES
  (4, 5, 1, 'CPU'), (5, 5, 2, 'Sensor'), (6, 5, 3, 'Module'),
  (7, 7, 1, 'CPU'), (8, 7, 2, 'Sensor'), (9, 7, 3, 'Module');
 
-CREATE TABLE lkp_TipiEvt (IDTipoEvt INT NOT NULL PRIMARY KEY, CodFw INT, DescTipoEvt TEXT, DescTipoEvten TEXT, DescTipoEvtit TEXT);
+CREATE TABLE lkp_TipiEvt (IDTipoEvt INT NOT NULL PRIMARY KEY, CodFw INT, DescTipoEvt TEXT, DescTipoEvten TEXT, DescTipoEvtit TEXT,
+  DescTipoEvtes TEXT, DescTipoEvtpt TEXT, DescTipoEvtde TEXT);
 INSERT INTO lkp_TipiEvt VALUES
- (1, 1, 'Alarm', 'Alarm', 'Allarme'), (2, 2, 'Fault', 'Fault', 'Guasto'),
- (3, 3, 'Reset', 'Reset', 'Reset'), (4, 4, 'User access', 'User access', 'Accesso utente');
+ (1, 1, 'Alarm', 'Alarm', 'Allarme', 'Alarma', 'Alarme', 'Alarm'), (2, 2, 'Fault', 'Fault', 'Guasto', 'Avería', 'Falha', 'Störung'),
+ (3, 3, 'Reset', 'Reset', 'Reset', 'Reinicio', 'Reposição', 'Rücksetzen'), (4, 4, 'User access', 'User access', 'Accesso utente', 'Acceso de usuario', 'Acesso de utilizador', 'Benutzerzugriff');
 
 CREATE TABLE lkp_TipiUtente (IDTipoUtente INT NOT NULL PRIMARY KEY, DescTipoUtente TEXT);
 INSERT INTO lkp_TipiUtente VALUES (1, 'Technician'), (2, 'Maintainer'), (3, 'User');

@@ -187,13 +187,17 @@ Public Class UserJobsTests
             WithWindows(f, Sub() MenuItem(f, "CPUPasswordToolStripButton").PerformClick(),
                         Sub(w)
                             If users IsNot Nothing Then Return
-                            users = CType(CType(Find(w, "uxGrid"), DataGridView).DataSource, DataTable)
-                            For t As Integer = 1 To 3
-                                Dim r = users.NewRow()
-                                r("IDUtenteCent") = t * 16 : r("Nome") = "User " & t : r("Password") = "12" & t : r("IDTipoUtente") = t
-                                users.Rows.Add(r)
-                            Next
-                            CType(Find(w, "ButtonOk"), Button).PerformClick()
+                            Dim grid = CType(Find(w, "uxGrid"), DataGridView)
+                            users = CType(grid.DataSource, DataTable)
+                            Try
+                                For t As Integer = 1 To 3
+                                    TypeIn(grid, grid.Rows.Count - 1, 2, "12" & t)
+                                    PickIn(grid, grid.Rows.Count - 2, 3, t - 1)
+                                Next
+                                CType(Find(w, "ButtonOk"), Button).PerformClick()
+                            Finally
+                                w.Close()
+                            End Try
                         End Sub)
             Assert.Equal(3, users.Rows.Count)
             Assert.False(MenuItem(f, "CPUPasswordToolStripLabel").Available)
@@ -242,5 +246,81 @@ Public Class UserJobsTests
             CType(Find(f, "Button1"), Button).PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
+    End Sub
+
+    ''' <summary>Types into a grid cell as the user does: its editor, then leaving the cell.</summary>
+    Private Shared Sub TypeIn(grid As DataGridView, row As Integer, column As Integer, text As String)
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    ''' <summary>Picks an item of a combo cell's list as a click on it does.</summary>
+    Private Shared Sub PickIn(grid As DataGridView, row As Integer, column As Integer, index As Integer)
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        Dim combo = CType(grid.EditingControl, ComboBox)
+        combo.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TwoUsersAddedInTheGridKeepTheirCategoriesAndLogInWithTheirPermissions()
+        Using f = StartedAs("admin", "admin123", True)
+            KeepingFiles(
+                Sub()
+                    Dim done As Boolean = False
+                    WithWindows(f, Sub() MenuItem(f, "UserManagerToolStripButton").PerformClick(),
+                                Sub(w)
+                                    If done OrElse TypeOf w IsNot FormUserManager Then Return
+                                    done = True
+                                    Dim grid = CType(Find(w, "uxGrid1"), DataGridView)
+                                    Try
+                                        For Each u In {"tom", "ann"}
+                                            TypeIn(grid, grid.Rows.Count - 1, 3, u)
+                                            TypeIn(grid, grid.Rows.Count - 2, 4, u & "pw")
+                                            PickIn(grid, grid.Rows.Count - 2, 5, If(u = "tom", 1, 2))
+                                            Using perm As New FormNewPermissions()
+                                                perm.UsersDataSet = CType(CType(grid.DataSource, DataTable).DataSet, obdelia.UserManagerDataSet)
+                                                perm.LoadUser(u)
+                                                perm.Show()
+                                                CType(Find(perm, "uxSetDef"), Button).PerformClick()
+                                                CType(Find(perm, "uxConfirm"), Button).PerformClick()
+                                            End Using
+                                        Next
+                                        CType(Find(w, "Button1"), Button).PerformClick()
+                                    Finally
+                                        w.Close()
+                                    End Try
+                                End Sub)
+                    For Each u In {"tom", "ann"}
+                        WithWindows(f, Sub() MenuItem(f, "LogoutToolStripButton").PerformClick())
+                        LogIn(f, u, u & "pw", True)
+                        Assert.True(f.isLoggedIn)
+                        Assert.False(MenuItem(f, "UserManagerToolStripButton").Enabled)
+                        Assert.Equal(u = "tom", MenuItem(f, "NewToolStripButton").Enabled)
+                    Next
+                End Sub, Path.Combine(UserFolder, "Users.xml"), Path.Combine(UserFolder, "newuserperm.xml"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PagesOfANewConfigurationNameBusAndRelayEventTypesInTheChosenLanguage()
+        Dim ini As New DALRITRO.IniFile(Path.Combine(Configuration.GetApplicationVariable("AppDataPath"), "Config.ini"))
+        Dim chosen As String = ini.Read("Settings", "Culture", "en"), culture = Threading.Thread.CurrentThread.CurrentUICulture
+        ' What Settings > Language > Español writes for the program's next start.
+        ini.Write("Settings", "Culture", "es")
+        Try
+            Using f = StartedAs("admin", "admin123", True)
+                MenuItem(f, "NewToolStripButton").PerformClick()
+                Dim bus = CType(Find(f, "IDTipoBus"), ComboBox), events = CType(Find(f, "cmbEventTypeSensor"), ComboBox)
+                Assert.Equal("1 lazo cerrado", bus.GetItemText(bus.Items(0)))
+                Assert.Equal("Alarma 1", events.GetItemText(events.Items(0)))
+            End Using
+        Finally
+            ini.Write("Settings", "Culture", chosen)
+            Threading.Thread.CurrentThread.CurrentUICulture = culture
+        End Try
     End Sub
 End Class
