@@ -3,12 +3,16 @@
 ''' combo-box cell would be committed as its display text (Mono's combo cell looks up no value for
 ''' it), and the grid's new row gets no data row after the first one added. KeepGridEdits puts each
 ''' pick into its cell, and keeps a blank row at the end of the table in place of the new row; the
-''' form leaves that row out when it saves.
+''' form leaves that row out when it saves. The columns are not sorted: a sorted view moves rows while
+''' Mono's grid commits a cell, which its edit does not survive.
 ''' </summary>
 Module GridEdits
 
     Public Sub KeepGridEdits(grid As DataGridView, table As DataTable)
         grid.AllowUserToAddRows = False
+        For Each column As DataGridViewColumn In grid.Columns
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
         table.Rows.Add(table.NewRow())
         AddHandler grid.CellValueChanged, Sub(s, e) If e.RowIndex = grid.Rows.Count - 1 Then table.Rows.Add(table.NewRow())
         AddHandler grid.EditingControlShowing, AddressOf EditorShowing
