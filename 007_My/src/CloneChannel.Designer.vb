@@ -136,7 +136,7 @@ Partial Class CloneChannel
         '
         'Column6
         '
-        Me.Column6.DataPropertyName = "CodRiv"
+        Me.Column6.DataPropertyName = "DescRiv"
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"
         Me.Column6.ReadOnly = True

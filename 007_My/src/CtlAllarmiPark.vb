@@ -126,6 +126,7 @@ Public Class CtlAllarmiPark
                 Me.uxAlarm3PersistenceTime.Minimum = Globali.Nz(_Channel("MinAlarm3PersistenceTime"), 0) / 10
                 Me.uxAlarm3PersistenceTime.Value = Globali.Nz(_Channel("Alarm3PersistenceTime"), 0) / 10
                 Me.uxAlarm3PersistenceTime.uxLatch.Visible = False
+                Me.uxPersistenceHyst.Value = Globali.Nz(_Channel("PersistenceHyst"), 0)
 
 
                 Me.uxPnlOvr.Visible = True
@@ -354,8 +355,7 @@ Public Class CtlAllarmiPark
         dr("AveSensorTime") = Me.uxAveSensorTime.Value * 10
         ' AveAlarmTime is stored as shown, with no scaling.
         dr("AveAlarmTime") = Me.uxAveAlarmTime.Value
-        ' PersistenceHyst always takes the Hysteresis value just written to the same row.
-        dr("PersistenceHyst") = dr("Hysteresis")
+        dr("PersistenceHyst") = Me.uxPersistenceHyst.Value
         On Error GoTo 0
     End Sub
 

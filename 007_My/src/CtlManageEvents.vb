@@ -204,10 +204,12 @@ Public Class CtlManageEvents
         dt.Columns.Add("Address", GetType(String))
         dt.Columns.Add("Descr", GetType(String))
         dt.Columns.Add("ModuleType", GetType(String))
+        dt.Columns.Add("Event", GetType(String))
 
         For k = 0 To _dve.Count - 1
             Dim dr = dt.NewRow()
             dr("Address") = _dve(k)!ModAddr
+            dr("Event") = Globali.CurrentData.GetEventTypeFromEventCode(_dve(k)!CodEvento)("DescTipoEvtRelay" & My.Application.UICulture.TwoLetterISOLanguageName)
             Dim r2 = Globali.CurrentData.GetModule(_dve(k)!ModAddr)
 
             If r2 IsNot Nothing Then
@@ -531,19 +533,26 @@ Public Class CtlManageEvents
     End Sub
 
     Private Sub btnModifyModule_Click(sender As Object, e As EventArgs) Handles btnModifyModule.Click
-        For Each dvr As DataGridViewRow In dgvEventsModules.SelectedRows
-            dvr.Cells("ModEvent").Value = cmbEventTypeModule.Text
-        Next
+        ModificaEventi(dgvEventsModules, "ModEvent", cmbEventTypeModule)
 
     End Sub
 
     ''' <summary>
-    ''' Only the shown event text of the selected rows changes.
+    ''' The chosen type is stored in the events of the selected rows (each grid row is the event of
+    ''' _dve at the same position), and the redundant channel takes them too.
     ''' </summary>
-    Private Sub btnModifySensor_Click(sender As Object, e As EventArgs) Handles btnModifySensor.Click
-        For Each dvr As DataGridViewRow In dgvEventsSensors.SelectedRows
-            dvr.Cells("SensEvent").Value = cmbEventTypeSensor.Text
+    Private Sub ModificaEventi(dgv As DataGridView, colonna As String, cmb As ComboBox)
+        Dim codEvt As Integer = Globali.CurrentData.ConfigLookup("CodFw", "lkp_TipiEvtRelay", "IDTipoEvtRelay = " & cmb.SelectedValue)
+        For Each dvr As DataGridViewRow In dgv.SelectedRows
+            dvr.Cells(colonna).Value = cmb.Text
+            _dve(CType(dgv.DataSource, DataTable).Rows.IndexOf(CType(dvr.DataBoundItem, DataRowView).Row))("CodEvento") = codEvt
         Next
+        _drChan("IDTipoEvtRelay") = cmb.SelectedValue
+        ApplicaModificheARidondante()
+    End Sub
+
+    Private Sub btnModifySensor_Click(sender As Object, e As EventArgs) Handles btnModifySensor.Click
+        ModificaEventi(dgvEventsSensors, "SensEvent", cmbEventTypeSensor)
 
         dgvEventsSensors.Update()
         LatchButton1.Enabled = True

@@ -20,7 +20,7 @@ Public Class EventsOverview
         ' Indexing (0) throws if the module or its type row is missing.
         Dim drMod As DataRow = CurrentData.DatasetConfig.Tables("tab_Moduli").Select("Address = " & _drChan("ModAddr"))(0)
         Dim drTm As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiMod").Select("IDTipoMod = " & drMod("IDTipoMod"))(0)
-        If drTm("ModType").ToString <> "OUT" Then
+        If drTm("ModType").ToString = "OUT" Then
             Visible = False
             Return
         Else
@@ -68,8 +68,8 @@ Public Class EventsOverview
 
             If lbl Is Nothing Then Continue For
             ' The doubled braces survive interpolation as placeholders for String.Format, so with
-            ' type "OUT8", RelayMod 3 and RelayChan 7 this gives "OUT8 003.07".
-            Dim eventText = String.Format($"{drTm("DescTipoMod")} {{0:000}}.{{1:00}}", dr("RelayMod"), dr("RelayChan"))
+            ' relay module type "OUT8", RelayMod 3 and RelayChan 7 this gives "OUT8 003.07".
+            Dim eventText = String.Format($"{CurrentData.GetModuleType(dr("RelayMod"))("DescTipoMod")} {{0:000}}.{{1:00}}", dr("RelayMod"), dr("RelayChan"))
             ' Several relays on one event are joined with ", ".
             If lbl.Text = "" Then
                 lbl.Text = eventText

@@ -103,7 +103,7 @@ Partial Class RedundantChannel
         '
         'Column6
         '
-        Me.Column6.DataPropertyName = "CodRiv"
+        Me.Column6.DataPropertyName = "DescRiv"
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"
         Me.Column6.ReadOnly = True

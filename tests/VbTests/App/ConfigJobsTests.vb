@@ -9,20 +9,20 @@ Imports System.Linq
 Public Class ConfigJobsTests
 
     ''' <summary>A field of the program's Globali module (Friend to App).</summary>
-    Private Shared Function Glob(name As String) As Object
+    Friend Shared Function Glob(name As String) As Object
         Return GetType(FormMain).Assembly.GetType("Globali").GetField(name).GetValue(Nothing)
     End Function
 
-    Private Shared Function Data() As DALRITRO.GaldalorData.GaldalorData
+    Friend Shared Function Data() As DALRITRO.GaldalorData.GaldalorData
         Return CType(Glob("CurrentData"), DALRITRO.GaldalorData.GaldalorData)
     End Function
 
-    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+    Friend Shared Function Find(Of T As Control)(f As Control, name As String) As T
         Return CType(f.Controls.Find(name, True).Single(), T)
     End Function
 
     ''' <summary>Logs in, picks the panel model (PARK or rack) and opens a new configuration.</summary>
-    Private Shared Function NewConfiguration(park As Boolean) As FormMain
+    Friend Shared Function NewConfiguration(park As Boolean) As FormMain
         Dim f As New FormMain()
         f.Show()
         Application.DoEvents()
@@ -53,7 +53,7 @@ Public Class ConfigJobsTests
     ''' Clicks the button; the modal dialog of type T that it opens gets <paramref name="fill"/>
     ''' (which ends with its OK), every other window it opens is closed.
     ''' </summary>
-    Private Shared Sub ClickWithDialog(Of T As Form)(main As Form, button As Button, fill As Action(Of T))
+    Friend Shared Sub ClickWithDialog(Of T As Form)(main As Form, button As Button, fill As Action(Of T))
         Dim filled As Boolean = False
         Dim tm As New Timer With {.Interval = 200}
         AddHandler tm.Tick, Sub()
@@ -154,7 +154,7 @@ Public Class ConfigJobsTests
     End Sub
 
     ''' <summary>Selects the item whose value is <paramref name="value"/>, as a click on it does.</summary>
-    Private Shared Sub Pick(combo As ComboBox, value As Integer)
+    Friend Shared Sub Pick(combo As ComboBox, value As Integer)
         For i As Integer = 0 To combo.Items.Count - 1
             If CInt(CType(combo.Items(i), DataRowView)(combo.ValueMember)) = value Then combo.SelectedIndex = i : Return
         Next

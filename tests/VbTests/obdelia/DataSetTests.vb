@@ -1,6 +1,7 @@
 Imports System.IO
 Imports obdelia
 
+<Collection("App start")>
 Public Class MultiSystemDataSetTests
     <Fact>
     Public Sub SaveThenLoadGivesSameRowsAndFileIsEncrypted()
@@ -28,9 +29,11 @@ Public Class MultiSystemDataSetTests
         IO.File.WriteAllText(file, "not a configuration")
         Dim captions As New List(Of String)
         Dim result As Integer
+        ' Forms other tests left open (hidden popups) are not this call's.
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).Except(before).ToList()
                                             captions.Add(f.Text)
                                             f.Close()
                                         Next

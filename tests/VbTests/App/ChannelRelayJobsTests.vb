@@ -1,0 +1,154 @@
+Imports System.Linq
+
+''' <summary>
+''' The channel and relay jobs of the Input and Output channels pages, run as ConfigJobsTests runs
+''' the configuration jobs: a new configuration, a channel picked on its page, then edited there or
+''' in the dialogs that page opens.
+''' </summary>
+<Collection("App start")>
+Public Class ChannelRelayJobsTests
+
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return ConfigJobsTests.Find(Of T)(f, name)
+    End Function
+
+    ''' <summary>A new configuration with input module 1 (its eight channels) added.</summary>
+    Private Shared Function WithInputModule(park As Boolean) As FormMain
+        Dim f As FormMain = ConfigJobsTests.NewConfiguration(park)
+        ConfigJobsTests.Data().AddAimModule(CType(ConfigJobsTests.Glob("TipoCentrale"), DataRow), 1, 1, "Gate", 1, "", 6)
+        ConfigJobsTests.Data().SistemaCanali()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Brings the page and its channel settings tab to the front and makes the channel current, as
+    ''' a click on the channel does; returns the page.
+    ''' </summary>
+    Private Shared Function ShowChannel(f As FormMain, tab As String, page As String, modAddr As Integer, chanAddr As Integer) As Control
+        Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, tab)
+        Dim p As Control = Find(Of UserControl)(f, page)
+        Find(Of TabControl)(p, "TabControl1").SelectedTab = Find(Of TabPage)(p, "TabPage2")
+        f.SetCurrentChannel(modAddr, chanAddr)
+        Application.DoEvents()
+        Return p
+    End Function
+
+    ''' <summary>Relay 1001.2 driven by channel 1.1 (profile 2) on Alarm 2 (event type 2).</summary>
+    Private Shared Function RelayOnAlarm2() As DataRow
+        Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+        d.GetChannel(1, 1)("IDProf") = 2
+        Dim relay As DataRow = d.GetChannel(1001, 2)
+        d.SetTipoRelay(relay, DALRITRO.GaldalorData.TipoRelayEnum.RelayDiSensore)
+        d.AddEventChannel(relay, d.GetChannel(1, 1), 2)
+        Return relay
+    End Function
+
+    <Fact>
+    Public Sub EventsOverviewShowsTheRelayBesideTheAlarmThatDrivesIt()
+        Using f As FormMain = WithInputModule(False)
+            RelayOnAlarm2()
+            Dim overview As EventsOverview = Find(Of EventsOverview)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), "EventsOverview1")
+            Assert.True(overview.Visible)
+            Assert.Equal(ConfigJobsTests.Data().GetModuleType(1001)("DescTipoMod") & " 1001.02", Find(Of Label)(overview, "uxAlarm2").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AppliedSensorEventTypeIsStoredForTheRelayAndItsRedundantPartner()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            d.ApplyRedundancy(RelayOnAlarm2(), d.GetChannel(1001, 3))
+            Dim events As Control = Find(Of CtlManageEvents)(ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2), "CtlManageEvents1")
+            Dim grid As DataGridView = Find(Of DataGridView)(events, "dgvEventsSensors")
+            grid.Rows(0).Selected = True
+            ConfigJobsTests.Pick(Find(Of ComboBox)(events, "cmbEventTypeSensor"), 3)
+            Find(Of Button)(events, "btnModifySensor").PerformClick()
+
+            Assert.Equal({3, 3}, d.DatasetConfig.Tables("tab_Eventi").Select("ModAddr = 1 AND ChanAddr = 1").Select(Function(r) CInt(r("CodEvento"))))
+            f.SetCurrentChannel(1001, 3)
+            f.SetCurrentChannel(1001, 2)
+            Assert.Equal("Alarm 3", grid.Rows(0).Cells("SensEvent").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AppliedModuleEventTypeIsStoredAndShownAgain()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            Dim page As Control = ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2)
+            Dim types As ComboBox = Find(Of ComboBox)(page, "cmbEventTypeModule")
+            Dim first As DataRowView = CType(types.Items(0), DataRowView)
+            Dim other As DataRowView = CType(types.Items(types.Items.Count - 1), DataRowView)
+            Dim relay As DataRow = d.GetChannel(1001, 2)
+            d.SetTipoRelay(relay, DALRITRO.GaldalorData.TipoRelayEnum.RelayDiModulo)
+            d.AddEventModule(relay, d.GetModule(1), CInt(first("IDTipoEvtRelay")))
+            f.SetCurrentChannel(1001, 2)
+
+            Dim grid As DataGridView = Find(Of DataGridView)(page, "dgvEventsModules")
+            grid.Rows(0).Selected = True
+            types.SelectedItem = other
+            Find(Of Button)(page, "btnModifyModule").PerformClick()
+
+            Assert.Equal(CInt(other("CodFw")), CInt(d.GetEvents(relay)(0)("CodEvento")))
+            f.SetCurrentChannel(1001, 3)
+            f.SetCurrentChannel(1001, 2)
+            Assert.Equal(other("DescTipoEvtRelayen"), grid.Rows(0).Cells("ModEvent").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ParkPersistenceHysteresisShowsAndStoresTheChannelsOwnValue()
+        Using f As FormMain = WithInputModule(True)
+            Dim chan As DataRow = ConfigJobsTests.Data().GetChannel(1, 1)
+            chan("PersistenceHyst") = 2
+            Dim park As CtlAllarmiPark = Find(Of CtlAllarmi)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), "CtlAllarmi1").Controls.OfType(Of CtlAllarmiPark)().Single()
+            Dim box As CtlSogliaEditor = Find(Of CtlSogliaEditor)(park, "uxPersistenceHyst")
+            Assert.Equal(2D, box.Value)
+            box.Value = 4
+            Assert.Equal(4.0, CDbl(chan("PersistenceHyst")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewDetectorDialogOpensWithSaveDisabled()
+        Using f As FormMain = WithInputModule(False)
+            Find(Of Button)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), "btnNewDet").PerformClick()
+            Using dialog As FormNewDetector = Application.OpenForms.OfType(Of FormNewDetector)().Single()
+                Assert.False(Find(Of Button)(dialog, "btnSave").Enabled)
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Opens dialog T with the button of channel 1.1 (set) on the Input channels page: its Detector
+    ''' column shows channel 1.2's detector (2).
+    ''' </summary>
+    Private Shared Sub DialogShowsEachChannelsDetector(Of T As Form)(button As String)
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            d.GetChannel(1, 1)("Status") = 3
+            d.GetChannel(1, 2)("IDRiv") = 2
+            Dim detector As Object = Nothing
+            Dim b As Button = Find(Of Button)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), button)
+            ' The tab the button sits on is brought to the front, as the user does.
+            If TypeOf b.Parent Is TabPage Then CType(b.Parent.Parent, TabControl).SelectedTab = CType(b.Parent, TabPage)
+            ConfigJobsTests.ClickWithDialog(Of T)(f, b,
+                                                Sub(dialog)
+                                                    Dim grid As DataGridView = Find(Of DataGridView)(dialog, "dgv1")
+                                                    detector = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(CType(r.DataBoundItem, DataRowView)("Address")) = 2).Cells("Column6").Value
+                                                    dialog.Close()
+                                                End Sub)
+            Assert.Equal(d.DatasetProfile.Tables("lkp_Rivelatori").Select("IDRiv = 2")(0)("DescRiv"), detector)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CloneDialogShowsEachChannelsDetector()
+        DialogShowsEachChannelsDetector(Of CloneChannel)("ButtonCloneChannel")
+    End Sub
+
+    <Fact>
+    Public Sub RedundantChannelDialogShowsEachChannelsDetector()
+        DialogShowsEachChannelsDetector(Of RedundantChannel)("ButtonChangeRedundantChannel")
+    End Sub
+End Class
