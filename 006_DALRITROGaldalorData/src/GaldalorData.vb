@@ -641,6 +641,9 @@ Public Class GaldalorData
         While modules.Count > 0
           modules(0)("IDZona") = backupZoneId
         End While
+        For Each chan As DataRow In DatasetConfig.Tables("tab_Channels").Select("IDZona = " & zoneId)
+          chan("IDZona") = backupZoneId
+        Next
       End If
       Me.DatasetConfig.Tables("tab_Moduli").AcceptChanges()
     End If
@@ -755,6 +758,7 @@ Public Class GaldalorData
   ''' <summary>
   ''' Each channel is reset before the rows are deleted, so events that point at these channels and
   ''' redundancy links on other modules are cleared too.
+  ''' So are the module's own events (ChanAddr 0).
   ''' </summary>
   Public Sub DeleteModule(modAddr As Object)
 
@@ -768,6 +772,10 @@ Public Class GaldalorData
         chans(0).Row.Delete()
       End While
       Me.DatasetConfig.Tables("tab_Channels").AcceptChanges()
+      For Each evt As DataRow In DatasetConfig.Tables("tab_Eventi").Select("ModAddr = " & modAddr)
+        evt.Delete()
+      Next
+      Me.DatasetConfig.Tables("tab_Eventi").AcceptChanges()
 
       dr(0).Delete()
       Me.DatasetConfig.Tables("tab_Moduli").AcceptChanges()

@@ -869,7 +869,8 @@ Err_:
                     ' before its fixed value is selected.
                     ComboBoxProfile.SelectedValue = 3
                     ComboBoxGasType.SelectedValue = 4
-                    ComboBoxFullscales.SelectedValue = 100
+                    ' A Double, as the FullScale column: Mono's combo matches the value with Equals.
+                    ComboBoxFullscales.SelectedValue = 100.0
                     ComboBoxDetectorModel.SelectedValue = 268
 
                     Dim idProf As Integer = CInt(ComboBoxProfile.SelectedValue)

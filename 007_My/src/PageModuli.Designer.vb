@@ -562,7 +562,7 @@ Partial Class PageModuli
         '
         'RealAddressModRelay
         '
-        Me.RealAddressModRelay.DataPropertyName = "Address"
+        Me.RealAddressModRelay.DataPropertyName = "RealAddress"
         Me.RealAddressModRelay.FillWeight = 20.0!
         resources.ApplyResources(Me.RealAddressModRelay, "RealAddressModRelay")
         Me.RealAddressModRelay.Name = "RealAddressModRelay"
@@ -620,7 +620,7 @@ Partial Class PageModuli
         '
         'RealAddress
         '
-        Me.RealAddress.DataPropertyName = "Address"
+        Me.RealAddress.DataPropertyName = "RealAddress"
         Me.RealAddress.FillWeight = 20.0!
         resources.ApplyResources(Me.RealAddress, "RealAddress")
         Me.RealAddress.Name = "RealAddress"

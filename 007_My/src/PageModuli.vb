@@ -119,6 +119,7 @@ Public Class PageModuli
 
         dt.Columns.Add("Extension", GetType(Boolean))
         dt.Columns.Add("DescZona")
+        dt.Columns.Add("RealAddress")
         For Each dr As DataRow In dt.Rows
             ' Only type 4 is flagged. Other rows keep DBNull, which the check box column shows as
             ' unchecked.
@@ -127,18 +128,15 @@ Public Class PageModuli
             End If
 
             dr("DescZona") = CurrentData.GetZone(CInt(dr("IDZona")))("DescZona")
+            ' Addresses above 4000 are shown without the offset, so 4012 displays as 12.
+            dr("RealAddress") = dr("Address")
+            If dr("Address") > 4000 Then
+                dr("RealAddress") = dr("Address") - 4000
+            End If
         Next
 
         dgvRelay.AutoGenerateColumns = False
         dgvRelay.DataSource = dt
-        ' Addresses above 4000 are shown without the offset, so 4012 displays as 12. The loop must
-        ' follow the DataSource assignment and runs again on each reload.
-        For Each dr As DataGridViewRow In dgvRelay.Rows
-            dr.Cells("RealAddressModRelay").Value = dr.Cells("AddressModRelay").Value
-            If dr.Cells("AddressModRelay").Value > 4000 Then
-                dr.Cells("RealAddressModRelay").Value = dr.Cells("AddressModRelay").Value - 4000
-            End If
-        Next
 
         Call SistemaSchema()
     End Sub
@@ -147,21 +145,18 @@ Public Class PageModuli
         Dim dt As DataTable = CurrentData.GetMonitors().ToTable
 
         dt.Columns.Add("DescZona")
+        dt.Columns.Add("RealAddress")
         For Each dr As DataRow In dt.Rows
             dr("DescZona") = CurrentData.GetZone(CInt(dr("IDZona")))("DescZona")
+            ' Addresses above 2000 are shown without the offset, so 2005 displays as 5.
+            dr("RealAddress") = dr("Address")
+            If dr("Address") > 2000 Then
+                dr("RealAddress") = dr("Address") - 2000
+            End If
         Next
 
         dgvMonitor.AutoGenerateColumns = False
         dgvMonitor.DataSource = dt
-        ' This runs after DataSource is set because grid rows only exist once bound. It is redone
-        ' on every reload. Addresses above 2000 are shown without the offset, so 2005 displays as
-        ' 5.
-        For Each dr As DataGridViewRow In dgvMonitor.Rows
-            dr.Cells("RealAddress").Value = dr.Cells("Address").Value
-            If dr.Cells("Address").Value > 2000 Then
-                dr.Cells("RealAddress").Value = dr.Cells("Address").Value - 2000
-            End If
-        Next
 
         Call SistemaSchema()
     End Sub
@@ -405,6 +400,9 @@ theend:
     Private Sub ModifyRelay_Click(sender As System.Object, e As System.EventArgs) Handles ModifyRelay.Click
         If dgvRelay.CurrentRow IsNot Nothing Then
             Dim ModifyModule As New AddModule(True, False)
+            ' A thermal module's relays (its address + 4000) are edited at the address the grid
+            ' shows, and keep their own type.
+            Dim offset As Integer = IIf(dgvRelay.CurrentRow.DataBoundItem("Address") > 4000, 4000, 0)
             ' The extension option is shown only for panel types 1 and 6.
             ModifyModule.LabelExtension.Visible = TIPO_CENTRALE = 1 Or TIPO_CENTRALE = 6
             ModifyModule.CheckBoxExtension.Visible = TIPO_CENTRALE = 1 Or TIPO_CENTRALE = 6
@@ -412,15 +410,15 @@ theend:
             ModifyModule.CheckBoxExtension.Checked = IIf(dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 3, False, True)
             ModifyModule.uxZona.SelectedValue = dgvRelay.CurrentRow.DataBoundItem("IDZona")
             ModifyModule.ComboBoxDescription.Text = dgvRelay.CurrentRow.DataBoundItem("DescMod")
-            ModifyModule.ComboBoxAddress.Text = dgvRelay.CurrentRow.DataBoundItem("Address")
+            ModifyModule.ComboBoxAddress.Text = dgvRelay.CurrentRow.DataBoundItem("Address") - offset
             ModifyModule.uxLoop.SelectedValue = dgvRelay.CurrentRow.DataBoundItem("Loop")
             ModifyModule.TextBoxOtherInfo.Text = dgvRelay.CurrentRow.DataBoundItem("OtherInfo").ToString
-            ModifyModule.CurrentAddress = dgvRelay.CurrentRow.DataBoundItem("Address")
+            ModifyModule.CurrentAddress = dgvRelay.CurrentRow.DataBoundItem("Address") - offset
             ModifyModule.ComboBoxAddress_SelectedIndexChanged(Nothing, EventArgs.Empty)
             If ModifyModule.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                If dgvRelay.CurrentRow.DataBoundItem("Address") <> ModifyModule.ComboBoxAddress.Text Then
-                    CurrentData.ChangeModuleAddress(dgvRelay.CurrentRow.DataBoundItem("Address"), ModifyModule.ComboBoxAddress.Text)
+                If dgvRelay.CurrentRow.DataBoundItem("Address") <> CInt(ModifyModule.ComboBoxAddress.Text) + offset Then
+                    CurrentData.ChangeModuleAddress(dgvRelay.CurrentRow.DataBoundItem("Address"), CInt(ModifyModule.ComboBoxAddress.Text) + offset)
 
                     If dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 45 Or dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 46 Then
                         CurrentData.ChangeModuleAddress(dgvAim.CurrentRow.DataBoundItem("Address") + 4000, CInt(ModifyModule.ComboBoxAddress.Text) + 4000)
@@ -428,19 +426,19 @@ theend:
 
                 End If
 
-                Dim dr As DataRow = CurrentData.DatasetConfig.Tables("tab_Moduli").Select("Address = " & ModifyModule.ComboBoxAddress.Text)(0)
+                Dim dr As DataRow = CurrentData.DatasetConfig.Tables("tab_Moduli").Select("Address = " & CInt(ModifyModule.ComboBoxAddress.Text) + offset)(0)
                 ' IDTipoMod switches between 3 and 4 only when type 4 is supported on this panel.
-                If CurrentData.IsModuleSupported(TIPO_CENTRALE, 4) Then dr("IDTipoMod") = IIf(ModifyModule.CheckBoxExtension.Checked, 4, 3)
+                If CurrentData.IsModuleSupported(TIPO_CENTRALE, 4) AndAlso offset = 0 Then dr("IDTipoMod") = IIf(ModifyModule.CheckBoxExtension.Checked, 4, 3)
                 dr("IDZona") = ModifyModule.uxZona.SelectedValue
                 dr("DescMod") = ModifyModule.ComboBoxDescription.Text
-                dr("Address") = ModifyModule.ComboBoxAddress.Text
+                dr("Address") = CInt(ModifyModule.ComboBoxAddress.Text) + offset
                 dr("Loop") = ModifyModule.uxLoop.SelectedValue
                 dr("OtherInfo") = ModifyModule.TextBoxOtherInfo.Text
 
                 Dim x As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & TIPO_CENTRALE)(0)
                 ' For panel types whose description does not contain this text, the checkbox alone
                 ' sets IDTipoMod to 4 (extension) or 3. This overrides the assignment above.
-                If Not x("DescTipoCent").ToString.Contains("Multiscan") Then
+                If Not x("DescTipoCent").ToString.Contains("Multiscan") AndAlso offset = 0 Then
                     If ModifyModule.CheckBoxExtension.Checked Then
                         dr("IDTipoMod") = 4
                     Else

@@ -12,7 +12,7 @@ CREATE TABLE lkp_TipiCentrale (
 INSERT INTO lkp_TipiCentrale VALUES
  (4, 'Rack panel 16', 110, '1,2,3,4,5,6,7,8,9,42,45,49', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, NULL, 2,
   64, 64, 255, 262144, 18259, 'gms', '115200|N|8|1', 'Configurations', 'Logs'),
- (5, 'Park panel 8', 111, '1,2,5,6,8,9,42', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, 'PARK', 4,
+ (5, 'Park panel 8', 111, '1,2,3,4,5,6,8,9,42', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, 'PARK', 4,
   32, 32, 128, 262144, 18259, 'gmp', '115200|N|8|1', 'Park Configurations', 'Park Logs'),
  (7, 'Multisystem 32', 74, '1,3,5,6', 0, 0, 0, 0, 1, 1, 0, 1, 0, 1, NULL, 1,
   32, 32, 64, 131072, 18258, 'gmm', '115200|N|8|1', 'Multisystem Configurations', 'Multisystem Logs');
@@ -41,9 +41,10 @@ INSERT INTO lkp_TipiEvtRelay VALUES
  (1, 1, 'ALARM1', 1, 0, 'Alarm 1', 'Alarm 1', 'Allarme 1'),
  (2, 2, 'ALARM2', 1, 0, 'Alarm 2', 'Alarm 2', 'Allarme 2'),
  (3, 3, 'ALARM3', 1, 0, 'Alarm 3', 'Alarm 3', 'Allarme 3'),
- (4, 4, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto'),
- (5, 5, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala'),
- (6, 6, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo'),
+ (4, 4, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala'),
+ (5, 5, 'UNDERSCALE', 1, 0, 'Underscale', 'Underscale', 'Sotto scala'),
+ (6, 6, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto'),
+ (7, 7, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo'),
  (10, 10, 'GENERIC', 0, 0, 'General fault', 'General fault', 'Guasto generale'),
  (13, 13, 'GENERIC', 0, 0, 'Power failure', 'Power failure', 'Mancanza rete'),
  (20, 20, 'ALARM3', 1, 0, 'Alarm 3 persistent', 'Alarm 3 persistent', 'Allarme 3 persistente');

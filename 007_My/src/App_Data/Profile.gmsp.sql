@@ -30,7 +30,9 @@ INSERT INTO lkp_Rivelatori VALUES
  (2, 'EC-CO', 'Electrochemical carbon monoxide detector', 1, 1, 1, 0, 300, 'ppm', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0,
   3, 300, 3, 300, 1, 0, 0, '0', 0, '0', 1, 60, 0, 0, 5, 6, 1, 3, 0),
  (3, 'EC-O2', 'Electrochemical oxygen detector', 1, 0, 0.1, 0, 25, '%Vol', 0, 0, 0, 0, 0, 0, 1, 1, 1, 1, 1, 1,
-  0.3, 25, 0.3, 25, 3, 0, 0, '1', 1, '1', 1, 60, 0, 0, 3, 6, 1, 2, 0);
+  0.3, 25, 0.3, 25, 3, 0, 0, '1', 1, '1', 1, 60, 0, 0, 3, 6, 1, 2, 0),
+ (268, 'REMOTE-ACK', 'Remote acknowledge', 1, 0, 1, 0, 100, '', 0, 0, 0, 0, 0, 0, 1, 1, 1, 1, 1, 1,
+  1, 100, 0, 0, 0, 0, 0, '1', 1, '1', 1, 60, 0, 0, 5, 6, 1, 0, 0);
 
 CREATE TABLE tab_RivOfProf (
   IDProf INT NOT NULL, IDGas INT NOT NULL, IDRiv INT NOT NULL, FullScale DOUBLE, UM TEXT,
@@ -72,4 +74,8 @@ INSERT INTO tab_RivOfProf (IDProf, IDGas, IDRiv, FullScale, UM, UseInstantThr, U
  (10, 2, 2, 300, 'ppm', 1, 1, 30, 60, 150, 25, 50, 100, 0, 0, 1, 0, 0,
   1, 0, 0, 3, 300, 3, 300, 300, 3, 0, 5, 15, 1, 60, 6, 1, 3, 0, 1, 0, 3, 0, 5, 0, 0, 600, 15, 1, 60, 15, 1, 60),
  (11, 3, 3, 25, '%Vol', 1, 0, 19.5, 18, 23.5, 0, 0, 0, 0, 0, 1, 0, 0,
-  3, 0, 0, 0.3, 25, 0, 0, 25, 3, 0, 3, 0, 0, 0, 6, 1, 2, 0, 0.1, 1, 3, 0, 3, 0, 0, 600, 0, 0, 60, 0, 0, 60);
+  3, 0, 0, 0.3, 25, 0, 0, 25, 3, 0, 3, 0, 0, 0, 6, 1, 2, 0, 0.1, 1, 3, 0, 3, 0, 0, 600, 0, 0, 60, 0, 0, 60),
+-- PageCanali's Remote acknowledge (a thermal module's inputs 5 and 6) selects profile 3, gas 4,
+-- full scale 100 and detector 268.
+ (3, 4, 268, 100, '', 1, 0, 10, 20, 30, 0, 0, 0, 0, 0, 0, 0, 0,
+  1, 0, 0, 1, 100, 0, 0, 100, 3, 0, 5, 0, 0, 0, 6, 1, 0, 0, 1, 0, 3, 0, 5, 0, 0, 600, 0, 0, 60, 0, 0, 60);

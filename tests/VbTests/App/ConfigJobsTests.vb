@@ -128,18 +128,14 @@ Public Class ConfigJobsTests
         End Using
         IO.File.Delete(file)
     End Sub
-    <Fact>
-    Public Sub RelayModuleAndRemoteMonitorAreAddedThroughTheirDialogs()
-        Using f As FormMain = NewConfiguration(False)
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub RelayModuleAndRemoteMonitorAreAddedThroughTheirDialogs(park As Boolean)
+        Using f As FormMain = NewConfiguration(park)
             Dim relays As Integer = Data().GetRelayModules().Count
             For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}}
-                Dim button As Button = Find(Of Button)(f, {"AddRelay", "AddMonitor"}(b(0)))
-                ' The tabs the button sits on are brought to the front, as the user does.
-                Dim c As Control = button
-                Do While c.Parent IsNot Nothing
-                    If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-                    c = c.Parent
-                Loop
+                Dim button As Button = Shown(Find(Of Button)(f, {"AddRelay", "AddMonitor"}(b(0))))
                 ClickWithDialog(Of AddModule)(f, button,
                                               Sub(d)
                                                   Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = b(1)
@@ -152,6 +148,16 @@ Public Class ConfigJobsTests
             Assert.Single(channels.Select("ModAddr = 3006"))
         End Using
     End Sub
+
+    ''' <summary>Brings the tabs the control sits on to the front, as the user does.</summary>
+    Private Shared Function Shown(Of T As Control)(control As T) As T
+        Dim c As Control = control
+        Do While c.Parent IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        Loop
+        Return control
+    End Function
 
     ''' <summary>Selects the item whose value is <paramref name="value"/>, as a click on it does.</summary>
     Private Shared Sub Pick(combo As ComboBox, value As Integer)
@@ -190,6 +196,64 @@ Public Class ConfigJobsTests
             Assert.Equal(2, CInt(chan("IDProf")))
             Assert.Equal(30.0, CDbl(chan("Thr1")))
             Assert.True(CheckConfiguration.Check(), CheckConfiguration.ErrorString)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThermalModuleRelaysEditedAndRemoteMonitorDeletedFromTheirGridsActOnTheirOwnRows()
+        Using f As FormMain = NewConfiguration(False)
+            ClickWithDialog(Of AddModule)(f, Shown(Find(Of Button)(f, "ButtonAddModuleAim")),
+                                          Sub(d)
+                                              Find(Of ComboBox)(d, "ModuleModel").SelectedValue = 45
+                                              Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = 10
+                                              Find(Of Button)(d, "OK_Button").PerformClick()
+                                          End Sub)
+            ' The relay grid shows the thermal relays (4010, after the relay module at 255) as 10; Edit then
+            ' OK changes nothing.
+            Dim relays As DataGridView = Shown(Find(Of DataGridView)(f, "dgvRelay"))
+            relays.CurrentCell = relays.Rows(1).Cells("RealAddressModRelay")
+            Assert.Equal("10", relays.CurrentCell.FormattedValue)
+            ClickWithDialog(Of AddModule)(f, Find(Of Button)(f, "ModifyRelay"), Sub(d) Find(Of Button)(d, "OK_Button").PerformClick())
+            Assert.Equal({45, 49}, {CInt(Data().GetModule(10)("IDTipoMod")), CInt(Data().GetModule(4010)("IDTipoMod"))})
+
+            ClickWithDialog(Of AddModule)(f, Shown(Find(Of Button)(f, "AddMonitor")),
+                                          Sub(d)
+                                              Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = 6
+                                              Find(Of Button)(d, "OK_Button").PerformClick()
+                                          End Sub)
+            Find(Of Button)(f, "DeleteMonitor").PerformClick()
+            Assert.Equal(0, Data().GetMonitors().Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RemoteAcknowledgeSetsAThermalModulesInput()
+        Using f As FormMain = NewConfiguration(False)
+            Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), 1, 1, "Boiler", 1, "", 45)
+            Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, "TabPageCanaliIn")
+            Application.DoEvents()
+            f.SetCurrentChannel(1, 5)
+            Find(Of RadioButton)(f, "rbRemoteACK").Checked = True
+            Assert.Equal(268, CInt(Data().GetChannel(1, 5)("IDRiv")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FaultOfAnExplosiveGasChannelLeavesTheRelayLatchFree()
+        Using f As FormMain = NewConfiguration(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = Data()
+            ' The event type the relay page offers as "Fault".
+            Dim fault As DataRowView = d.GetEventiSensori().Cast(Of DataRowView).Single(Function(r) r("DescTipoEvtRelayen").ToString() = "Fault")
+            d.AddAimModule(CType(Glob("TipoCentrale"), DataRow), 1, 1, "Gate", 1, "", 6)
+            Dim gas As DataRow = d.GetChannel(1, 1)
+            d.SetChannelFromProfile(gas, 1, 1, 100, 1)
+            gas("IDProf") = 1
+            d.AddEventChannel(d.GetChannel(1001, 2), gas, CInt(fault("IDTipoEvtRelay")))
+            Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, "TabPageCanaliOut")
+            Application.DoEvents()
+            f.SetCurrentChannel(1001, 2)
+            ' Alarms 2 and 3 and overrange of a %LFL channel latch the relay; a fault does not.
+            Assert.True(Find(Of Control)(f, "LatchButton1").Enabled)
         End Using
     End Sub
 End Class

@@ -39,7 +39,7 @@ Public Class GaldalorDataTests
     gd.InsertZone(2, "Boiler room")
     gd.AddAimModule(Nothing, 10, 2, "Gas rack", 1, "", 6)
     gd.AddAimModule(Nothing, 20, 2, "Relays", 1, "", 3)
-    gd.AddEventChannel(gd.GetChannel(20, 1), gd.GetChannel(10, 1), 4)
+    gd.AddEventChannel(gd.GetChannel(20, 1), gd.GetChannel(10, 1), 6)
     Return gd
   End Function
 
@@ -64,7 +64,7 @@ Public Class GaldalorDataTests
     Assert.Equal("Boiler room", back.GetZone(2)("DescZona"))
     Assert.Equal(16, back.DatasetConfig.Tables("tab_Channels").Rows.Count)
     Dim evt As DataRowView = back.GetEvents(back.GetChannel(20, 1))(0)
-    Assert.Equal({10, 1, 4}, {CInt(evt("ModAddr")), CInt(evt("ChanAddr")), CInt(evt("CodEvento"))})
+    Assert.Equal({10, 1, 6}, {CInt(evt("ModAddr")), CInt(evt("ChanAddr")), CInt(evt("CodEvento"))})
     Assert.False(DALRITRO.GaldalorData.GaldalorData.CheckIfOldConfig(file))
   End Sub
 
@@ -195,4 +195,19 @@ Public Class GaldalorDataTests
     Next
   End Sub
 
+
+  <Fact>
+  Public Sub DeletedZoneMovesItsModulesWithTheirChannels()
+    Dim gd = EditedConfig()
+    gd.DeleteZone(2, False, 1)
+    Assert.Equal(8, gd.GetInputChannelsGrid().Count)
+  End Sub
+
+  <Fact>
+  Public Sub DeletedModuleLeavesNoEventOfItsOwn()
+    Dim gd = EditedConfig()
+    gd.AddEventModule(gd.GetChannel(20, 2), gd.GetModule(10), 6)
+    gd.DeleteModule(10)
+    Assert.Empty(gd.DatasetConfig.Tables("tab_Eventi").Select("ModAddr = 10"))
+  End Sub
 End Class
