@@ -12,7 +12,7 @@ CREATE TABLE lkp_TipiCentrale (
 INSERT INTO lkp_TipiCentrale VALUES
  (4, 'Rack panel 16', 110, '1,2,3,4,5,6,7,8,9,42,45,49', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, NULL, 2,
   64, 64, 255, 262144, 18259, 'gms', '115200|N|8|1', 'Configurations', 'Logs'),
- (5, 'Park panel 8', 111, '1,2,5,6,8,9,42', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, 'PARK', 4,
+ (5, 'Park panel 8', 111, '1,2,3,4,5,6,8,9,42', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, 'PARK', 4,
   32, 32, 128, 262144, 18259, 'gmp', '115200|N|8|1', 'Park Configurations', 'Park Logs'),
  (6, 'Rack panel 32', 112, '1,2,3,4,5,6,7,8,9,42,45,49', 1, 1, 0, 1, 1, 0, 0, 1, 1, 1, NULL, 2,
   128, 128, 255, 262144, 18259, 'gms', '115200|N|8|1', 'Configurations', 'Logs'),
@@ -44,9 +44,10 @@ INSERT INTO lkp_TipiEvtRelay VALUES
  (1, 1, 'ALARM1', 1, 0, 'Alarm 1', 'Alarm 1', 'Allarme 1', 'Alarma 1', 'Alarme 1', 'Alarm 1'),
  (2, 2, 'ALARM2', 1, 0, 'Alarm 2', 'Alarm 2', 'Allarme 2', 'Alarma 2', 'Alarme 2', 'Alarm 2'),
  (3, 3, 'ALARM3', 1, 0, 'Alarm 3', 'Alarm 3', 'Allarme 3', 'Alarma 3', 'Alarme 3', 'Alarm 3'),
- (4, 4, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto', 'Avería', 'Falha', 'Störung'),
- (5, 5, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala', 'Fuera de escala', 'Fora de escala', 'Messbereichsüberschreitung'),
- (6, 6, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo', 'Entrada activa', 'Entrada ativa', 'Eingang aktiv'),
+ (4, 4, 'OVERRANGE', 1, 0, 'Overrange', 'Overrange', 'Fuori scala', 'Fuera de escala', 'Fora de escala', 'Messbereichsüberschreitung'),
+ (5, 5, 'UNDERSCALE', 1, 0, 'Underscale', 'Underscale', 'Sotto scala', 'Bajo escala', 'Abaixo da escala', 'Messbereichsunterschreitung'),
+ (6, 6, 'FAULT', 1, 1, 'Fault', 'Fault', 'Guasto', 'Avería', 'Falha', 'Störung'),
+ (7, 7, 'INPUT', 0, 1, 'Input active', 'Input active', 'Ingresso attivo', 'Entrada activa', 'Entrada ativa', 'Eingang aktiv'),
  (10, 10, 'GENERIC', 0, 0, 'General fault', 'General fault', 'Guasto generale', 'Avería general', 'Falha geral', 'Sammelstörung'),
  (13, 13, 'GENERIC', 0, 0, 'Power failure', 'Power failure', 'Mancanza rete', 'Fallo de red', 'Falha de rede', 'Netzausfall'),
  (20, 20, 'ALARM3', 1, 0, 'Alarm 3 persistent', 'Alarm 3 persistent', 'Allarme 3 persistente', 'Alarma 3 persistente', 'Alarme 3 persistente', 'Alarm 3 dauerhaft');
