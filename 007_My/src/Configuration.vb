@@ -190,7 +190,7 @@ Friend Module Globali
     If encrypt Then
       startInfo.Arguments = "a -mx9 " + Chr(34) + destPath + Chr(34) + " " + Chr(34) + srcPath + Chr(34) + " -pARCHIVE_PASSWORD"
     Else
-      startInfo.Arguments = "a -mx9 " + Chr(34) + destPath + Chr(34) + " " + Chr(34) + srcPath
+      startInfo.Arguments = "a -mx9 " + Chr(34) + destPath + Chr(34) + " " + Chr(34) + srcPath + Chr(34)
     End If
     startInfo.CreateNoWindow = True
     startInfo.UseShellExecute = False

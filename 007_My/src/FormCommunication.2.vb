@@ -31,6 +31,7 @@ Partial Public Class FormCommunication
 
         _abort = False
         _userAborted = False
+        _systemAborted = False
 
         If IO.File.Exists(Configuration.GetApplicationVariable("AppDataPath") & "\" & "SerialSettings.xml") Then
             Dim ser_set As New obdelia.SerialSettingsDataSet
@@ -67,14 +68,16 @@ Partial Public Class FormCommunication
         uxClose.Enabled = True
 
         ' After an abort, a logout is sent before the port is closed. A successful logout also
-        ' clears the cached serial password.
+        ' clears the cached serial password; after a system abort the error stays shown.
         If _userAborted Then
             uxStatus.Text = My.Resources.strUserAborted
             uxStatus.ForeColor = Color.Red
             DoLogout()
         ElseIf _systemAborted Then
-            uxStatus.ForeColor = Color.Red
+            Dim err As String = uxStatus.Text
             DoLogout()
+            uxStatus.Text = err
+            uxStatus.ForeColor = Color.Red
         Else
             uxStatus.ForeColor = SystemColors.ControlText
         End If

@@ -418,6 +418,7 @@ Partial Public Class FormCommunication
             End If
 
             DownloadedLogFileName = strT & "\Log_" & Format(Now, "yyyyMMdd-HHmmss") & ".elog"
+            File.Copy(co & "\log.log", DownloadedLogFileName)
 
             DownloadedConfigFileName = ""
             ConvertiEventLog(co & "\log.log")

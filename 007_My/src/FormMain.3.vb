@@ -817,6 +817,9 @@ Partial Public Class FormMain
 
 
                 Try
+                    Dim cms As New FormCommunication
+                    cms.isBigEndian = isBigEndian
+                    cms.ConvertiEventLog(Nomefile)
                     Dim frm As New FormEventLog
                     frm.FileDaAprire = Nomefile
                     frm.ShowDialog()

@@ -195,11 +195,12 @@ Partial Public Class FormMain
             Dim binaryHeader As New MemoryStream
             Dim bw As New BinaryWriter(binaryHeader)
 
-            ' BinaryWriter always writes little-endian, so on a little-endian host each field is
-            ' byte-swapped first and lands big-endian in the stream: 0x1234 is written as 12 34.
+            ' BinaryWriter writes in the host's order, so where the model's order differs each
+            ' field is byte-swapped first and lands in the model's order, as ConvertiEventLog
+            ' reads it: 0x1234 is written as 12 34 for a big-endian model.
             ' The header is 8 bytes: signature, PreviousVer and two zero words, followed by the
             ' raw LOGFILE.BIN contents.
-            If BitConverter.IsLittleEndian Then
+            If BitConverter.IsLittleEndian = isBigEndian Then
                 Dim bytes(0 To 1) As Byte
                 bytes = BitConverter.GetBytes(CType(TipoCentrale("EventLogSignature"), UInt16))
                 Array.Reverse(bytes)
@@ -234,9 +235,10 @@ Partial Public Class FormMain
             ' The name is unique only to the second. A second import within the same second makes
             ' File.Copy, which does not overwrite, throw IOException.
             Dim eventlogfile As String = eventlogpath & "\Log_" & Format(Now, "yyyyMMdd-HHmmss") & ".elog"
-            File.Copy(MyConfigFullName, eventlogfile)
+            File.Copy(myConfigDir & "\log.log", eventlogfile)
 
             Dim f As New FormEventLog
+            f.config = CurrentData.DatasetConfig
             f.FileDaAprire = eventlogfile
             f.ShowDialog()
         End If
@@ -420,7 +422,7 @@ Partial Public Class FormMain
             _serialComm.Close()
             Beep()
             ' True means only that the port opened. If the firmware query returned False,
-            ' _curDeviceType keeps whatever value it had before.
+            ' _curDeviceType is 0, which no model has.
             Return True
         End If
     End Function
@@ -460,6 +462,7 @@ Partial Public Class FormMain
 
     Private Function GetFirmwareVersion() As Boolean
         If Not _serialComm.GetFirmwareVersion(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale")) Then
+            _curDeviceType = 0
             Return False
         Else
             Try

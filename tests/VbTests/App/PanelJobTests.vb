@@ -20,6 +20,11 @@ Public Class PanelJobTests
     Dim _status As String
     Dim _downloaded As String
     Dim _logRows As DataRowView()
+    Dim _logFile As String
+    ''' <summary>The panel passwords typed, one for each Start of the communication dialog, and its status lines after each.</summary>
+    Dim _tries As String() = {"001234"}
+    Dim _password As String = "001234"
+    ReadOnly _statuses As New List(Of String)
 
     Public Sub New()
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", _profile)
@@ -55,13 +60,18 @@ Public Class PanelJobTests
                                    Select Case w.GetType().Name
                                        Case "FormCommunication"
                                            w.BeginInvoke(Sub()
-                                                             Click(form, "uxStart")
+                                                             For Each p As String In _tries
+                                                                 _password = p
+                                                                 Click(form, "uxStart")
+                                                                 _statuses.Add(Find(form, "uxStatus").Text)
+                                                             Next
                                                              _status = Find(form, "uxStatus").Text
                                                              _downloaded = CType(form, FormCommunication).DownloadedConfigFileName
+                                                             _logFile = CType(form, FormCommunication).DownloadedLogFileName
                                                              Click(form, "uxClose")
                                                          End Sub)
                                        Case "FormSerialPwd"
-                                           Find(w, "TextBox1").Text = "001234"
+                                           Find(w, "TextBox1").Text = _password
                                            w.BeginInvoke(Sub() Click(form, "Button1"))
                                        Case "FormEventLog"
                                            _logRows = CType(CType(Find(w, "DGVLogEventi"), DataGridView).DataSource, DataView).Cast(Of DataRowView).ToArray()
@@ -113,17 +123,21 @@ Public Class PanelJobTests
         File.WriteAllText(dir & "\SerialSettings.xml", "<?xml version=""1.0"" standalone=""yes""?><SerialSettingsDataSet xmlns=""http://tempuri.org/SerialSettingsDataSet.xsd""><Settings><PortName>" & port & "</PortName><BoundRate>115200</BoundRate></Settings></SerialSettingsDataSet>")
     End Sub
 
-    ''' <summary>
-    ''' Logs in as the administrator and, with detect, lets the program detect the panel model,
-    ''' else picks the rack model (IDTipoCent 4); then confirms it.
-    ''' </summary>
-    Private Sub Start(f As FormMain, port As Integer, Optional detect As Boolean = False)
+    Private Sub LogIn(f As FormMain)
         f.Show()
         Application.DoEvents()
         Find(f, "TextBoxUserName").Text = "admin"
         Find(f, "TextBoxPassword").Text = "admin123"
         Drive(Sub() Click(f, "ButtonLogin"))
         _windows.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Logs in as the administrator and, with detect, lets the program detect the panel model,
+    ''' else picks the rack model (IDTipoCent 4); then confirms it.
+    ''' </summary>
+    Private Sub Start(f As FormMain, port As Integer, Optional detect As Boolean = False)
+        LogIn(f)
         UsePort(port)
         If detect Then
             Drive(Sub() Click(f, "btnAutoDetection"))
@@ -163,21 +177,30 @@ Public Class PanelJobTests
     ''' Up to 3000 records come as the panel's Log file (its own header), more are capped to the
     ''' newest 3000, read record by record under a header the program writes.
     ''' </summary>
+    ReadOnly _t0 As Integer = CInt((Date.Now.AddHours(-1) - New Date(1970, 1, 1)).TotalSeconds)
+
+    ''' <summary>
+    ''' count records of the panel's event log (big-endian), record i at _t0 + i seconds, by user 2
+    ''' (the configuration's user1) in zone 1, on channel 005 and i Mod 10.
+    ''' </summary>
+    Private Function EventLog(count As Integer) As Byte()
+        Dim log As New List(Of Byte)
+        For i As Integer = 1 To count
+            log.AddRange(BitConverter.GetBytes(i).Reverse())
+            log.AddRange(BitConverter.GetBytes(_t0 + i).Reverse())
+            log.AddRange(Encoding.ASCII.GetBytes(("Alarm " & i).PadRight(32, ChrW(0))))
+            log.AddRange(Encoding.ASCII.GetBytes("12.5".PadRight(8, ChrW(0)) & "ppm" & ChrW(0)))
+            ' CPU, user, event type, device type, zone, module, channel, spare, loop, 3 spare.
+            log.AddRange({1, 2, 2, 2, 1, 5, CByte(i Mod 10), 0, AscW("A"), 0, 0, 0})
+        Next
+        Return log.ToArray()
+    End Function
+
     <Theory>
     <InlineData(3)>
     <InlineData(3001)>
     Public Sub EventLogReadFromThePanelShowsItsNewestRecords(count As Integer)
-        Dim t0 As Integer = CInt((Date.Now.AddHours(-1) - New Date(1970, 1, 1)).TotalSeconds)
-        Dim log As New List(Of Byte)
-        For i As Integer = 1 To count
-            log.AddRange(BitConverter.GetBytes(i).Reverse())
-            log.AddRange(BitConverter.GetBytes(t0 + i).Reverse())
-            log.AddRange(Encoding.ASCII.GetBytes(("Alarm " & i).PadRight(32, ChrW(0))))
-            log.AddRange(Encoding.ASCII.GetBytes("12.5".PadRight(8, ChrW(0)) & "ppm" & ChrW(0)))
-            ' CPU, user, event type, device type, zone, module, channel, spare, loop, 3 spare.
-            log.AddRange({1, 0, 2, 2, 1, 5, CByte(i Mod 10), 0, AscW("A"), 0, 0, 0})
-        Next
-        Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), log.ToArray())), f As New FormMain()
+        Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), EventLog(count))), f As New FormMain()
             Start(f, panel.Port)
             Drive(Sub() MenuItem(f, "LoadEventLogToolStripMenuItem").PerformClick())
             ' No message box: the header's signature is the model's.
@@ -189,12 +212,15 @@ Public Class PanelJobTests
             Assert.Equal("Alarm " & count, last("Evento"))
             Assert.Equal("ppm", last("UM"))
             Assert.Equal("005" & (count Mod 10).ToString("00"), last("Channel"))
-            Assert.Equal(New Date(1970, 1, 1).AddSeconds(t0 + count), last("Data"))
+            Assert.Equal(New Date(1970, 1, 1).AddSeconds(_t0 + count), last("Data"))
+            File.Delete(_logFile)
         End Using
     End Sub
 
-    <Fact>
-    Public Sub SentConfigurationComesBackFromThePanel()
+    ''' <summary>
+    ''' A rack configuration file that can be sent: company, zone, module and the three panel users.
+    ''' </summary>
+    Private Function Config() As String
         Dim cfg As String = Path.Combine(_profile, "sent.gms")
         Directory.CreateDirectory(_profile)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App_Data", "Config.base"), cfg)
@@ -206,6 +232,12 @@ Public Class PanelJobTests
             db.Write("insert into tab_UtentiCentrale values (@n, @s, @s, @n)", i, "user" & i, i & i & i & i, i)
         Next
         db.Connection.Close()
+        Return cfg
+    End Function
+
+    <Fact>
+    Public Sub SentConfigurationComesBackFromThePanel()
+        Dim cfg As String = Config()
         Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), New Byte(63) {}))
             Using f As New FormMain()
                 Start(f, panel.Port)
@@ -253,5 +285,112 @@ Public Class PanelJobTests
             Assert.Equal("Done", caption)
             Assert.Equal("4321", panel.State("password"))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers Mono's file or folder dialog with path: the folder dialog (its tree's) selected
+    ''' path, or the file name box; then its OK, Open or Save button. Other windows are closed.
+    ''' </summary>
+    Private Shared Sub ChooseFile(w As Form, path As String)
+        If w.GetType().Name <> "DialogForm" Then
+            w.BeginInvoke(Sub() w.Close())
+            Return
+        End If
+        Dim all As New List(Of Control)
+        Dim pending As New Queue(Of Control)({w})
+        Do While pending.Count > 0
+            For Each c As Control In pending.Dequeue().Controls
+                all.Add(c)
+                pending.Enqueue(c)
+            Next
+        Loop
+        Dim tree As TreeView = all.OfType(Of TreeView).FirstOrDefault()
+        If tree IsNot Nothing Then
+            CType(tree.GetType().GetField("parentDialog", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog).SelectedPath = path
+        Else
+            all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        End If
+        w.BeginInvoke(Sub() all.OfType(Of Button).First(Function(b) {"OK", "Open", "Save"}.Contains(b.Text)).PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub SecondStartAfterARefusedLoginSendsTheConfiguration()
+        _tries = {"009999", "001234"}
+        Using panel As New PanelStandIn(""), f As New FormMain()
+            Start(f, panel.Port)
+            f.OpenConfig(Config())
+            Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
+            Assert.StartsWith("Error", _statuses(0))
+            Assert.StartsWith("Logout", _statuses(1))
+            Assert.Equal("0", panel.State("mode"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DetectFromAPanelSwitchedOffAfterADetectionRecognizesNone()
+        Using panel As New PanelStandIn(""), off As New PanelStandIn("--no-panel"), f As New FormMain()
+            LogIn(f)
+            UsePort(panel.Port)
+            Drive(Sub() Click(f, "btnAutoDetection"))
+            UsePort(off.Port)
+            Drive(Sub() Click(f, "btnAutoDetection"))
+            Assert.Contains("MessageBoxForm", _windows)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DownloadedEventLogOpensFromItsFileInANewRun()
+        Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), EventLog(4)))
+            Using f As New FormMain()
+                Start(f, panel.Port)
+                Drive(Sub() MenuItem(f, "LoadEventLogToolStripMenuItem").PerformClick())
+            End Using
+            Assert.True(File.Exists(_logFile))
+            _logRows = Nothing
+            Using f As New FormMain()
+                Start(f, panel.Port)
+                f.OpenConfig(Config())
+                Drive(Sub() MenuItem(f, "OpenLogFileToolStripMenuItem").PerformClick(), Sub(w) ChooseFile(w, _logFile))
+            End Using
+            File.Delete(_logFile)
+            Assert.Equal({1, 2, 3, 4}, _logRows.Select(Function(r) CInt(r("IDEvento"))))
+            Assert.Equal(New Date(1970, 1, 1).AddSeconds(_t0 + 4), _logRows(3)("Data"))
+            Assert.Equal("00504", _logRows(3)("Channel"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpenFromSDShowsTheEventsWithTheirUsersAndZones()
+        Dim sd As String = Path.Combine(_profile, "sd")
+        Using panel As New PanelStandIn("")
+            Using f As New FormMain()
+                Start(f, panel.Port)
+                f.OpenConfig(Config())
+                Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
+            End Using
+            Directory.CreateDirectory(sd)
+            File.Copy(Path.Combine(panel.Dir, "files", "12.bin"), Path.Combine(sd, "CONFIG.ZIP"))
+        End Using
+        File.WriteAllBytes(Path.Combine(sd, "LOGFILE.BIN"), EventLog(4))
+        _windows.Clear()
+        Using f As New FormMain()
+            Start(f, 1)
+            Drive(Sub() MenuItem(f, "uxOpenFromSD").PerformClick(), Sub(w) ChooseFile(w, sd))
+        End Using
+        ' No message box: the header's signature is the model's.
+        Assert.DoesNotContain("MessageBoxForm", _windows)
+        Assert.Equal("user1", _logRows(0)("DescUtente"))
+        Assert.Equal("Zone 1", _logRows(0)("DescZona"))
+    End Sub
+
+    <Fact>
+    Public Sub BlackMagicFileHoldsThePreparedConfiguration()
+        Dim zip As String = Path.Combine(_profile, "magic.zip")
+        Using f As New FormMain()
+            Start(f, 1)
+            f.OpenConfig(Config())
+            Drive(Sub() MenuItem(f, "BlackMagicFileToolStripMenuItem").PerformClick(), Sub(w) ChooseFile(w, zip))
+        End Using
+        Assert.Contains("cfg.7z", Encoding.ASCII.GetString(File.ReadAllBytes(zip)))
     End Sub
 End Class
