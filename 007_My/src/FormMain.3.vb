@@ -345,6 +345,13 @@ Partial Public Class FormMain
 
     End Sub
 
+    ' Closing, Mono validates every control of the form, and each bound box (also those whose
+    ' binding SyncBindings cleared) writes its text back, changed or not, so an untouched
+    ' configuration would look changed. CloseAction writes the focused box instead.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     ''' <summary>
     ''' Returns the saved path, or "" when the Save dialog is cancelled. New configurations and Save
     ''' As always prompt for a name.
@@ -672,6 +679,16 @@ Partial Public Class FormMain
     Private Function CloseAction() As DialogResult
 
 
+        ' Windows' EndEdit below writes a box's edited text to the row; Mono's does not, so the
+        ' focused box, not yet validated, is written here when it shows other than its row.
+        Dim focused As Control = ActiveControl
+        Do While TypeOf focused Is ContainerControl
+            focused = CType(focused, ContainerControl).ActiveControl
+        Loop
+        If TypeOf focused Is TextBox AndAlso focused.DataBindings.Count = 1 Then
+            Dim b As Binding = focused.DataBindings(0)
+            If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
+        End If
         bsConfig.EndEdit()
         PageSystemInfo1.bsConfig.EndEdit()
         PageGeneralSettings1.bsConfig.EndEdit()

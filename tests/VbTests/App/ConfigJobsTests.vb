@@ -215,8 +215,8 @@ Public Class ConfigJobsTests
             Assert.Equal({10, 120}, {CInt(Data().GetCentrale()("MaintenanceTime")), CInt(Data().GetCentrale()("BuzzerReactTime"))})
         End Using
     End Sub
-    ''' <summary>Runs the Close of the toolbar; tells whether it asked anything (the question is closed, i.e. cancelled).</summary>
-    Private Shared Function CloseAsks(f As FormMain) As Boolean
+    ''' <summary>Runs the Close of the toolbar (File > Exit if <paramref name="exitMenu"/>); tells whether it asked anything (the question is closed, i.e. cancelled).</summary>
+    Private Shared Function CloseAsks(f As FormMain, Optional exitMenu As Boolean = False) As Boolean
         Dim asked As Boolean = False
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
@@ -225,7 +225,11 @@ Public Class ConfigJobsTests
                                Next
                            End Sub
         t.Start()
-        f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        If exitMenu Then
+            CType(f.GetType().GetProperty("ExitToolStripMenuItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripMenuItem).PerformClick()
+        Else
+            f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        End If
         t.Dispose()
         Return asked
     End Function
@@ -258,5 +262,21 @@ Public Class ConfigJobsTests
             Assert.Equal(6, Data().GetCentrale()("IDTipoCent"))
             Assert.Equal("Boiler room", Data().GetZone(2)("DescZona"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksToSaveOnlyWhenTheConfigurationHasUnsavedChanges()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".cfg")
+        Using f As FormMain = NewConfiguration(False)
+            Data().SaveConfig(file)
+            f.OpenConfig(file)
+            Find(Of TextBox)(f, "Distributor").Focus()
+            Find(Of TextBox)(f, "Distributor").Text = "ACME"
+            Assert.True(CloseAsks(f, True))
+            Assert.Equal("ACME", Data().GetCentrale()("Distributor"))
+            f.OpenConfig(file)
+            Assert.False(CloseAsks(f, True))
+        End Using
+        IO.File.Delete(file)
     End Sub
 End Class
