@@ -650,6 +650,7 @@ Partial Public Class FormMain
 
         ' EndEdit pushes edits still pending in the bound controls into the dataset. Without it,
         ' the last field being typed would not be saved.
+        WriteFocusedBox()
         bsConfig.EndEdit()
         PageSystemInfo1.bsConfig.EndEdit()
         PageGeneralSettings1.bsConfig.EndEdit()
@@ -676,11 +677,9 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Function CloseAction() As DialogResult
-
-
-        ' Windows' EndEdit below writes a box's edited text to the row; Mono's does not, so the
-        ' focused box, not yet validated, is written here when it shows other than its row.
+    ' Windows' EndEdit writes a box's edited text to the row; Mono's does not, so the focused box,
+    ' not yet validated, is written before it when it shows other than its row.
+    Private Sub WriteFocusedBox()
         Dim focused As Control = ActiveControl
         Do While TypeOf focused Is ContainerControl
             focused = CType(focused, ContainerControl).ActiveControl
@@ -689,6 +688,12 @@ Partial Public Class FormMain
             Dim b As Binding = focused.DataBindings(0)
             If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
         End If
+    End Sub
+
+    Private Function CloseAction() As DialogResult
+
+
+        WriteFocusedBox()
         bsConfig.EndEdit()
         PageSystemInfo1.bsConfig.EndEdit()
         PageGeneralSettings1.bsConfig.EndEdit()
@@ -867,6 +872,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+        WriteFocusedBox()
         bsConfig.EndEdit()
         PageSystemInfo1.bsConfig.EndEdit()
         PageGeneralSettings1.bsConfig.EndEdit()

@@ -329,15 +329,21 @@ Public Class ConfigJobsTests
     End Sub
 
     <Fact>
-    Public Sub ExitAsksToSaveOnlyWhenTheConfigurationHasUnsavedChanges()
+    Public Sub ValueStillBeingTypedIsSavedAndExitAsksOnlyForUnsavedChanges()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".cfg")
         Using f As FormMain = NewConfiguration(False)
             Data().SaveConfig(file)
             f.OpenConfig(file)
-            Find(Of TextBox)(f, "Distributor").Focus()
-            Find(Of TextBox)(f, "Distributor").Text = "ACME"
-            Assert.True(CloseAsks(f, True))
+            Dim box As TextBox = Find(Of TextBox)(f, "Distributor")
+            box.Focus()
+            box.Text = "ACME"
+            CType(f.GetType().GetProperty("SaveToolStripButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripButton).PerformClick()
+            f.OpenConfig(file)
             Assert.Equal("ACME", Data().GetCentrale()("Distributor"))
+            box.Focus()
+            box.Text = "ACME 2"
+            Assert.True(CloseAsks(f, True))
+            Assert.Equal("ACME 2", Data().GetCentrale()("Distributor"))
             f.OpenConfig(file)
             Assert.False(CloseAsks(f, True))
         End Using
