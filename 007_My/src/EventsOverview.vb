@@ -42,8 +42,8 @@ Public Class EventsOverview
         uxImgFlt.Image = My.Resources.event_connector
         uxImgUndr.Image = My.Resources.event_connector
 
-        Dim lbl As Label = Nothing
         For Each dr As DataRow In CurrentData.DatasetConfig.Tables("tab_Eventi").Select("ModAddr= " & _drChan("ModAddr") & " and ChanAddr= " & _drChan("Address"), "CodEvento")
+            Dim lbl As Label = Nothing
 
             Select Case Nz(dr("CodEvento"), 0)
                 Case 4 'over range

@@ -68,11 +68,11 @@ Partial Public Class FormCommunication
         uxClose.Enabled = True
 
         ' After an abort, a logout is sent before the port is closed. A successful logout also
-        ' clears the cached serial password; after a system abort the error stays shown.
+        ' clears the cached serial password; after an abort its reason stays shown.
         If _userAborted Then
+            DoLogout()
             uxStatus.Text = My.Resources.strUserAborted
             uxStatus.ForeColor = Color.Red
-            DoLogout()
         ElseIf _systemAborted Then
             Dim err As String = uxStatus.Text
             DoLogout()

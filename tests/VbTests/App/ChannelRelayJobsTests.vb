@@ -47,6 +47,8 @@ Public Class ChannelRelayJobsTests
     Public Sub EventsOverviewShowsTheRelayBesideTheAlarmThatDrivesIt()
         Using f As FormMain = WithInputModule(False)
             RelayOnAlarm2()
+            ' Alarm 3 persistent (20) has no row of its own and shows nowhere.
+            ConfigJobsTests.Data().AddEventChannel(ConfigJobsTests.Data().GetChannel(1001, 3), ConfigJobsTests.Data().GetChannel(1, 1), 20)
             Dim overview As EventsOverview = Find(Of EventsOverview)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), "EventsOverview1")
             Assert.True(overview.Visible)
             Assert.Equal(ConfigJobsTests.Data().GetModuleType(1001)("DescTipoMod") & " 1001.02", Find(Of Label)(overview, "uxAlarm2").Text)
