@@ -21,6 +21,22 @@ Public Class ConfigJobsTests
         Return CType(f.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>Runs <paramref name="action"/> while every window other than <paramref name="f"/> that opens is
+    ''' closed (a message box: cancelled); tells whether any opened.</summary>
+    Friend Shared Function ClosingOthers(f As Form, action As Action) As Boolean
+        Dim opened As Boolean = False
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If o IsNot f Then opened = True : o.Close()
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Dispose()
+        Return opened
+    End Function
+
     ''' <summary>Logs in, picks the panel model (PARK or rack) and opens a new configuration.</summary>
     Friend Shared Function NewConfiguration(park As Boolean) As FormMain
         Dim f As New FormMain()
@@ -30,15 +46,7 @@ Public Class ConfigJobsTests
         Find(Of TextBox)(f, "TextBoxPassword").Text = "admin123"
         ' The login also opens a file named on the command line: the test host's arguments give
         ' a "not valid" message, closed here.
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If o IsNot f Then o.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Find(Of Button)(f, "ButtonLogin").PerformClick()
-        t.Dispose()
+        ClosingOthers(f, Sub() Find(Of Button)(f, "ButtonLogin").PerformClick())
         Find(Of CheckBox)(f, "chkParkCU").Checked = park
         Dim models As ComboBox = Find(Of ComboBox)(f, "cmbCU")
         models.SelectedIndex = 1
@@ -223,21 +231,13 @@ Public Class ConfigJobsTests
     End Sub
     ''' <summary>Runs the Close of the toolbar (File > Exit if <paramref name="exitMenu"/>); tells whether it asked anything (the question is closed, i.e. cancelled).</summary>
     Private Shared Function CloseAsks(f As FormMain, Optional exitMenu As Boolean = False) As Boolean
-        Dim asked As Boolean = False
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If o IsNot f Then asked = True : o.Close()
-                               Next
-                           End Sub
-        t.Start()
-        If exitMenu Then
-            CType(f.GetType().GetProperty("ExitToolStripMenuItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripMenuItem).PerformClick()
-        Else
-            f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-        End If
-        t.Dispose()
-        Return asked
+        Return ClosingOthers(f, Sub()
+                                    If exitMenu Then
+                                        CType(f.GetType().GetProperty("ExitToolStripMenuItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripMenuItem).PerformClick()
+                                    Else
+                                        f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                                    End If
+                                End Sub)
     End Function
 
     <Fact>

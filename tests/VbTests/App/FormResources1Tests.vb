@@ -22,30 +22,16 @@ Public Class FormResources1Tests
             Application.DoEvents()
             Find(Main, "TextBoxUserName").Text = "admin"
             Find(Main, "TextBoxPassword").Text = "admin123"
-            ClosingMessages(AddressOf CType(Find(Main, "ButtonLogin"), Button).PerformClick)
+            ConfigJobsTests.ClosingOthers(Main, AddressOf CType(Find(Main, "ButtonLogin"), Button).PerformClick)
             Dim cu = CType(Find(Main, "cmbCU"), ComboBox)
             cu.SelectedIndex = 1
-            ClosingMessages(AddressOf CType(Find(Main, "btnOk"), Button).PerformClick)
+            ConfigJobsTests.ClosingOthers(Main, AddressOf CType(Find(Main, "btnOk"), Button).PerformClick)
             ' A new configuration, from the toolbar.
             For Each strip In All(Main).OfType(Of ToolStrip)()
                 For Each item In strip.Items.Find("NewToolStripButton", True)
-                    ClosingMessages(AddressOf item.PerformClick)
+                    ConfigJobsTests.ClosingOthers(Main, AddressOf item.PerformClick)
                 Next
             Next
-        End Sub
-
-        ''' <summary>Runs the click, closing every other window it opens (message boxes).</summary>
-        Private Sub ClosingMessages(click As Action)
-            Dim t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f IsNot Main Then f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            click()
-            t.Stop()
-            t.Dispose()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

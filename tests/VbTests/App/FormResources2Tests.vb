@@ -59,22 +59,9 @@ Public Class ProgramWithPanelModel
         Application.DoEvents()
         Find("TextBoxUserName").Text = "admin"
         Find("TextBoxPassword").Text = "admin123"
-        ClickClosingMessages("ButtonLogin")
+        ConfigJobsTests.ClosingOthers(Main, AddressOf CType(Find("ButtonLogin"), Button).PerformClick)
         CType(Find("cmbCU"), ComboBox).SelectedIndex = 1
-        ClickClosingMessages("btnOk")
-    End Sub
-
-    ''' <summary>Clicks the button, closing any message box the click opens.</summary>
-    Private Sub ClickClosingMessages(button As String)
-        Using t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Main).ToList()
-                                       f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            CType(Find(button), Button).PerformClick()
-        End Using
+        ConfigJobsTests.ClosingOthers(Main, AddressOf CType(Find("btnOk"), Button).PerformClick)
     End Sub
 
     Private Function Find(name As String) As Control
