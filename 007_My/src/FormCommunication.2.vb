@@ -144,6 +144,8 @@ Partial Public Class FormCommunication
                 MainForm.uxTmrSerialPass.Start()
                 Return True
             End If
+            ' The refusal of the cached password does not abort the job: the prompt decides.
+            _systemAborted = False
         End If
         fserial_pwd = New FormSerialPwd
         If fserial_pwd.ShowDialog = Windows.Forms.DialogResult.OK Then

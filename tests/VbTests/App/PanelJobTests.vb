@@ -327,6 +327,23 @@ Public Class PanelJobTests
     End Sub
 
     <Fact>
+    Public Sub PasswordTypedAfterTheRememberedOneIsRefusedSendsTheConfiguration()
+        Using panel As New PanelStandIn(""), other As New PanelStandIn("--password 4321"), f As New FormMain()
+            Start(f, panel.Port)
+            ' Receive from a panel holding no configuration stops after the login, remembering its password.
+            Drive(Sub() MenuItem(f, "SequenzaReceiveFromCPUToolStripMenuItem").PerformClick())
+            UsePort(other.Port)
+            f.OpenConfig(Config())
+            _windows.Clear()
+            _tries = {"004321"}
+            Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
+            Assert.Contains("FormSerialPwd", _windows)
+            Assert.StartsWith("Logout", _status)
+            Assert.Equal("0", other.State("mode"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DetectFromAPanelSwitchedOffAfterADetectionRecognizesNone()
         Using panel As New PanelStandIn(""), off As New PanelStandIn("--no-panel"), f As New FormMain()
             LogIn(f)
