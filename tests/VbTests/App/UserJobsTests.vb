@@ -147,12 +147,17 @@ Public Class UserJobsTests
 
     <Fact>
     Public Sub AccessLogListsTheLoginsAfterThePanelModelIsChosen()
-        Using f = StartedAs("admin", "admin123", True), log As New FormUserLog()
+        Using f = StartedAs("admin", "admin123", True), c As New FormCommunication With {.CommunicationType = FormCommunication.CommunicationTypeEnum.Test}, log As New FormUserLog()
             log.Show()
             Dim rows = CType(CType(Find(log, "uxGrid1"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)
             Dim last = rows.Last(Function(r) r("event").ToString().StartsWith("Login accepted"))
             Assert.Equal("admin", last("user"))
             Assert.InRange(DateTime.Now - CDate(last("data")), TimeSpan.Zero, TimeSpan.FromMinutes(5))
+            ' A row the communication logs under the shipped administrator's name.
+            last = rows.Last()
+            Assert.Equal("Admin", last("user"))
+            Assert.Equal("Serial-COM", last("evttype"))
+            Assert.StartsWith("Communication type set to", last("event").ToString())
         End Using
     End Sub
 
@@ -214,7 +219,7 @@ Public Class UserJobsTests
                             w.Close()
                         End Sub)
             Assert.Equal(f.Text, title)
-            Assert.Contains("Administrator", user)
+            Assert.Contains("Admin", user)
         End Using
     End Sub
 
