@@ -523,7 +523,7 @@ Partial Public Class FormMain
                     c(0).Enabled = CBool(r("CanModify"))
                 Else
                     'maybe menu item?
-                    Dim c2() As ToolStripItem = MenuMain.Items.Find(subCont, True)
+                    Dim c2() As ToolStripItem = FindItems(MenuMain.Items, subCont)
                     If c2.Length > 0 Then
                         c2(0).Enabled = CBool(r("CanModify"))
                     Else
@@ -538,6 +538,14 @@ Partial Public Class FormMain
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Items.Find(name, True): Mono's Find ignores searchAllChildren, so each drop-down's items
+    ''' are searched here.
+    ''' </summary>
+    Private Shared Function FindItems(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripItem()
+        Return items.Find(name, False).Concat(items.OfType(Of ToolStripDropDownItem).SelectMany(Function(i) FindItems(i.DropDownItems, name))).ToArray()
+    End Function
 
     Private Sub ImportProfileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportProfileToolStripMenuItem.Click
 
