@@ -650,6 +650,10 @@ Public Class GaldalorData
       End If
       Me.DatasetConfig.Tables("tab_Moduli").AcceptChanges()
     End If
+    ' A channel still on this zone (its own zone, set apart from its module's) takes its module's zone.
+    For Each chan As DataRow In DatasetConfig.Tables("tab_Channels").Select("IDZona = " & zoneId)
+      chan("IDZona") = GetModule(chan("ModAddr"))("IDZona")
+    Next
 
     dr.Delete()
     Me.DatasetConfig.Tables("tab_Zone").AcceptChanges()

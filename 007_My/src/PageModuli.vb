@@ -204,7 +204,6 @@ Public Class PageModuli
                 ' UpdateAimModule is given the new address, so ChangeModuleAddress must already
                 ' have moved the module there.
                 CurrentData.UpdateAimModule(TIPO_CENTRALE, CInt(ModifyModule.ComboBoxAddress.Text), CInt(ModifyModule.uxZona.SelectedValue), ModifyModule.ComboBoxDescription.Text, CInt(ModifyModule.uxLoop.SelectedValue), ModifyModule.TextBoxOtherInfo.Text)
-                Call CaricaAim()
 
                 ' For types 45 and 46 the companion at + 4000 gets the same field values, and the
                 ' relay grid is reloaded to show them.
@@ -212,6 +211,7 @@ Public Class PageModuli
                     CurrentData.UpdateAimModule(TIPO_CENTRALE, CInt(ModifyModule.ComboBoxAddress.Text) + 4000, CInt(ModifyModule.uxZona.SelectedValue), ModifyModule.ComboBoxDescription.Text, CInt(ModifyModule.uxLoop.SelectedValue), ModifyModule.TextBoxOtherInfo.Text)
                     Call CaricaRele()
                 End If
+                Call CaricaAim()
             End If
         End If
     End Sub
@@ -420,8 +420,9 @@ theend:
                 If dgvRelay.CurrentRow.DataBoundItem("Address") <> CInt(ModifyModule.ComboBoxAddress.Text) + offset Then
                     CurrentData.ChangeModuleAddress(dgvRelay.CurrentRow.DataBoundItem("Address"), CInt(ModifyModule.ComboBoxAddress.Text) + offset)
 
-                    If dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 45 Or dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 46 Then
-                        CurrentData.ChangeModuleAddress(dgvAim.CurrentRow.DataBoundItem("Address") + 4000, CInt(ModifyModule.ComboBoxAddress.Text) + 4000)
+                    If dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 49 Or dgvRelay.CurrentRow.DataBoundItem("IDTipoMod") = 50 Then
+                        CurrentData.ChangeModuleAddress(dgvRelay.CurrentRow.DataBoundItem("Address") - 4000, CInt(ModifyModule.ComboBoxAddress.Text))
+                        Call CaricaAim()
                     End If
 
                 End If

@@ -119,6 +119,20 @@ Public Class ConfigJobsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ChannelOnADeletedZoneThatHoldsNoModuleTakesItsModulesZone()
+        Using f As FormMain = NewConfiguration(False)
+            Data().InsertZone(2, "Boiler room")
+            Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), 3, 1, "Gate", 1, "", 6)
+            Data().GetChannel(3, 1)("IDZona") = 2
+            Dim zones As DataGridView = Shown(Find(Of DataGridView)(f, "uxGrid1"))
+            zones.CurrentCell = zones.Rows(1).Cells(1)
+            Find(Of Button)(f, "ButtonDeleteZone").PerformClick()
+            Assert.Null(Data().GetZone(2))
+            Assert.Equal(1, CInt(Data().GetChannel(3, 1)("IDZona")))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
@@ -150,7 +164,8 @@ Public Class ConfigJobsTests
     Public Sub RelayModuleAndRemoteMonitorAreAddedThroughTheirDialogs(park As Boolean)
         Using f As FormMain = NewConfiguration(park)
             Dim relays As Integer = Data().GetRelayModules().Count
-            For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}}
+            ' The second monitor at 6 is refused: its address is in use.
+            For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}, New Integer() {1, 6}}
                 Dim button As Button = Shown(Find(Of Button)(f, {"AddRelay", "AddMonitor"}(b(0))))
                 ClickWithDialog(Of AddModule)(f, button,
                                               Sub(d)
@@ -162,6 +177,7 @@ Public Class ConfigJobsTests
             Dim channels As DataTable = Data().DatasetConfig.Tables("tab_Channels")
             Assert.Single(channels.Select("ModAddr = 2006"))
             Assert.Single(channels.Select("ModAddr = 3006"))
+            Assert.Equal(1, Data().GetMonitors().Count)
         End Using
     End Sub
 
@@ -265,13 +281,17 @@ Public Class ConfigJobsTests
                                               Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = 10
                                               Find(Of Button)(d, "OK_Button").PerformClick()
                                           End Sub)
-            ' The relay grid shows the thermal relays (4010, after the relay module at 255) as 10; Edit then
-            ' OK changes nothing.
+            ' The relay grid shows the thermal relays (4010, after the relay module at 255) as 10; Edit to
+            ' 12 moves the pair, each row keeping its type.
             Dim relays As DataGridView = Shown(Find(Of DataGridView)(f, "dgvRelay"))
             relays.CurrentCell = relays.Rows(1).Cells("RealAddressModRelay")
             Assert.Equal("10", relays.CurrentCell.FormattedValue)
-            ClickWithDialog(Of AddModule)(f, Find(Of Button)(f, "ModifyRelay"), Sub(d) Find(Of Button)(d, "OK_Button").PerformClick())
-            Assert.Equal({45, 49}, {CInt(Data().GetModule(10)("IDTipoMod")), CInt(Data().GetModule(4010)("IDTipoMod"))})
+            ClickWithDialog(Of AddModule)(f, Find(Of Button)(f, "ModifyRelay"),
+                                          Sub(d)
+                                              Find(Of ComboBox)(d, "ComboBoxAddress").SelectedItem = 12
+                                              Find(Of Button)(d, "OK_Button").PerformClick()
+                                          End Sub)
+            Assert.Equal({45, 49}, {CInt(Data().GetModule(12)("IDTipoMod")), CInt(Data().GetModule(4012)("IDTipoMod"))})
 
             ClickWithDialog(Of AddModule)(f, Shown(Find(Of Button)(f, "AddMonitor")),
                                           Sub(d)
@@ -280,6 +300,23 @@ Public Class ConfigJobsTests
                                           End Sub)
             Find(Of Button)(f, "DeleteMonitor").PerformClick()
             Assert.Equal(0, Data().GetMonitors().Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThermalModuleEditedInTheInputGridGivesItsRelayRowTheNewValues()
+        Using f As FormMain = NewConfiguration(False)
+            Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), 1, 1, "Gate", 1, "", 6)
+            Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), 10, 1, "Gate", 1, "", 45)
+            ' The thermal module is the grid's second row.
+            Dim aim As DataGridView = Shown(Find(Of DataGridView)(f, "dgvAim"))
+            aim.CurrentCell = aim.Rows(1).Cells(0)
+            ClickWithDialog(Of AddModule)(f, Find(Of Button)(f, "ButtonModifyModuleAIM"),
+                                          Sub(d)
+                                              Find(Of ComboBox)(d, "ComboBoxDescription").Text = "Boiler"
+                                              Find(Of Button)(d, "OK_Button").PerformClick()
+                                          End Sub)
+            Assert.Equal("Boiler", Data().GetModule(4010)("DescMod"))
         End Using
     End Sub
 
