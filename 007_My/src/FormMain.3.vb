@@ -23,9 +23,11 @@ Partial Public Class FormMain
         ToolStripButtonClose.Visible = True
         SequenzaSendToCPUToolStripMenuItem.Visible = True
         SaveToolStripButton.Visible = True
+        ToolStripButtonDuplicate.Visible = True
         ToolStripButtonCompare.Visible = True
         ToolStripButtonSequenzaSendToCPU.Visible = True
         CompareToolStripMenuItem.Visible = True
+        DuplicateToolStripMenuItem.Visible = True
         SaveAsToolStripMenuItem.Visible = True
         uxChangeSerialPwd.Visible = True
 
@@ -279,9 +281,11 @@ Partial Public Class FormMain
         ToolStripButtonClose.Visible = False
         SequenzaSendToCPUToolStripMenuItem.Visible = False
         SaveToolStripButton.Visible = False
+        ToolStripButtonDuplicate.Visible = False
         ToolStripButtonCompare.Visible = False
         ToolStripButtonSequenzaSendToCPU.Visible = False
         CompareToolStripMenuItem.Visible = False
+        DuplicateToolStripMenuItem.Visible = False
         OpenToolStripButton.Visible = False
         ToolStripSeparator1.Visible = False
         SaveAsToolStripMenuItem.Visible = False
@@ -741,6 +745,7 @@ Partial Public Class FormMain
         ToolStripButtonCompare.Visible = False
         ToolStripButtonSequenzaSendToCPU.Visible = False
         CompareToolStripMenuItem.Visible = False
+        DuplicateToolStripMenuItem.Visible = False
         SaveAsToolStripMenuItem.Visible = False
         uxChangeSerialPwd.Visible = False
 

@@ -241,6 +241,16 @@ Public Class ConfigJobsTests
     End Function
 
     <Fact>
+    Public Sub DuplicateIsOfferedOnlyWhileAConfigurationIsOpen()
+        Using f As FormMain = NewConfiguration(False)
+            Dim offered = Function() {"DuplicateToolStripMenuItem", "ToolStripButtonDuplicate"}.Select(Function(n) CType(f.GetType().GetProperty(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripItem).Available)
+            Assert.Equal({True, True}, offered())
+            CloseAsks(f)
+            Assert.Equal({False, False}, offered())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CloseAsksToSaveOnlyWhenTheConfigurationHasUnsavedChanges()
         Using f As FormMain = NewConfiguration(False)
             Using p As New PasswordManagement
