@@ -681,8 +681,9 @@ Partial Public Class FormMain
 
     End Sub
 
-    ' Windows' EndEdit writes a box's edited text to the row; Mono's does not, so the focused box,
-    ' not yet validated, is written before it when it shows other than its row.
+    ' Windows' EndEdit writes a box's edited text to the row; Mono's does not, so when the focused
+    ' box, not yet validated, shows other than its row, the focus moves to the tabs before it: leaving
+    ' validates the box, its clamps first, then its binding's write (Mono's Validate does nothing).
     Private Sub WriteFocusedBox()
         Dim focused As Control = ActiveControl
         Do While TypeOf focused Is ContainerControl
@@ -690,7 +691,7 @@ Partial Public Class FormMain
         Loop
         If TypeOf focused Is TextBox AndAlso focused.DataBindings.Count = 1 Then
             Dim b As Binding = focused.DataBindings(0)
-            If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
+            If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then TabControlMain.Select()
         End If
     End Sub
 

@@ -229,6 +229,17 @@ Public Class ConfigJobsTests
             Assert.Equal({10, 120}, {CInt(Data().GetCentrale()("MaintenanceTime")), CInt(Data().GetCentrale()("BuzzerReactTime"))})
         End Using
     End Sub
+    <Fact>
+    Public Sub TimeTypedAndExitedWithoutLeavingTheBoxIsStoredClamped()
+        Using f As FormMain = NewConfiguration(True)
+            Find(Of TabControl)(f, "TabControlMain").SelectedTab = Find(Of TabPage)(f, "TabPageGeneralSettings")
+            Application.DoEvents()
+            Find(Of TextBox)(f, "BuzzerReactTime").Focus()
+            Find(Of TextBox)(f, "BuzzerReactTime").Text = "150"
+            Assert.True(CloseAsks(f, True))
+            Assert.Equal(120, CInt(Data().GetCentrale()("BuzzerReactTime")))
+        End Using
+    End Sub
     ''' <summary>Runs the Close of the toolbar (File > Exit if <paramref name="exitMenu"/>); tells whether it asked anything (the question is closed, i.e. cancelled).</summary>
     Private Shared Function CloseAsks(f As FormMain, Optional exitMenu As Boolean = False) As Boolean
         Return ClosingOthers(f, Sub()
