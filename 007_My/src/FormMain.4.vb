@@ -172,6 +172,10 @@ Partial Public Class FormMain
             setWorkingCU()
             NewConfig(CPU_TYPE)
             CurrentData.ImportOldConfig(myConfig, OldProfilePath)
+            ' The imported configuration is started on the pages, as OpenConfig does after its import.
+            StartConfig()
+            SetupMenus()
+            VerifyCPUPassword()
 
             ' These are the defaults for types the Select below does not match. PagesCanali is the
             ' divisor used for PreviousVer.

@@ -360,7 +360,7 @@ Public Class PanelJobTests
     End Sub
 
     <Fact>
-    Public Sub OpenFromSDShowsTheEventsWithTheirUsersAndZones()
+    Public Sub OpenFromSDShowsTheEventsWithTheirUsersAndZonesAndItsConfigurationOnThePages()
         Dim sd As String = Path.Combine(_profile, "sd")
         Using panel As New PanelStandIn("")
             Using f As New FormMain()
@@ -376,6 +376,8 @@ Public Class PanelJobTests
         Using f As New FormMain()
             Start(f, 1)
             Drive(Sub() MenuItem(f, "uxOpenFromSD").PerformClick(), Sub(w) ChooseFile(w, sd))
+            Assert.Equal("ACME", Find(f, "Company").Text)
+            Assert.False(MenuItem(f, "CPUPasswordToolStripLabel").Available)
         End Using
         ' No message box: the header's signature is the model's.
         Assert.DoesNotContain("MessageBoxForm", _windows)
