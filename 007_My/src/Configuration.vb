@@ -8,6 +8,8 @@ Friend Module Globali
 
   Public Versione As String = My.Application.Info.Version.ToString.Substring(2) 'Skip the first 2 digits...Cause I don't want the default MYSELF.
 
+  Public ConfigurationChanged As Boolean = False
+
   Public TIPO_CENTRALE As Integer = 0
 
   'Dimension defined into TEst_Mode

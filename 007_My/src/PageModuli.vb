@@ -497,6 +497,8 @@ theend:
             ' delete uses.
             CurrentData.DeleteModule(iMod + 4000)
             Call Me.CaricaAim()
+            ' Deleting a relay module also flags the configuration as changed.
+            Globali.ConfigurationChanged = True
             Call Me.CaricaRele()
             Call CurrentData.SistemaCanali()
 
@@ -727,6 +729,7 @@ theend:
             ' The delete removes the pair: imod is the 2000-range row and imod + 1000 is its
             ' 3000-range companion.
             CurrentData.DeleteModule(imod + 1000)
+            Globali.ConfigurationChanged = True
 
             Call CaricaMonitor()
             Call CurrentData.SistemaCanali()
