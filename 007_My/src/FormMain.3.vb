@@ -23,9 +23,11 @@ Partial Public Class FormMain
         ToolStripButtonClose.Visible = True
         SequenzaSendToCPUToolStripMenuItem.Visible = True
         SaveToolStripButton.Visible = True
+        ToolStripButtonDuplicate.Visible = True
         ToolStripButtonCompare.Visible = True
         ToolStripButtonSequenzaSendToCPU.Visible = True
         CompareToolStripMenuItem.Visible = True
+        DuplicateToolStripMenuItem.Visible = True
         SaveAsToolStripMenuItem.Visible = True
         uxChangeSerialPwd.Visible = True
 
@@ -279,9 +281,11 @@ Partial Public Class FormMain
         ToolStripButtonClose.Visible = False
         SequenzaSendToCPUToolStripMenuItem.Visible = False
         SaveToolStripButton.Visible = False
+        ToolStripButtonDuplicate.Visible = False
         ToolStripButtonCompare.Visible = False
         ToolStripButtonSequenzaSendToCPU.Visible = False
         CompareToolStripMenuItem.Visible = False
+        DuplicateToolStripMenuItem.Visible = False
         OpenToolStripButton.Visible = False
         ToolStripSeparator1.Visible = False
         SaveAsToolStripMenuItem.Visible = False
@@ -685,8 +689,9 @@ Partial Public Class FormMain
 
     End Sub
 
-    ' Windows' EndEdit writes a box's edited text to the row; Mono's does not, so the focused box,
-    ' not yet validated, is written before it when it shows other than its row.
+    ' Windows' EndEdit writes a box's edited text to the row; Mono's does not, so when the focused
+    ' box, not yet validated, shows other than its row, the focus moves to the tabs before it: leaving
+    ' validates the box, its clamps first, then its binding's write (Mono's Validate does nothing).
     Private Sub WriteFocusedBox()
         Dim focused As Control = ActiveControl
         Do While TypeOf focused Is ContainerControl
@@ -694,7 +699,7 @@ Partial Public Class FormMain
         Loop
         If TypeOf focused Is TextBox AndAlso focused.DataBindings.Count = 1 Then
             Dim b As Binding = focused.DataBindings(0)
-            If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
+            If focused.Text <> CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField).ToString Then TabControlMain.Select()
         End If
     End Sub
 
@@ -749,6 +754,7 @@ Partial Public Class FormMain
         ToolStripButtonCompare.Visible = False
         ToolStripButtonSequenzaSendToCPU.Visible = False
         CompareToolStripMenuItem.Visible = False
+        DuplicateToolStripMenuItem.Visible = False
         SaveAsToolStripMenuItem.Visible = False
         uxChangeSerialPwd.Visible = False
 
