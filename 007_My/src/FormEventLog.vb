@@ -194,9 +194,10 @@ Public Class FormEventLog
         End If
 
         'aggiungi un blank
+        ' The row goes into a copy in the view's order, as the other lists' blanks do, not into the
+        ' configuration's zones; its empty text means no zone filter.
+        dt = dt.DefaultView.ToTable()
         Dim autoRow As DataRow = dt.NewRow()
-        ' This row goes into the zone table itself, not a copy, and its empty text means no zone
-        ' filter.
         autoRow("IDZona") = 0
         autoRow("DescZona") = ""
         dt.Rows.InsertAt(autoRow, 0)

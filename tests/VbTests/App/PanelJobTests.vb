@@ -226,7 +226,6 @@ Public Class PanelJobTests
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App_Data", "Config.base"), cfg)
         Dim db As New DALRITRO.DbMgr.OleDbMgr("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cfg & ";")
         db.Write("update tab_Centrale set IDTipoCent = @n, Company = @s, Plant = @s", 4, "ACME", "North")
-        db.Write("insert into tab_Zone values (1, 1, @s)", "Zone 1")
         db.Write("insert into tab_Moduli values (1, 1, 2, @s, 1, NULL, 7)", "Loop 1")
         For i As Integer = 1 To 3
             db.Write("insert into tab_UtentiCentrale values (@n, @s, @s, @n)", i, "user" & i, i & i & i & i, i)
@@ -395,6 +394,8 @@ Public Class PanelJobTests
             Drive(Sub() MenuItem(f, "uxOpenFromSD").PerformClick(), Sub(w) ChooseFile(w, sd))
             Assert.Equal("ACME", Find(f, "Company").Text)
             Assert.False(MenuItem(f, "CPUPasswordToolStripLabel").Available)
+            ' The log's zone filter adds its blank row to a copy, not to the configuration's zones.
+            Assert.Empty(ConfigJobsTests.Data().DatasetConfig.Tables("tab_Zone").Select("IDZona = 0"))
         End Using
         ' No message box: the header's signature is the model's.
         Assert.DoesNotContain("MessageBoxForm", _windows)
