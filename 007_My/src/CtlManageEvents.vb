@@ -438,7 +438,7 @@ Public Class CtlManageEvents
         For k = 0 To dtEvents.Rows.Count - 1
             fr.ComboBoxVoting.Items.Add(k + 1)
         Next
-        fr.ComboBoxVoting.SelectedItem = _dvr("Voting").ToString()
+        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_dvr("Voting"), 0))
         fr.CheckBoxIsFaultAlarm.Checked = Nz(_dvr("FaultAsAlarm"), False)
         fr.ListViewSelectedEventsItemsCount = dtEvents.Rows.Count
 
@@ -462,7 +462,7 @@ Public Class CtlManageEvents
             fr.ComboBoxVoting.Items.Add(k + 1)
         Next
 
-        fr.ComboBoxVoting.SelectedItem = _dvr("Voting").ToString()
+        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_dvr("Voting"), 0))
         fr.CheckBoxIsFaultAlarm.Checked = Nz(_dvr("FaultAsAlarm"), False)
         fr.ListViewSelectedEventsItemsCount = dtEvents.Rows.Count
 
@@ -556,10 +556,10 @@ Public Class CtlManageEvents
 
         dgvEventsSensors.Update()
         LatchButton1.Enabled = True
-        ' Latching starts off and unlocked. It is forced on and locked when any event with code 2
-        ' to 4 comes from a channel with IDProf 1 or 11.
+        ' Latching starts off and unlocked. It is forced on and locked when any of this relay's own
+        ' events with code 2 to 4 comes from a channel with IDProf 1 or 11.
         LatchButton1.Latch = LatchState.LatchOff
-        For Each dr2 As DataRow In Globali.CurrentData.GetEvents(_drChan).Table.Rows
+        For Each dr2 As DataRowView In _dve
             Select Case dr2!CodEvento
                 Case 2, 3, 4
                     Select Case Globali.CurrentData.GetChannel(dr2!ModAddr, dr2!ChanAddr)!IDProf

@@ -383,7 +383,7 @@ Partial Class PageCanali
         '
         'Column6
         '
-        Me.Column6.DataPropertyName = "Redundant"
+        Me.Column6.DataPropertyName = "Ridondante"
         Me.Column6.FillWeight = 85.59486!
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"

@@ -370,7 +370,7 @@ Partial Class PageRelay
         '
         'Column6
         '
-        Me.Column6.DataPropertyName = "Redundant"
+        Me.Column6.DataPropertyName = "Ridondante"
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"
         Me.Column6.ReadOnly = True

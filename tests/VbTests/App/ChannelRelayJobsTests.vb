@@ -99,6 +99,91 @@ Public Class ChannelRelayJobsTests
     End Sub
 
     <Fact>
+    Public Sub AppliedSensorEventTypeLatchesOnlyARelayWithAnLflEventOfItsOwn()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            RelayOnAlarm2()
+            ' Relay 1001.3 is driven by LFL channel 1.2 on Alarm 2.
+            d.GetChannel(1, 2)("IDProf") = 1
+            d.AddEventChannel(d.GetChannel(1001, 3), d.GetChannel(1, 2), 2)
+            Dim events As Control = Find(Of CtlManageEvents)(ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2), "CtlManageEvents1")
+            Dim latch As LatchButton = Find(Of LatchButton)(events, "LatchButton1")
+            Dim apply = Sub(chan As Integer)
+                            f.SetCurrentChannel(1001, chan)
+                            Find(Of DataGridView)(events, "dgvEventsSensors").Rows(0).Selected = True
+                            ConfigJobsTests.Pick(Find(Of ComboBox)(events, "cmbEventTypeSensor"), 3)
+                            Find(Of Button)(events, "btnModifySensor").PerformClick()
+                        End Sub
+
+            apply(2)
+            Assert.False(CBool(d.GetChannel(1001, 2)("LatchingRelay")))
+            Assert.True(latch.Enabled)
+            apply(3)
+            Assert.True(CBool(d.GetChannel(1001, 3)("LatchingRelay")))
+            Assert.False(latch.Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>The Redundant column of the page's grid, on the row of the channel.</summary>
+    Private Shared Function RedundantShown(f As FormMain, tab As String, page As String, modAddr As Integer, chanAddr As Integer) As Object
+        Dim grid As DataGridView = Find(Of DataGridView)(ShowChannel(f, tab, page, modAddr, chanAddr), "dgvCanali")
+        Return grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(CType(r.DataBoundItem, DataRowView)("ModAddr")) = modAddr AndAlso CInt(CType(r.DataBoundItem, DataRowView)("Address")) = chanAddr).Cells("Column6").Value
+    End Function
+
+    <Fact>
+    Public Sub RedundantColumnShowsTheChannelsAndTheRelaysPartner()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            d.ApplyRedundancy(d.GetChannel(1, 4), d.GetChannel(1, 5))
+            d.ApplyRedundancy(d.GetChannel(1001, 2), d.GetChannel(1001, 3))
+            Assert.Equal("00105", RedundantShown(f, "TabPageCanaliIn", "PageCanali1", 1, 4))
+            Assert.Equal("100103", RedundantShown(f, "TabPageCanaliOut", "PageRelay1", 1001, 2))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Relay 1001.2, given its two events by <paramref name="drive"/>, votes 2 of them; its Voting
+    ''' radio (unchecked, as before the user's click) is clicked again: the dialog shows 2, and its OK
+    ''' keeps 2.
+    ''' </summary>
+    Private Shared Sub ReopenedVotingKeepsTheStoredCount(drive As Action(Of DataRow), radio As String)
+        Using f As FormMain = WithInputModule(False)
+            Dim relay As DataRow = ConfigJobsTests.Data().GetChannel(1001, 2)
+            drive(relay)
+            relay("Gestione") = "VOTING" : relay("Voting") = 2 : relay("FaultAsAlarm") = False
+            Dim voting As RadioButton = Find(Of RadioButton)(ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2), radio)
+            voting.Checked = False
+            Dim shown As Object = Nothing
+            ConfigJobsTests.WithDialog(Of VotingSettings)(f, AddressOf voting.PerformClick,
+                                                          Sub(dialog)
+                                                              shown = Find(Of ComboBox)(dialog, "ComboBoxVoting").SelectedItem
+                                                              Find(Of Button)(dialog, "OK_Button").PerformClick()
+                                                          End Sub)
+            Assert.Equal(2, shown)
+            Assert.Equal(2, CInt(relay("Voting")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedSensorVotingKeepsTheStoredCount()
+        ReopenedVotingKeepsTheStoredCount(Sub(relay)
+                                              Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+                                              d.GetChannel(1, 2)("IDProf") = 2
+                                              d.AddEventChannel(RelayOnAlarm2(), d.GetChannel(1, 2), 2)
+                                          End Sub, "rbVotingSensor")
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedModuleVotingKeepsTheStoredCount()
+        ReopenedVotingKeepsTheStoredCount(Sub(relay)
+                                              Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+                                              d.SetTipoRelay(relay, DALRITRO.GaldalorData.TipoRelayEnum.RelayDiModulo)
+                                              d.AddEventModule(relay, d.GetModule(1), 6)
+                                              d.AddEventModule(relay, d.GetModule(1001), 6)
+                                          End Sub, "rbVotingModule")
+    End Sub
+
+    <Fact>
     Public Sub ParkPersistenceHysteresisShowsAndStoresTheChannelsOwnValue()
         Using f As FormMain = WithInputModule(True)
             Dim chan As DataRow = ConfigJobsTests.Data().GetChannel(1, 1)

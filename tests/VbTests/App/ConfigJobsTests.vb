@@ -62,6 +62,11 @@ Public Class ConfigJobsTests
     ''' (which ends with its OK), every other window it opens is closed.
     ''' </summary>
     Friend Shared Sub ClickWithDialog(Of T As Form)(main As Form, button As Button, fill As Action(Of T))
+        Assert.True(WithDialog(Of T)(main, AddressOf button.PerformClick, fill), button.Name & " opened no " & GetType(T).Name)
+    End Sub
+
+    ''' <summary>As ClickWithDialog, for the dialog that <paramref name="action"/> opens; tells whether it opened.</summary>
+    Friend Shared Function WithDialog(Of T As Form)(main As Form, action As Action, fill As Action(Of T)) As Boolean
         Dim filled As Boolean = False
         Dim tm As New Timer With {.Interval = 200}
         AddHandler tm.Tick, Sub()
@@ -77,10 +82,10 @@ Public Class ConfigJobsTests
                                 Next
                             End Sub
         tm.Start()
-        button.PerformClick()
+        action()
         tm.Dispose()
-        Assert.True(filled, button.Name & " opened no " & GetType(T).Name)
-    End Sub
+        Return filled
+    End Function
 
     <Fact>
     Public Sub ZoneAndInputModuleAreAddedThroughTheirDialogsAndTheZoneDeletedWithItsModule()
