@@ -384,6 +384,7 @@ Partial Class PageCanali
         'Column6
         '
         Me.Column6.DataPropertyName = "Ridondante"
+        Me.Column6.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
         Me.Column6.FillWeight = 85.59486!
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"

@@ -371,6 +371,7 @@ Partial Class PageRelay
         'Column6
         '
         Me.Column6.DataPropertyName = "Ridondante"
+        Me.Column6.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
         resources.ApplyResources(Me.Column6, "Column6")
         Me.Column6.Name = "Column6"
         Me.Column6.ReadOnly = True
