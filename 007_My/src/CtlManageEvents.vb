@@ -475,11 +475,11 @@ Public Class CtlManageEvents
         ApplicaModificheARidondante()
     End Sub
     Private Sub rbOrSensor_CheckedChanged(sender As Object, e As EventArgs) Handles rbOrModule.CheckedChanged, rbOrSensor.CheckedChanged
-        If _loading OrElse _dvr Is Nothing OrElse Not rbOrSensor.Checked Then Return
+        If _loading OrElse _dvr Is Nothing OrElse Not CType(sender, RadioButton).Checked Then Return
         ' Switching to OR clears the voting count.
         _dvr("Gestione") = "OR"
         _dvr("Voting") = DBNull.Value
-        AggiornaVotingSensore()
+        If sender Is rbOrModule Then AggiornaVotingModulo() Else AggiornaVotingSensore()
         ApplicaModificheARidondante()
     End Sub
 

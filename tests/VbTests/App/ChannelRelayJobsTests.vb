@@ -184,6 +184,24 @@ Public Class ChannelRelayJobsTests
     End Sub
 
     <Fact>
+    Public Sub OrOnAModuleRelayShownAfterAVotingSensorRelayClearsItsCount()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            Dim sensor As DataRow = RelayOnAlarm2()
+            Dim relay As DataRow = d.GetChannel(1001, 3)
+            d.SetTipoRelay(relay, DALRITRO.GaldalorData.TipoRelayEnum.RelayDiModulo)
+            d.AddEventModule(relay, d.GetModule(1), 6)
+            For Each r As DataRow In {sensor, relay}
+                r("Gestione") = "VOTING" : r("Voting") = 1 : r("FaultAsAlarm") = False
+            Next
+            ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2)
+            Find(Of RadioButton)(ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 3), "rbOrModule").PerformClick()
+            Assert.Equal("OR", relay("Gestione"))
+            Assert.True(IsDBNull(relay("Voting")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ParkPersistenceHysteresisShowsAndStoresTheChannelsOwnValue()
         Using f As FormMain = WithInputModule(True)
             Dim chan As DataRow = ConfigJobsTests.Data().GetChannel(1, 1)
