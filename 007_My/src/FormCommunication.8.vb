@@ -719,9 +719,9 @@ Partial Public Class FormCommunication
             'In shared directory c'è Config.base, non making.mdf con i lookup aggiornato.. lo cancello e ricopio Config.base..
             File.Delete(unzippedFileName)
             ' File.Copy here does not overwrite, so the delete must come first. The file then
-            ' holds Config.base saved over with CurrentData, not with the imported _config.
+            ' holds Config.base saved over with the imported _config.
             File.Copy(Path.Combine(Configuration.GetApplicationVariable("APPDATAPATH_X"), "Config.base"), unzippedFileName)
-            CurrentData.SaveConfig(unzippedFileName, False)
+            _config.SaveConfig(unzippedFileName, False)
 
             ' A partial import still returns _config; only the success message is withheld.
             If _lettura_ok Then

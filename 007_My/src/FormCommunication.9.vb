@@ -165,7 +165,7 @@ Partial Public Class FormCommunication
             ' before SaveConfig writes over it.
             File.Delete(pathConfigDest)
             File.Copy(Path.Combine(Configuration.GetApplicationVariable("APPDATAPATH_X"), "Config.base"), pathConfigDest)
-            CurrentData.SaveConfig(pathConfigDest, False)
+            myGALDALORConfig.SaveConfig(pathConfigDest, False)
 
             If result Then
                 AddFeedbackText(FBStatus._HiOK, Me.Label34.Text, Me.Label2.Text)
@@ -336,7 +336,7 @@ Partial Public Class FormCommunication
             ' Config.base template, which SaveConfig then writes over.
             File.Delete(unzippedFileName)
             File.Copy(Path.Combine(Configuration.GetApplicationVariable("APPDATAPATH_X"), "Config.base"), unzippedFileName)
-            CurrentData.SaveConfig(unzippedFileName, False)
+            myGALDALORConfig.SaveConfig(unzippedFileName, False)
 
             If result Then
                 AddFeedbackText(FBStatus._HiOK, Me.Label34.Text, Me.Label2.Text)
@@ -473,7 +473,7 @@ Partial Public Class FormCommunication
 
             File.Delete(pathConfigDest)
             File.Copy(Path.Combine(Configuration.GetApplicationVariable("APPDATAPATH_X"), "Config.base"), pathConfigDest)
-            CurrentData.SaveConfig(pathConfigDest, False)
+            myGALDALORConfig.SaveConfig(pathConfigDest, False)
 
             If result Then
                 AddFeedbackText(FBStatus._HiOK, Me.Label34.Text, Me.Label2.Text)

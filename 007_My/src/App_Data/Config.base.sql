@@ -49,7 +49,10 @@ CREATE TABLE tab_Eventi (
 
 CREATE TABLE tab_UtentiCentrale (IDUtenteCent INT, Nome TEXT, Password TEXT, IDTipoUtente TINYINT);
 
+-- The event log viewer (FormEventLog.LeggiLog) adds its six display columns to the open
+-- configuration's log, and SaveConfig stores every column of it.
 CREATE TABLE tab_EventLog (
   IDCent INT, IDEvento INT, Data DATETIME, Evento TEXT, Valore TEXT, UM TEXT, CPU TINYINT,
   IDUtenteCent TINYINT, CodTipoEvt TINYINT, CodTipoDev TINYINT, IDZona TINYINT,
-  AddrMod TINYINT, AddrCh TINYINT, Loop TEXT);
+  AddrMod TINYINT, AddrCh TINYINT, Loop TEXT,
+  DescTipoDev TEXT, Channel TEXT, DescZona TEXT, DescCpu TEXT, DescUtente TEXT, DescEvt TEXT);

@@ -8,7 +8,8 @@ INSERT INTO lkp_Gas VALUES (1, 'Methane', 'CH4'), (2, 'Carbon monoxide', 'CO'),
 CREATE TABLE tab_Profiles (IDProf INT NOT NULL PRIMARY KEY, DescProf TEXT);
 INSERT INTO tab_Profiles VALUES (1, 'Explosive'), (2, 'Toxic'), (3, 'Oxygen');
 -- PageCanali offers a PARK panel's channels profiles 9, 10 and 11 alone, and the others the rest.
-INSERT INTO tab_Profiles VALUES (9, 'Park explosive'), (10, 'Park toxic'), (11, 'Park oxygen');
+-- Profile 11 is the Park LFL profile, as profile 1 is the others' (CtlManageEvents, CTLALLARMI).
+INSERT INTO tab_Profiles VALUES (9, 'Park oxygen'), (10, 'Park toxic'), (11, 'Park explosive');
 
 -- Detectors keep the fields of the older detector list, which ImporterVecchiaConfig reads by
 -- those names.
@@ -69,11 +70,11 @@ INSERT INTO tab_RivOfProf (IDProf, IDGas, IDRiv, FullScale, UM, UseInstantThr, U
   1, 0, 0, 3, 300, 3, 300, 300, 3, 0, 5, 15, 1, 60, 6, 1, 3, 0, 1, 0, 3, 0, 5, 0, 0, 600, 15, 1, 60, 15, 1, 60),
  (3, 3, 3, 25, '%Vol', 1, 0, 19.5, 18, 23.5, 0, 0, 0, 0, 0, 1, 0, 0,
   3, 0, 0, 0.3, 25, 0, 0, 25, 3, 0, 3, 0, 0, 0, 6, 1, 2, 0, 0.1, 1, 3, 0, 3, 0, 0, 600, 0, 0, 60, 0, 0, 60),
- (9, 1, 1, 100, '%LFL', 1, 1, 10, 20, 30, 10, 20, 30, 0, 0, 1, 1, 1,
+ (11, 1, 1, 100, '%LFL', 1, 1, 10, 20, 30, 10, 20, 30, 0, 0, 1, 1, 1,
   1, 0, 0, 1, 60, 1, 60, 100, 3, 0, 5, 15, 1, 60, 6, 60, 5, 0, 1, 0, 3, 0, 5, 0, 0, 600, 15, 1, 60, 15, 1, 60),
  (10, 2, 2, 300, 'ppm', 1, 1, 30, 60, 150, 25, 50, 100, 0, 0, 1, 0, 0,
   1, 0, 0, 3, 300, 3, 300, 300, 3, 0, 5, 15, 1, 60, 6, 1, 3, 0, 1, 0, 3, 0, 5, 0, 0, 600, 15, 1, 60, 15, 1, 60),
- (11, 3, 3, 25, '%Vol', 1, 0, 19.5, 18, 23.5, 0, 0, 0, 0, 0, 1, 0, 0,
+ (9, 3, 3, 25, '%Vol', 1, 0, 19.5, 18, 23.5, 0, 0, 0, 0, 0, 1, 0, 0,
   3, 0, 0, 0.3, 25, 0, 0, 25, 3, 0, 3, 0, 0, 0, 6, 1, 2, 0, 0.1, 1, 3, 0, 3, 0, 0, 600, 0, 0, 60, 0, 0, 60),
 -- PageCanali's Remote acknowledge (a thermal module's inputs 5 and 6) selects profile 3, gas 4,
 -- full scale 100 and detector 268.

@@ -169,8 +169,8 @@ Public Class ConfigJobsTests
     Public Sub RelayModuleAndRemoteMonitorAreAddedThroughTheirDialogs(park As Boolean)
         Using f As FormMain = NewConfiguration(park)
             Dim relays As Integer = Data().GetRelayModules().Count
-            ' The second monitor at 6 is refused: its address is in use.
-            For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}, New Integer() {1, 6}}
+            ' The second monitor at 6 is refused: its address is in use; so is one at the relay module's 5.
+            For Each b As Integer() In {New Integer() {0, 5}, New Integer() {1, 6}, New Integer() {1, 6}, New Integer() {1, 5}}
                 Dim button As Button = Shown(Find(Of Button)(f, {"AddRelay", "AddMonitor"}(b(0))))
                 ClickWithDialog(Of AddModule)(f, button,
                                               Sub(d)

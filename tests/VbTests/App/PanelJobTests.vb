@@ -265,6 +265,36 @@ Public Class PanelJobTests
     End Sub
 
     <Fact>
+    Public Sub EventLogReadWithAConfigurationOpenLeavesItsEditToBeSavedInItsFile()
+        Dim cfg As String = Config(), sent As String = Path.Combine(_profile, "12.bin")
+        Using panel As New PanelStandIn("")
+            Using f As New FormMain()
+                Start(f, panel.Port)
+                f.OpenConfig(cfg)
+                Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
+            End Using
+            File.Copy(Path.Combine(panel.Dir, "files", "12.bin"), sent)
+        End Using
+        Using panel As New PanelStandIn("", Sub(d)
+                                                File.Copy(sent, Path.Combine(d, "files", "12.bin"))
+                                                File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), EventLog(2))
+                                            End Sub), f As New FormMain()
+            Start(f, panel.Port)
+            f.OpenConfig(cfg)
+            ConfigJobsTests.Data().InsertZone(2, "Zone 2")
+            Drive(Sub() MenuItem(f, "LoadEventLogToolStripMenuItem").PerformClick())
+            Assert.Equal(2, _logRows.Length)
+            Assert.True(ConfigJobsTests.Data().ConfigurationChanged)
+            MenuItem(f, "SaveToolStripMenuItem").PerformClick()
+            File.Delete(_logFile)
+        End Using
+        Dim back As New DALRITRO.DbMgr.OleDbMgr("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cfg & ";")
+        Assert.Equal("ACME", back.ReadScalar("select Company from tab_Centrale"))
+        Assert.Equal("Zone 2", back.ReadScalar("select DescZona from tab_Zone where IDZona = 2"))
+        back.Connection.Close()
+    End Sub
+
+    <Fact>
     Public Sub ChangedSerialPasswordIsThePanels()
         Using panel As New PanelStandIn(""), f As New FormMain()
             Start(f, panel.Port, True)

@@ -305,9 +305,11 @@ Public Class UserJobsTests
                         Assert.True(f.isLoggedIn)
                         Assert.False(MenuItem(f, "UserManagerToolStripButton").Enabled)
                         Assert.Equal(u = "tom", MenuItem(f, "NewToolStripButton").Enabled)
+                        Assert.Equal(u = "tom", MenuItem(f, "ToolStripButtonDuplicate").Enabled)
                         ' The same rights on the items inside the User and File menus.
                         Assert.False(CType(MenuItem(f, "LoginToolStripMenuItem"), ToolStripMenuItem).DropDownItems("UserManagerToolStripMenuItem").Enabled)
                         Assert.Equal(u = "tom", CType(MenuItem(f, "FileToolStripMenuItem"), ToolStripMenuItem).DropDownItems("NewToolStripMenuItem").Enabled)
+                        Assert.Equal(u = "tom", CType(MenuItem(f, "FileToolStripMenuItem"), ToolStripMenuItem).DropDownItems("DuplicateToolStripMenuItem").Enabled)
                     Next
                 End Sub, Path.Combine(UserFolder, "Users.xml"), Path.Combine(UserFolder, "newuserperm.xml"))
         End Using
