@@ -225,7 +225,9 @@ Public Class PanelJobTests
         Directory.CreateDirectory(_profile)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "App_Data", "Config.base"), cfg)
         Dim db As New DALRITRO.DbMgr.OleDbMgr("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cfg & ";")
-        db.Write("update tab_Centrale set IDTipoCent = @n, Company = @s, Plant = @s", 4, "ACME", "North")
+        ' Config.base's panel row is the one the program last wrote there, if any.
+        db.Write("delete from tab_Centrale")
+        db.Write("insert into tab_Centrale (IDCent, IDTipoCent, Company, Plant) values (1, @n, @s, @s)", 4, "ACME", "North")
         db.Write("insert into tab_Moduli values (1, 1, 2, @s, 1, NULL, 7)", "Loop 1")
         For i As Integer = 1 To 3
             db.Write("insert into tab_UtentiCentrale values (@n, @s, @s, @n)", i, "user" & i, i & i & i & i, i)
