@@ -146,6 +146,8 @@ Public Class AddModule
         ' A remote monitor is stored at its address + 2000 (and + 3000), so that address is checked
         ' too: the panel's module file gives it the typed address, beside the other modules'.
         Dim offset As Integer = IIf(_remote_monitor, 2000, 0)
+        Dim taken = Function(address As Integer) CurrentData.IsModuleAddressTaken(address, _initialModAddr) OrElse
+                        (offset <> 0 AndAlso CurrentData.IsModuleAddressTaken(address + offset, _initialModAddr))
         ' Se non c'è modifica esce subito
         If Not IsNumeric(ComboBoxAddress.Text) OrElse CurrentAddress = CInt(ComboBoxAddress.Text) + offset Then
             Return
@@ -154,14 +156,14 @@ Public Class AddModule
         ' Every address in the block must be free. Example: address 10 with 3 modules checks 10,
         ' 11 and 12.
         For i As Integer = CInt(ComboBoxAddress.Text) To CInt(ComboBoxAddress.Text) + CInt(ComboBoxNSensors.SelectedItem) - 1 Step 1
-            If CurrentData.IsModuleAddressTaken(i, _initialModAddr) OrElse CurrentData.IsModuleAddressTaken(i + offset, _initialModAddr) Then
+            If taken(i) Then
                 lblWarning.Visible = True
                 lblWarning.Text = Label10.Text
                 Exit Sub
             End If
         Next
 
-        If CurrentData.IsModuleAddressTaken(CInt(ComboBoxAddress.Text), _initialModAddr) OrElse CurrentData.IsModuleAddressTaken(CInt(ComboBoxAddress.Text) + offset, _initialModAddr) Then
+        If taken(CInt(ComboBoxAddress.Text)) Then
             lblWarning.Visible = True
             lblWarning.Text = Label10.Text
             Exit Sub
