@@ -31,7 +31,10 @@ Public Class CtlAllarmiPark
                 ' A previous channel may have removed the tabs. Average goes back at position 0,
                 ' and instant goes after it.
                 If (tcAllarmi.TabPages.IndexOf(Me.tpSoglieAve) < 0) Then
+                    ' Mono keeps the selected index, not the page, when a tab is inserted before it.
+                    Dim shown As TabPage = tcAllarmi.SelectedTab
                     tcAllarmi.TabPages.Insert(0, Me.tpSoglieAve)
+                    If shown IsNot Nothing Then tcAllarmi.SelectedTab = shown
                 End If
                 If (tcAllarmi.TabPages.IndexOf(Me.tpInst) < 0) Then
                     tcAllarmi.TabPages.Add(Me.tpInst)
@@ -151,6 +154,9 @@ Public Class CtlAllarmiPark
                 ' Each tab is removed when its threshold set is not in use for this channel.
                 If Not Globali.Nz(_Channel("UseAveThr"), False) Then
                     If tcAllarmi.TabPages.IndexOf(Me.tpSoglieAve) >= 0 Then
+                        ' Mono shows no page when the selected tab is removed, so the instant tab
+                        ' is selected first.
+                        tcAllarmi.SelectedTab = Me.tpInst
                         tcAllarmi.TabPages.Remove(Me.tpSoglieAve)
                     End If
                 End If

@@ -379,7 +379,9 @@ Err_:
         _loading = True
         ComboBoxZones.ValueMember = "IDZona"
         ComboBoxZones.DisplayMember = "DescZona"
-        ComboBoxZones.DataSource = CurrentData.GetZones
+        ' Under Mono a combo on a view of the data set loses its selection, with no event, each
+        ' time the data set accepts its changes (SaveConfig); a copy of the rows keeps it.
+        ComboBoxZones.DataSource = CurrentData.GetZones.ToTable()
         _loading = False
     End Sub
 

@@ -215,6 +215,25 @@ Public Class ChannelRelayJobsTests
     End Sub
 
     <Fact>
+    Public Sub ChannelDescriptionEditedAfterASaveIsStoredWithTheChannelsZone()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".cfg")
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            d.InsertZone(2, "Boiler room")
+            Dim chan As DataRow = d.GetChannel(1, 1)
+            chan("IDProf") = 2 : chan("IDGas") = 2 : chan("FullScale") = 300 : chan("IDRiv") = 2 : chan("IDZona") = 2
+            Dim page As Control = ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1)
+            d.SaveConfig(file)
+            Dim description As ComboBox = Find(Of ComboBox)(page, "ComboBoxChannelDescription")
+            description.Text = "Door"
+            page.GetType().GetMethod("ComboBoxChannelDescription_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {description, EventArgs.Empty})
+            Assert.Equal("Door", chan("DescChan"))
+            Assert.Equal(2, CInt(chan("IDZona")))
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
     Public Sub NewDetectorDialogOpensWithSaveDisabled()
         Using f As FormMain = WithInputModule(False)
             Find(Of Button)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1), "btnNewDet").PerformClick()
