@@ -67,7 +67,8 @@ namespace Encryption {
                 MemoryStream memoryStream = new MemoryStream(encryptedBytes);
                 CryptoStream cryptostream = new CryptoStream(memoryStream, decryptor, CryptoStreamMode.Read);
                 byte[] originalBytes = new byte[encryptedBytes.Length];
-                int read = cryptostream.Read(originalBytes, 0, originalBytes.Length);
+                int read = 0, n;
+                while ((n = cryptostream.Read(originalBytes, read, originalBytes.Length - read)) > 0) read += n;
                 memoryStream.Close();
                 cryptostream.Close();
                 string InputTextDecrypted = Encoding.Unicode.GetString(originalBytes, 0, read);
