@@ -59,6 +59,11 @@ Public Class Encryption
             Dim PlainText As Byte() = New Byte(EncryptedData.Length - 1) {}
 
             Dim DecryptedCount As Integer = cryptoStream.Read(PlainText, 0, PlainText.Length)
+            Dim n As Integer = DecryptedCount
+            While n > 0
+                n = cryptoStream.Read(PlainText, DecryptedCount, PlainText.Length - DecryptedCount)
+                DecryptedCount += n
+            End While
 
             memoryStream.Close()
             cryptoStream.Close()
