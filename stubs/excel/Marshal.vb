@@ -1,4 +1,4 @@
-' Stand-in for the one COM-runtime member ExportToExcel calls, compiled into 006 off Windows only
+' Stand-in for the one COM-runtime member ExportToExcel calls, compiled into DALRITROGaldalorData off Windows only
 ' (like stubs/oledb into DALRITRO: the compiler takes this source type over mscorlib's). There is
 ' no COM here, so the Excel stand-in's objects are plain managed objects, which Mono's
 ' Marshal.ReleaseComObject refuses ("Value must be a Com object"). Releasing such an object leaves

@@ -13,10 +13,10 @@ Public Class GaldalorDataTests
     _dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
     Directory.CreateDirectory(_dir)
     Dim src As String = AppDomain.CurrentDomain.BaseDirectory
-    Do Until Directory.Exists(Path.Combine(src, "007_My"))
+    Do Until File.Exists(Path.Combine(src, "App", "App.vbproj"))
       src = Path.GetDirectoryName(src.TrimEnd(Path.DirectorySeparatorChar))
     Loop
-    For Each sql As String In Directory.GetFiles(Path.Combine(src, "007_My", "src", "App_Data"), "*.sql")
+    For Each sql As String In Directory.GetFiles(Path.Combine(src, "App", "App_Data"), "*.sql")
       Dim p As New Process With {.StartInfo = New ProcessStartInfo("sqlite3", """" & Path.Combine(_dir, Path.GetFileNameWithoutExtension(sql)) & """") With {.UseShellExecute = False, .RedirectStandardInput = True}}
       p.Start()
       p.StandardInput.Write(File.ReadAllText(sql))
