@@ -1,11 +1,11 @@
 ''' <summary>
-''' The dialogs and overviews of the second form-resources issue open from their .resx files:
+''' The dialogs and overviews open from their .resx files:
 ''' each is created as the program creates it, once the administrator has logged in and chosen a
 ''' panel model, and every control it lays out is sized, inside its parent and, where it shows
 ''' text, labelled.
 ''' </summary>
 <Collection("App start")>
-Public Class FormResources2Tests
+Public Class DialogResourcesTests
     Implements IClassFixture(Of ProgramWithPanelModel)
 
     Public Shared Function Screens() As IEnumerable(Of Object())

@@ -8,8 +8,8 @@ Imports System.Linq
 ''' with the calls the program makes.
 ''' </summary>
 <Collection("App start")>
-Public Class FormResources1Tests
-    Implements IClassFixture(Of FormResources1Tests.WorkingMain)
+Public Class ConfigPageResourcesTests
+    Implements IClassFixture(Of ConfigPageResourcesTests.WorkingMain)
 
     ''' <summary>FormMain past its login and panel choice, as a user leaves it.</summary>
     Public Class WorkingMain
