@@ -115,16 +115,16 @@ class CRC_CCITT
     {
         get
         {
-            int nWholebytes = _width;
+            int widthBits = _width;
 
             uint tempcrc = _crc;
 
-            for (int i = 0; i < nWholebytes / 8; i++)
+            for (int i = 0; i < widthBits / 8; i++)
             {
                 tempcrc = OneByte(tempcrc, 0x00, 8);
             }
 
-            int nRestbits = (int)nWholebytes % 8;
+            int nRestbits = widthBits % 8;
 
             if (nRestbits != 0)
             {

@@ -8,10 +8,10 @@ namespace Encryption {
             RijndaelManaged myRijndael = new RijndaelManaged();
             FileStream fsInput = new FileStream(FileLocation, FileMode.Open, FileAccess.Read);
             FileStream fsEncrypted = new FileStream(FileDestination, FileMode.Create, FileAccess.Write);
-            byte[] key = Encoding.ASCII.GetBytes(Password.Length.ToString());
-            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, key);
-            ICryptoTransform desencrypt = myRijndael.CreateEncryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
-            CryptoStream cryptostream = new CryptoStream(fsEncrypted, desencrypt, CryptoStreamMode.Write);
+            byte[] salt = Encoding.ASCII.GetBytes(Password.Length.ToString());
+            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, salt);
+            ICryptoTransform encryptor = myRijndael.CreateEncryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
+            CryptoStream cryptostream = new CryptoStream(fsEncrypted, encryptor, CryptoStreamMode.Write);
             int data;
             while ((data = fsInput.ReadByte()) != -1) {
                 cryptostream.WriteByte((byte)data);
@@ -26,10 +26,10 @@ namespace Encryption {
             RijndaelManaged myRijndael = new RijndaelManaged();
             FileStream fsInput = new FileStream(FileLocation, FileMode.Open, FileAccess.Read);
             FileStream fsDecrypted = new FileStream(FileDestination, FileMode.Create, FileAccess.Write);
-            byte[] key = Encoding.ASCII.GetBytes(Password.Length.ToString());
-            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, key);
-            ICryptoTransform desencrypt = myRijndael.CreateDecryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
-            CryptoStream cryptostream = new CryptoStream(fsInput, desencrypt, CryptoStreamMode.Read);
+            byte[] salt = Encoding.ASCII.GetBytes(Password.Length.ToString());
+            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, salt);
+            ICryptoTransform decryptor = myRijndael.CreateDecryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
+            CryptoStream cryptostream = new CryptoStream(fsInput, decryptor, CryptoStreamMode.Read);
             int data;
             while ((data = cryptostream.ReadByte()) != -1) {
                 fsDecrypted.WriteByte((byte)data);
@@ -43,8 +43,8 @@ namespace Encryption {
         public static string EncryptString(string InputText, string Password) {
             RijndaelManaged myRijndael = new RijndaelManaged();
             byte[] originalBytes = Encoding.Unicode.GetBytes(InputText);
-            byte[] key = Encoding.ASCII.GetBytes(Password.Length.ToString());
-            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, key);
+            byte[] salt = Encoding.ASCII.GetBytes(Password.Length.ToString());
+            PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, salt);
             ICryptoTransform encryptor = myRijndael.CreateEncryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
             MemoryStream memoryStream = new MemoryStream();
             CryptoStream cryptostream = new CryptoStream(memoryStream, encryptor, CryptoStreamMode.Write);
@@ -61,8 +61,8 @@ namespace Encryption {
             RijndaelManaged myRijndael = new RijndaelManaged();
             try {
                 byte[] encryptedBytes = System.Convert.FromBase64String(InputText);
-                byte[] key = Encoding.ASCII.GetBytes(Password.Length.ToString());
-                PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, key);
+                byte[] salt = Encoding.ASCII.GetBytes(Password.Length.ToString());
+                PasswordDeriveBytes secretKey = new PasswordDeriveBytes(Password, salt);
                 ICryptoTransform decryptor = myRijndael.CreateDecryptor(secretKey.GetBytes(32), secretKey.GetBytes(16));
                 MemoryStream memoryStream = new MemoryStream(encryptedBytes);
                 CryptoStream cryptostream = new CryptoStream(memoryStream, decryptor, CryptoStreamMode.Read);
@@ -80,9 +80,9 @@ namespace Encryption {
 
         public static StringReader DecryptFile(string FileLocation, string Password) {
             StreamReader reader = File.OpenText(FileLocation);
-            string InputCryptedText = DecryptString(reader.ReadToEnd(), Password);
+            string decryptedText = DecryptString(reader.ReadToEnd(), Password);
             reader.Close();
-            StringReader inputStringReader = new StringReader(InputCryptedText);
+            StringReader inputStringReader = new StringReader(decryptedText);
             return inputStringReader;
         }
     }
