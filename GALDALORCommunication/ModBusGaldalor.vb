@@ -231,13 +231,13 @@ Public Class ModBusGaldalor
         Dim sw As New StreamWriter(ms)
         sw.Write(data)
 
-        Dim _data(23) As Byte
-        ms.Read(_data, 0, ms.Length)
+        Dim packet(23) As Byte
+        ms.Read(packet, 0, ms.Length)
 
         sw.Close()
         ms.Close()
 
-        Return _data
+        Return packet
     End Function
 
     Public Sub SelectSensor(ByVal moduleAddress As Integer, ByVal channelAddress As Integer)
@@ -338,7 +338,7 @@ Public Class ModBusGaldalor
         _mb.WriteMultipleRegisters(_slaveAddr, 19, New UInt16() {high, low})
     End Sub
 
-    Public Sub ChangeValuesTooDiffAcEmerkStatus(ByVal status As Integer)
+    Public Sub ChangeValuesTooDiffAckEmerStatus(ByVal status As Integer)
         _mb.WriteSingleRegister(_slaveAddr, 21, status)
     End Sub
 
@@ -420,7 +420,7 @@ Public Class ModBusGaldalor
         End If
     End Sub
 
-    Public Sub ChangeModuleAckOfflinetStatus(ByVal status As ModBusGaldalor.AcknowledgeStatus, ByVal moduleType As ModuleType)
+    Public Sub ChangeModuleAckOfflineStatus(ByVal status As ModBusGaldalor.AcknowledgeStatus, ByVal moduleType As ModuleType)
         If moduleType = moduleType.AimModule OrElse moduleType = moduleType.LoopModule Then
             _mb.WriteSingleRegister(_slaveAddr, 204, status)
         Else

@@ -54,7 +54,7 @@ Public Class Scaffhold
         End If
     End Function
 
-    Public Shared Sub AllTextBoxChaseUpper(base As Control, Optional eccezioni As List(Of Control) = Nothing)
+    Public Shared Sub AllTextBoxCaseUpper(base As Control, Optional eccezioni As List(Of Control) = Nothing)
         For Each c As Control In base.Controls
             If TypeOf (c) Is TextBox Then
                 Dim skip As Boolean = False
@@ -70,7 +70,7 @@ Public Class Scaffhold
                     CType(c, TextBox).CharacterCasing = CharacterCasing.Upper
                 End If
             Else
-                If c.Controls.Count > 0 Then AllTextBoxChaseUpper(c, eccezioni)
+                If c.Controls.Count > 0 Then AllTextBoxCaseUpper(c, eccezioni)
             End If
         Next
     End Sub

@@ -217,12 +217,12 @@ Public Class SqLiteDbMgr
         Dim trovatoSeparatore As Boolean = False
         Dim sb As New System.Text.StringBuilder
         For i As Integer = value.Length - 1 To 0 Step -1
-            Dim stmp As String = value.Substring(i, 1)
-            If IsNumeric(stmp) Then
-                sb.Insert(0, stmp)
+            Dim currChar As String = value.Substring(i, 1)
+            If IsNumeric(currChar) Then
+                sb.Insert(0, currChar)
             Else
-                If stmp = "-" And i = 0 Then
-                    sb.Insert(0, stmp)
+                If currChar = "-" And i = 0 Then
+                    sb.Insert(0, currChar)
                 Else
                     If Not trovatoSeparatore Then
                         sb.Insert(0, separatore)

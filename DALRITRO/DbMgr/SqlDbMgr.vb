@@ -298,7 +298,7 @@ Public Class SqlDbMgr
             cmd.Transaction = _trans
         End If
 
-        Dim lastId = cmd.ExecuteNonQuery()
+        Dim rowsAffected = cmd.ExecuteNonQuery()
         If _trans Is Nothing Then
             If _raiseEvents Then
                 RaiseEvent DataModified()
@@ -309,7 +309,7 @@ Public Class SqlDbMgr
             conn.Close()
         End If
 
-        Return lastId
+        Return rowsAffected
 
     End Function
 
@@ -331,7 +331,7 @@ Public Class SqlDbMgr
 
         Dim cmd = BuildCommand(sql, params)
 
-        Dim lastId = cmd.ExecuteNonQuery()
+        Dim rowsAffected = cmd.ExecuteNonQuery()
         If _trans Is Nothing Then
             If _raiseEvents Then
                 RaiseEvent DataModified()
@@ -342,7 +342,7 @@ Public Class SqlDbMgr
             cmd.Connection.Close()
         End If
 
-        Return lastId
+        Return rowsAffected
 
     End Function
 
@@ -357,7 +357,7 @@ Public Class SqlDbMgr
         End If
         If System.Web.HttpContext.Current IsNot Nothing AndAlso
            System.Web.HttpContext.Current.Session("User") IsNot Nothing Then
-            userName = CType(System.Web.HttpContext.Current.Session("User"), Object)("UserName").ToString
+            userName = System.Web.HttpContext.Current.Session("User")("UserName").ToString
         End If
 
         Dim conn = GetConnection()

@@ -25,16 +25,16 @@ Public Class Logger
 
     Public Sub Log(type As LogType, msg As String, Optional user As String = "", Optional procedura As String = "")
         If _logSuDb Then
-            Dim typ As String = ""
+            Dim testo As String = ""
             Select Case type
                 Case LogType.LTError
-                    typ = "ERR*  " & msg
+                    testo = "ERR*  " & msg
                 Case LogType.LTInfo
-                    typ = "      " & msg
+                    testo = "      " & msg
                 Case LogType.LTWarning
-                    typ = "WARN  " & msg
+                    testo = "WARN  " & msg
             End Select
-            _dbm.Write("insert into tab_Log(Data, Username, Procedura, Testo) values(@d, @s, @s, @s)", Now, user, procedura, typ)
+            _dbm.Write("insert into tab_Log(Data, Username, Procedura, Testo) values(@d, @s, @s, @s)", Now, user, procedura, testo)
         End If
 
         If _logSuEventLog Then

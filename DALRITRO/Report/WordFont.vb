@@ -10,6 +10,6 @@ Namespace Report
 		''' Underline is an Integer, unlike the Boolean style flags beside it.
 		''' </summary>
 		Public Underline As Integer
-		Public StrikeThroug As Boolean
+		Public StrikeThrough As Boolean
 	End Structure
 End Namespace
