@@ -568,9 +568,9 @@ Public Class GaldalorData
     Dim res As New List(Of Integer)
     Dim kinetis As Boolean = Me.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & Me.IDTipoCent)(0)("Kinetis")
     ' Kinetis panels have zone addresses 1 to 40; all other panels have 1 to 99.
-    Dim addresses As Integer = IIf(kinetis, 40, 99)
+    Dim maxAddress As Integer = IIf(kinetis, 40, 99)
 
-    For i As Integer = 1 To addresses
+    For i As Integer = 1 To maxAddress
       res.Add(i)
     Next
 
@@ -1694,44 +1694,44 @@ Public Class GaldalorData
     Dim frm As New FormProgressbar
     Dim tempPath As String = IO.Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName)).FullName
     File.WriteAllBytes(tempPath & "\xlsexport.xls", My.Resources.xlsexport)
-    Dim xlsApp, xlsCentrale, xlsNewFile
+    Dim xlsApp, xlsSheet, xlsNewFile
     xlsApp = CreateObject("Excel.Application")
     xlsNewFile = xlsApp.Workbooks.Open(fileName:=tempPath & "\xlsexport.xls")
 
     ' tab 1
-    xlsCentrale = xlsNewFile.Worksheets("System Information")
-    xlsCentrale.Cells(1, 1).Value = RecordCentrale(Me._IDTipoCent)("DescTipoCent").ToString
+    xlsSheet = xlsNewFile.Worksheets("System Information")
+    xlsSheet.Cells(1, 1).Value = RecordCentrale(Me._IDTipoCent)("DescTipoCent").ToString
     Dim dataCentrale As DataRowView = GetCentrale()
-    xlsCentrale.Cells(2, 2).Value = dataCentrale("Distributor").ToString
-    xlsCentrale.Cells(3, 2).Value = dataCentrale("ContactDetails").ToString
-    xlsCentrale.Cells(4, 2).Value = dataCentrale("PanelType").ToString
-    xlsCentrale.Cells(5, 2).Value = dataCentrale("SN").ToString
-    xlsCentrale.Cells(2, 4).Value = dataCentrale("Company").ToString
-    xlsCentrale.Cells(3, 4).Value = dataCentrale("Plant").ToString
-    xlsCentrale.Cells(4, 4).Value = dataCentrale("PlantContactDetails").ToString
-    xlsCentrale.Cells(5, 4).Value = dataCentrale("Resp").ToString
-    xlsCentrale.Cells(6, 4).Value = dataCentrale("RespContactDetails").ToString
-    xlsCentrale.Cells(9, 2).Value = dataCentrale("WarmupTime").ToString
-    xlsCentrale.Cells(10, 2).Value = dataCentrale("MaintenanceTime").ToString
-    xlsCentrale.Cells(11, 2).Value = dataCentrale("BuzzerReactTime").ToString
+    xlsSheet.Cells(2, 2).Value = dataCentrale("Distributor").ToString
+    xlsSheet.Cells(3, 2).Value = dataCentrale("ContactDetails").ToString
+    xlsSheet.Cells(4, 2).Value = dataCentrale("PanelType").ToString
+    xlsSheet.Cells(5, 2).Value = dataCentrale("SN").ToString
+    xlsSheet.Cells(2, 4).Value = dataCentrale("Company").ToString
+    xlsSheet.Cells(3, 4).Value = dataCentrale("Plant").ToString
+    xlsSheet.Cells(4, 4).Value = dataCentrale("PlantContactDetails").ToString
+    xlsSheet.Cells(5, 4).Value = dataCentrale("Resp").ToString
+    xlsSheet.Cells(6, 4).Value = dataCentrale("RespContactDetails").ToString
+    xlsSheet.Cells(9, 2).Value = dataCentrale("WarmupTime").ToString
+    xlsSheet.Cells(10, 2).Value = dataCentrale("MaintenanceTime").ToString
+    xlsSheet.Cells(11, 2).Value = dataCentrale("BuzzerReactTime").ToString
 
-    xlsCentrale.Cells(12, 2).Value = Nz(ConfigLookup("DescTipoBusit", "lkp_TipiBus", "IDTipoBus = " & Nz(dataCentrale("IDTipoBus"), 0)), "")
+    xlsSheet.Cells(12, 2).Value = Nz(ConfigLookup("DescTipoBusit", "lkp_TipiBus", "IDTipoBus = " & Nz(dataCentrale("IDTipoBus"), 0)), "")
     frm.Show()
     ' tab 2
-    xlsCentrale = xlsNewFile.Worksheets("Zones")
+    xlsSheet = xlsNewFile.Worksheets("Zones")
     Dim dataZona As DataView = GetZones()
     frm.Text = "Saving Zones"
     frm.pgbConf.Maximum = dataZona.Count
     Dim c As Integer = 4
     For Each rowZona As DataRowView In dataZona
-      xlsCentrale.Cells(c, 1).Value = rowZona("IDZona").ToString
-      xlsCentrale.Cells(c, 2).Value = rowZona("DescZona").ToString
+      xlsSheet.Cells(c, 1).Value = rowZona("IDZona").ToString
+      xlsSheet.Cells(c, 2).Value = rowZona("DescZona").ToString
       c += 1
       frm.pgbConf.Increment(1)
     Next
 
     ' tab 3
-    xlsCentrale = xlsNewFile.Worksheets("Modules")
+    xlsSheet = xlsNewFile.Worksheets("Modules")
     Dim dataModInput As DataView = GetInputModules()
     frm.Text = "Saving Input Modules"
     frm.pgbConf.Value = 0
@@ -1739,13 +1739,13 @@ Public Class GaldalorData
     c = 4
 
     For Each rowMod As DataRowView In dataModInput
-      xlsCentrale.Cells(c, 1).Value = GetModuleType(rowMod("Address"))("DescTipoMod").ToString
-      xlsCentrale.Cells(c, 2).Value = rowMod("SN").ToString
-      xlsCentrale.Cells(c, 3).Value = rowMod("IDZona").ToString
-      xlsCentrale.Cells(c, 4).Value = rowMod("DescMod").ToString
-      xlsCentrale.Cells(c, 5).Value = rowMod("Address").ToString
-      xlsCentrale.Cells(c, 6).Value = rowMod("Loop").ToString
-      xlsCentrale.Cells(c, 7).Value = rowMod("OtherInfo").ToString
+      xlsSheet.Cells(c, 1).Value = GetModuleType(rowMod("Address"))("DescTipoMod").ToString
+      xlsSheet.Cells(c, 2).Value = rowMod("SN").ToString
+      xlsSheet.Cells(c, 3).Value = rowMod("IDZona").ToString
+      xlsSheet.Cells(c, 4).Value = rowMod("DescMod").ToString
+      xlsSheet.Cells(c, 5).Value = rowMod("Address").ToString
+      xlsSheet.Cells(c, 6).Value = rowMod("Loop").ToString
+      xlsSheet.Cells(c, 7).Value = rowMod("OtherInfo").ToString
       c += 1
       frm.pgbConf.Increment(1)
     Next
@@ -1756,19 +1756,19 @@ Public Class GaldalorData
     frm.pgbConf.Value = 0
     frm.pgbConf.Maximum = dataModOutput.Count
     For Each rowMod As DataRowView In dataModOutput
-      xlsCentrale.Cells(c, 1).Value = GetModuleType(rowMod("Address"))("DescTipoMod").ToString
-      xlsCentrale.Cells(c, 2).Value = rowMod("SN").ToString
-      xlsCentrale.Cells(c, 3).Value = rowMod("IDZona").ToString
-      xlsCentrale.Cells(c, 4).Value = rowMod("DescMod").ToString
-      xlsCentrale.Cells(c, 5).Value = rowMod("Address").ToString
-      xlsCentrale.Cells(c, 6).Value = rowMod("Loop").ToString
-      xlsCentrale.Cells(c, 7).Value = rowMod("OtherInfo").ToString
+      xlsSheet.Cells(c, 1).Value = GetModuleType(rowMod("Address"))("DescTipoMod").ToString
+      xlsSheet.Cells(c, 2).Value = rowMod("SN").ToString
+      xlsSheet.Cells(c, 3).Value = rowMod("IDZona").ToString
+      xlsSheet.Cells(c, 4).Value = rowMod("DescMod").ToString
+      xlsSheet.Cells(c, 5).Value = rowMod("Address").ToString
+      xlsSheet.Cells(c, 6).Value = rowMod("Loop").ToString
+      xlsSheet.Cells(c, 7).Value = rowMod("OtherInfo").ToString
       c += 1
       frm.pgbConf.Increment(1)
     Next
 
     ' tab 4
-    xlsCentrale = xlsNewFile.Worksheets("Channels")
+    xlsSheet = xlsNewFile.Worksheets("Channels")
     Dim dataChanInput As DataView = GetInputChannels()
     frm.Text = "Saving Channels"
     frm.pgbConf.Value = 0
@@ -1778,37 +1778,37 @@ Public Class GaldalorData
       Dim rowMod As DataRow = GetModule(rowChan("ModAddr"))
       Dim rowZona As DataRow = GetZone(rowMod("IDZona"))
 
-      xlsCentrale.Cells(c, 1).Value = String.Format("{0:000}{1:00}", rowChan("ModAddr"), rowChan("Address"))
-      xlsCentrale.Cells(c, 2).Value = GetModuleType(rowChan("ModAddr"))("DescTipoMod").ToString
-      xlsCentrale.Cells(c, 3) = rowZona("DescZona").ToString
-      xlsCentrale.Cells(c, 4).Value = rowChan("DescChan").ToString
+      xlsSheet.Cells(c, 1).Value = String.Format("{0:000}{1:00}", rowChan("ModAddr"), rowChan("Address"))
+      xlsSheet.Cells(c, 2).Value = GetModuleType(rowChan("ModAddr"))("DescTipoMod").ToString
+      xlsSheet.Cells(c, 3) = rowZona("DescZona").ToString
+      xlsSheet.Cells(c, 4).Value = rowChan("DescChan").ToString
 
-      xlsCentrale.Cells(c, 5) = GetStatusString(rowChan.Row)
+      xlsSheet.Cells(c, 5) = GetStatusString(rowChan.Row)
 
       If IsSet(rowChan("ModAddr"), rowChan("Address")) Then
         ' The profile, gas and detector of the set channel must all exist, because a missing
         ' profile or gas returns Nothing.
-        xlsCentrale.Cells(c, 6) = GetProfile(rowChan("IDProf"))("DescProf").ToString
-        xlsCentrale.Cells(c, 7) = GetGas(rowChan("IDGas"))("DescGas").ToString
-        xlsCentrale.Cells(c, 8) = GetDetector(rowChan("IDRiv"))("DescRiv").ToString
+        xlsSheet.Cells(c, 6) = GetProfile(rowChan("IDProf"))("DescProf").ToString
+        xlsSheet.Cells(c, 7) = GetGas(rowChan("IDGas"))("DescGas").ToString
+        xlsSheet.Cells(c, 8) = GetDetector(rowChan("IDRiv"))("DescRiv").ToString
 
-        xlsCentrale.Cells(c, 9).Value = String.Format("{0:000}{1:00}", rowChan("RedundantChannelMod"), rowChan("RedundantChannelChan"))
+        xlsSheet.Cells(c, 9).Value = String.Format("{0:000}{1:00}", rowChan("RedundantChannelMod"), rowChan("RedundantChannelChan"))
 
         If rowChan("UseInstantThr") Then
-          xlsCentrale.Cells(c, 10).Value = rowChan("Thr1").ToString
-          xlsCentrale.Cells(c, 11).Value = rowChan("Thr2").ToString
-          xlsCentrale.Cells(c, 12).Value = rowChan("Thr3").ToString
+          xlsSheet.Cells(c, 10).Value = rowChan("Thr1").ToString
+          xlsSheet.Cells(c, 11).Value = rowChan("Thr2").ToString
+          xlsSheet.Cells(c, 12).Value = rowChan("Thr3").ToString
         End If
 
         If rowChan("UseAveThr") Then
-          xlsCentrale.Cells(c, 13).Value = rowChan("AveThr1").ToString
-          xlsCentrale.Cells(c, 14).Value = rowChan("AveThr2").ToString
-          xlsCentrale.Cells(c, 15).Value = rowChan("AveThr3").ToString
+          xlsSheet.Cells(c, 13).Value = rowChan("AveThr1").ToString
+          xlsSheet.Cells(c, 14).Value = rowChan("AveThr2").ToString
+          xlsSheet.Cells(c, 15).Value = rowChan("AveThr3").ToString
         End If
 
-        xlsCentrale.Cells(c, 16).Value = rowChan("Overrange").ToString
+        xlsSheet.Cells(c, 16).Value = rowChan("Overrange").ToString
 
-        xlsCentrale.Cells(c, 17).Value = rowChan("Hysteresis").ToString
+        xlsSheet.Cells(c, 17).Value = rowChan("Hysteresis").ToString
 
       End If
 
@@ -1817,7 +1817,7 @@ Public Class GaldalorData
     Next
 
     ' tab 5
-    xlsCentrale = xlsNewFile.Worksheets("Relays")
+    xlsSheet = xlsNewFile.Worksheets("Relays")
     Dim dataRelay As DataView = GetOutputChannels()
     frm.Text = "Saving Relays"
     frm.pgbConf.Value = 0
@@ -1827,44 +1827,44 @@ Public Class GaldalorData
       Dim rowMod As DataRow = GetModule(rowCanali("ModAddr"))
       Dim rowZona As DataRow = GetZone(rowMod("IDZona"))
 
-      xlsCentrale.Cells(c, 1).Value = String.Format("{0:000}{1:00}", rowCanali("ModAddr"), rowCanali("Address"))
-      xlsCentrale.Cells(c, 2) = rowZona("DescZona").ToString
-      xlsCentrale.Cells(c, 3).Value = rowCanali("DescChan").ToString
-      xlsCentrale.Cells(c, 4) = GetStatusString(rowCanali.Row)
-      xlsCentrale.Cells(c, 5).Value = String.Format("{0:000}{1:00}", rowCanali("RedundantChannelMod"), rowCanali("RedundantChannelChan"))
-      xlsCentrale.Cells(c, 6).Value = rowCanali("NormalmenteEccitato").ToString
-      xlsCentrale.Cells(c, 7).Value = rowCanali("DisableCPU1").ToString
-      xlsCentrale.Cells(c, 8).Value = rowCanali("DisableCPU2").ToString
+      xlsSheet.Cells(c, 1).Value = String.Format("{0:000}{1:00}", rowCanali("ModAddr"), rowCanali("Address"))
+      xlsSheet.Cells(c, 2) = rowZona("DescZona").ToString
+      xlsSheet.Cells(c, 3).Value = rowCanali("DescChan").ToString
+      xlsSheet.Cells(c, 4) = GetStatusString(rowCanali.Row)
+      xlsSheet.Cells(c, 5).Value = String.Format("{0:000}{1:00}", rowCanali("RedundantChannelMod"), rowCanali("RedundantChannelChan"))
+      xlsSheet.Cells(c, 6).Value = rowCanali("NormalmenteEccitato").ToString
+      xlsSheet.Cells(c, 7).Value = rowCanali("DisableCPU1").ToString
+      xlsSheet.Cells(c, 8).Value = rowCanali("DisableCPU2").ToString
 
       Dim operationMode As Object = Nz(rowCanali("OperationMode"), "")
       ' The operation mode is accepted either as a digit or as a letter code.
       If operationMode = "0" OrElse operationMode = "S" Then
-        xlsCentrale.Cells(c, 9).Value = "Steady"
+        xlsSheet.Cells(c, 9).Value = "Steady"
       ElseIf operationMode = "1" OrElse operationMode = "P" Then
-        xlsCentrale.Cells(c, 9).Value = "Pulsed"
+        xlsSheet.Cells(c, 9).Value = "Pulsed"
       ElseIf operationMode = "2" OrElse operationMode = "T" Then
-        xlsCentrale.Cells(c, 9).Value = "Timed"
+        xlsSheet.Cells(c, 9).Value = "Timed"
       End If
 
-      xlsCentrale.Cells(c, 10).Value = rowCanali("DelayAtt").ToString
-      xlsCentrale.Cells(c, 11).Value = rowCanali("DelayDisatt").ToString
+      xlsSheet.Cells(c, 10).Value = rowCanali("DelayAtt").ToString
+      xlsSheet.Cells(c, 11).Value = rowCanali("DelayDisatt").ToString
       ' The description column is chosen by UI language. Example: "it" reads DescTipoEvtRelayit.
-      xlsCentrale.Cells(c, 12).Value = Nz(ConfigLookup("DescTipoEvtRelay" & Nz(My.Application.UICulture.TwoLetterISOLanguageName.ToLower, "en"), "lkp_TipiEvtRelay", "IDTipoEvtRelay = " & Nz(rowCanali("IDTipoEvtRelay"), 0)), "")
+      xlsSheet.Cells(c, 12).Value = Nz(ConfigLookup("DescTipoEvtRelay" & Nz(My.Application.UICulture.TwoLetterISOLanguageName.ToLower, "en"), "lkp_TipiEvtRelay", "IDTipoEvtRelay = " & Nz(rowCanali("IDTipoEvtRelay"), 0)), "")
       If rowCanali("Gestione").ToString.ToUpper = "OR" Then
-        xlsCentrale.Cells(c, 13).Value = "Or"
+        xlsSheet.Cells(c, 13).Value = "Or"
       Else
-        xlsCentrale.Cells(c, 13).Value = "Voting"
-        xlsCentrale.Cells(c, 14).Value = rowCanali("Voting").ToString
+        xlsSheet.Cells(c, 13).Value = "Voting"
+        xlsSheet.Cells(c, 14).Value = rowCanali("Voting").ToString
       End If
 
-      xlsCentrale.Cells(c, 15).Value = rowCanali("FaultAsAlarm").ToString
+      xlsSheet.Cells(c, 15).Value = rowCanali("FaultAsAlarm").ToString
       Dim tipoRelay As Object = Nz(rowCanali("TipoRelay"), 0)
-      If tipoRelay = 0 Then
-        xlsCentrale.Cells(c, 16).Value = "Sensor relay"
-      ElseIf tipoRelay = 1 Then
-        xlsCentrale.Cells(c, 16).Value = "Module relay"
-      ElseIf tipoRelay = 2 Then
-        xlsCentrale.Cells(c, 16).Value = "Generic relay"
+      If tipoRelay = TipoRelayEnum.RelayDiSensore Then
+        xlsSheet.Cells(c, 16).Value = "Sensor relay"
+      ElseIf tipoRelay = TipoRelayEnum.RelayDiModulo Then
+        xlsSheet.Cells(c, 16).Value = "Module relay"
+      ElseIf tipoRelay = TipoRelayEnum.RelayGenerico Then
+        xlsSheet.Cells(c, 16).Value = "Generic relay"
       End If
 
       Dim eventi As DataView = GetEvents(rowCanali.Row)
@@ -1878,7 +1878,7 @@ Public Class GaldalorData
         End If
       Next
 
-      xlsCentrale.Cells(c, 17).Value = eventiString.ToString
+      xlsSheet.Cells(c, 17).Value = eventiString.ToString
       c += 1
       frm.pgbConf.Increment(1)
     Next
@@ -1895,7 +1895,7 @@ Public Class GaldalorData
     ' The workbook, the last sheet and Excel itself are released, and the finalizers run twice.
     ' Without this, the Excel process stays alive after Quit.
     System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsNewFile)
-    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsCentrale)
+    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsSheet)
     System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
 
     GC.Collect()
@@ -1908,11 +1908,11 @@ Public Class GaldalorData
 
   Public Function GetAddresses(Optional onlyAvailable As Boolean = False) As List(Of Integer)
     ' Module addresses run from 1 to 255.
-    Dim addresses As Integer = 255
+    Dim maxAddress As Integer = 255
     Dim i As Integer = 1
     Dim res As New List(Of Integer)
 
-    For i = 1 To addresses
+    For i = 1 To maxAddress
       If onlyAvailable Then
         If Not IsModuleAddressTaken(i) Then
           res.Add(i)
@@ -2108,10 +2108,10 @@ Public Class GaldalorData
   Public Sub SistemaCanali()
     Dim drChanArray As DataRow()
     ' Pulizia moduli PRIMA DI BBB
-    Dim modCode As String = "0"
+    Dim moduleAddresses As String = "0"
     For Each mod_row As DataRow In DatasetConfig.Tables("tab_Moduli").Rows
       If Nz(mod_row("IDTipoMod"), 0) <> 0 Then
-        modCode &= "," & mod_row("Address").ToString
+        moduleAddresses &= "," & mod_row("Address").ToString
         Dim numChan As Integer = DatasetConfig.Tables("lkp_TipiMod").Select("IDTipoMod = " & mod_row("IDTipoMod"))(0)("NumChan")
         For i As Integer = 1 To numChan
           drChanArray = DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & mod_row("Address") & " and Address = " & i)
@@ -2141,7 +2141,7 @@ Public Class GaldalorData
     Next
 
     ' Pulizia canali relativi a moduli non più in lista PRIMA DI BBB
-    drChanArray = DatasetConfig.Tables("tab_Channels").Select("ModAddr not in (" & modCode & ")")
+    drChanArray = DatasetConfig.Tables("tab_Channels").Select("ModAddr not in (" & moduleAddresses & ")")
     For Each chan_row As DataRow In drChanArray
       chan_row.Delete()
     Next

@@ -242,48 +242,48 @@ Public Class ImporterVecchiaConfig
             End If
         Next
 
-        For Each chanAIM As MultiSystemDataSet.ChannelLoopRow In _ds.ChannelLoop.Rows
+        For Each chanLoop As MultiSystemDataSet.ChannelLoopRow In _ds.ChannelLoop.Rows
             ' As with the other channels, a ProfileID missing from tab_Profiles drops the whole
             ' channel.
             Dim nr = gmsd.DatasetConfig.Tables("tab_Channels").NewRow
-            If gmsd.DatasetProfile.Tables("tab_Profiles").Select("IDProf=" & chanAIM.ProfileID).Length = 0 Then
+            If gmsd.DatasetProfile.Tables("tab_Profiles").Select("IDProf=" & chanLoop.ProfileID).Length = 0 Then
             Else
-                nr("ModAddr") = chanAIM.ModuleAddress
-                nr("Address") = chanAIM.ChannelAddress
-                nr("Status") = chanAIM.Status
-                nr("DescChan") = chanAIM.Description
-                nr("IDProf") = chanAIM.ProfileID
-                nr("IDGas") = chanAIM.GasID
-                nr("IDZona") = chanAIM.Area
-                Dim detrow As DataRow = TrovaDetector(gmsd, chanAIM.DetectorID)
+                nr("ModAddr") = chanLoop.ModuleAddress
+                nr("Address") = chanLoop.ChannelAddress
+                nr("Status") = chanLoop.Status
+                nr("DescChan") = chanLoop.Description
+                nr("IDProf") = chanLoop.ProfileID
+                nr("IDGas") = chanLoop.GasID
+                nr("IDZona") = chanLoop.Area
+                Dim detrow As DataRow = TrovaDetector(gmsd, chanLoop.DetectorID)
                 If detrow IsNot Nothing Then
                     nr("IDRiv") = detrow("IDRiv")
                 End If
-                If chanAIM("RedundantChannel").ToString <> "" Then
-                    nr("RedundantChannelMod") = CInt(chanAIM.RedundantChannel.Substring(0, 3))
-                    nr("RedundantChannelChan") = CInt(chanAIM.RedundantChannel.Substring(3))
+                If chanLoop("RedundantChannel").ToString <> "" Then
+                    nr("RedundantChannelMod") = CInt(chanLoop.RedundantChannel.Substring(0, 3))
+                    nr("RedundantChannelChan") = CInt(chanLoop.RedundantChannel.Substring(3))
                 End If
-                nr("Thr1") = chanAIM.Threshold1
-                nr("Thr2") = chanAIM.Threshold2
-                nr("Thr3") = chanAIM.Threshold3
-                nr("LatchingAlarm1") = chanAIM.LatchingAlarm1
-                nr("LatchingAlarm2") = chanAIM.LatchingAlarm2
-                nr("LatchingAlarm3") = chanAIM.LatchingAlarm3
-                nr("LatchingOverrange") = chanAIM.LatchingOverrange
-                nr("Overrange") = chanAIM.OverRange
-                nr("AverageTime") = chanAIM.AverageTime
-                nr("AveThr1") = chanAIM.AverageThreshold1
-                nr("AveThr2") = chanAIM.AverageThreshold2
-                nr("AveThr3") = chanAIM.AverageThreshold3
-                nr("LatchingAlarm1A") = chanAIM.LatchingAlarm1A
-                nr("LatchingAlarm2A") = chanAIM.LatchingAlarm2A
-                nr("LatchingAlarm3A") = chanAIM.LatchingAlarm3A
-                nr("AveTime1") = chanAIM.AverageTimeA1
-                nr("AveTime2") = chanAIM.AverageTimeA2
-                nr("AveTime3") = chanAIM.AverageTimeA3
-                nr("LowerScale") = chanAIM.LowerScale
-                nr("Hysteresis") = chanAIM.Hysteresys
-                nr("DisableBuzzForThr1") = chanAIM.DisableBuzzer
+                nr("Thr1") = chanLoop.Threshold1
+                nr("Thr2") = chanLoop.Threshold2
+                nr("Thr3") = chanLoop.Threshold3
+                nr("LatchingAlarm1") = chanLoop.LatchingAlarm1
+                nr("LatchingAlarm2") = chanLoop.LatchingAlarm2
+                nr("LatchingAlarm3") = chanLoop.LatchingAlarm3
+                nr("LatchingOverrange") = chanLoop.LatchingOverrange
+                nr("Overrange") = chanLoop.OverRange
+                nr("AverageTime") = chanLoop.AverageTime
+                nr("AveThr1") = chanLoop.AverageThreshold1
+                nr("AveThr2") = chanLoop.AverageThreshold2
+                nr("AveThr3") = chanLoop.AverageThreshold3
+                nr("LatchingAlarm1A") = chanLoop.LatchingAlarm1A
+                nr("LatchingAlarm2A") = chanLoop.LatchingAlarm2A
+                nr("LatchingAlarm3A") = chanLoop.LatchingAlarm3A
+                nr("AveTime1") = chanLoop.AverageTimeA1
+                nr("AveTime2") = chanLoop.AverageTimeA2
+                nr("AveTime3") = chanLoop.AverageTimeA3
+                nr("LowerScale") = chanLoop.LowerScale
+                nr("Hysteresis") = chanLoop.Hysteresys
+                nr("DisableBuzzForThr1") = chanLoop.DisableBuzzer
 
                 If detrow IsNot Nothing Then
                     nr("UseInstantThr") = detrow("useIstant")
@@ -351,13 +351,13 @@ Public Class ImporterVecchiaConfig
             ' Relays of type 2 get event type 0 without a lookup. Other relays take the type of
             ' the first selected event for that relay. If there is none, IDTipoEvtRelay keeps the
             ' column default.
-            If nr("TipoRelay") = 2 Then
+            If nr("TipoRelay") = TipoRelayEnum.RelayGenerico Then
                 nr("IDTipoEvtRelay") = 0
             Else
                 ' ModAddr and Address are put into the filter unquoted and must be numeric.
-                Dim codEvt As MultiSystemDataSet.EventSelectedRow() = _ds.EventSelected.Select("ModuleRelayAddress=" & nr("ModAddr") & " and RelayAddress=" & nr("Address"))
-                If codEvt.Length > 0 Then
-                    nr("IDTipoEvtRelay") = gmsd.ConfigLookup("IDTipoEvtRelay", "lkp_TipiEvtRelay", "CodFw=" & codEvt(0).EventKind)
+                Dim selectedEvents As MultiSystemDataSet.EventSelectedRow() = _ds.EventSelected.Select("ModuleRelayAddress=" & nr("ModAddr") & " and RelayAddress=" & nr("Address"))
+                If selectedEvents.Length > 0 Then
+                    nr("IDTipoEvtRelay") = gmsd.ConfigLookup("IDTipoEvtRelay", "lkp_TipiEvtRelay", "CodFw=" & selectedEvents(0).EventKind)
                 End If
             End If
             ' EventCombination holds either "OR" or the number of events that must agree, so "2"
@@ -386,18 +386,18 @@ Public Class ImporterVecchiaConfig
 
             ' IDEvt restarts at 1 for each relay channel, numbering its events in the order Select
             ' returns them.
-            Dim elem As Integer = 1
+            Dim idEvt As Integer = 1
             For Each evSel In _ds.EventSelected.Select("ModuleRelayAddress=" & nr("ModAddr") & " and RelayAddress=" & nr("Address"))
                 Dim nr2 = gmsd.DatasetConfig.Tables("tab_Eventi").NewRow
                 Dim er = CType(evSel, MultiSystemDataSet.EventSelectedRow)
                 nr2("RelayMod") = er.ModuleRelayAddress
                 nr2("RelayChan") = er.RelayAddress
-                nr2("IDEvt") = elem
+                nr2("IDEvt") = idEvt
                 nr2("ModAddr") = er.EventModuleAddress
                 nr2("ChanAddr") = er.EventChannelAddress
                 nr2("CodEvento") = er.EventKind
                 gmsd.DatasetConfig.Tables("tab_Eventi").Rows.Add(nr2)
-                elem += 1
+                idEvt += 1
             Next
             gmsd.DatasetConfig.Tables("tab_Channels").Rows.Add(nr)
         Next
