@@ -102,7 +102,7 @@ Partial Public Class FormCommunication
                 ' averages in Amedie. Which limits fill those slots depends on TipoSoglie.
                 Dim soglie As UInteger() = New UInteger(0 To 5) {}
                 Dim Amedie As UInteger() = New UInteger(0 To 5) {}
-                Dim ThrType3 As Boolean = True
+                Dim isThrTypeDown As Boolean = True
                 Select Case r("TipoSoglie").ToString
                     Case "3"
                         ' Scaling gives thousandths of a percent of full scale: Thr2 20 with
@@ -121,10 +121,10 @@ Partial Public Class FormCommunication
                         Amedie(4) = Math.Round((Globali.Nz(r("AveThr1"), 0) * 100 / FullScale) * 1000)
                         Amedie(5) = Math.Round((Globali.Nz(r("MaxAveThr"), 0) * 100 / FullScale) * 1000)
                     Case Else
-                        ' TipoSoglie 3 is matched as a string above. Here ThrType3 is True only
+                        ' TipoSoglie 3 is matched as a string above. Here isThrTypeDown is True only
                         ' for TipoSoglie 2, and every other value uses the second layout.
-                        ThrType3 = r("TipoSoglie") = 2
-                        If ThrType3 Then
+                        isThrTypeDown = r("TipoSoglie") = 2
+                        If isThrTypeDown Then
 
                             soglie(0) = Math.Round((Globali.Nz(r("Thr2"), 0) * 100 / FullScale) * 1000)
                             soglie(1) = Math.Round((Globali.Nz(r("MaxThr"), 0) * 100 / FullScale) * 1000)
@@ -141,7 +141,7 @@ Partial Public Class FormCommunication
                             soglie(4) = Math.Round((Globali.Nz(r("Thr2"), 0) * 100 / FullScale) * 1000)
                             soglie(5) = Math.Round((Globali.Nz(r("MaxThr"), 0) * 100 / FullScale) * 1000)
                         End If
-                        If ThrType3 Then
+                        If isThrTypeDown Then
                             Amedie(0) = Math.Round((Globali.Nz(r("AveThr2"), 0) * 100 / FullScale) * 1000)
                             Amedie(1) = Math.Round((Globali.Nz(r("MaxAveThr"), 0) * 100 / FullScale) * 1000)
                             Amedie(2) = Math.Round((Globali.Nz(r("AveThr3"), 0) * 100 / FullScale) * 1000)

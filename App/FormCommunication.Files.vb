@@ -70,7 +70,7 @@ Partial Public Class FormCommunication
         uxPbDownload.Visible = False
 
         ' Success is read from ReturnValue.Code, because ReceiveFile's own result is not used.
-        If _serialComm.ReturnValue.Code <> 0 Then
+        If _serialComm.ReturnValue.Code <> Return_Code.SUCCESS Then
             AddFeedbackText(FBStatus._Error, Label23.Text & " " & FileTypeToDownload & " File", _serialComm.ReturnValue.Description)
             retVal = False
         Else
@@ -100,7 +100,7 @@ Partial Public Class FormCommunication
         RemoveHandler _serialComm.ProgressChanged, AddressOf OnProgressChanged
         uxPbDownload.Visible = False
 
-        If _serialComm.ReturnValue.Code <> 0 Then
+        If _serialComm.ReturnValue.Code <> Return_Code.SUCCESS Then
             AddFeedbackText(FBStatus._Error, Label25.Text, _serialComm.ReturnValue.Description)
             retVal = False
         Else
@@ -289,7 +289,7 @@ Partial Public Class FormCommunication
         Dim file As FileStream
         Dim dv As DataView
         Dim dr As DataRowView
-        Dim moduli As List(Of DataRowView)
+        Dim zonesWithModules As List(Of DataRowView)
         Dim data As Byte()
 
         ' FileMode.Create truncates any earlier Zone.cfg, so a failure part-way leaves a short or
@@ -299,20 +299,20 @@ Partial Public Class FormCommunication
         'Numero di zone
         dv = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Zone"), "", "IDZona", DataViewRowState.CurrentRows)
 
-        moduli = New List(Of DataRowView)
+        zonesWithModules = New List(Of DataRowView)
 
         Try
             For Each dr In dv
                 ' Only zones that have at least one row in tab_Moduli are written, in IDZona
                 ' order; zones with no modules are left out of both the count and the records.
                 If Globali.CurrentData.DatasetConfig.Tables("tab_Moduli").Select("IDZona = " & dr("IDZona"), "IDZona").Length > 0 Then
-                    moduli.Add(dr)
+                    zonesWithModules.Add(dr)
                 End If
             Next
 
             ' Header is one count byte plus three zero bytes. CByte throws above 255 zones, and
             ' the catch reports that as I/O Error.
-            AddByte(data, CByte(moduli.Count))
+            AddByte(data, CByte(zonesWithModules.Count))
 
             AddByte(data, CByte(0))
             AddByte(data, CByte(0))
@@ -320,7 +320,7 @@ Partial Public Class FormCommunication
 
             ' Each zone record is 20 bytes: a 4-byte IDZona, four zero bytes and a 12-byte
             ' description.
-            For Each dr In moduli
+            For Each dr In zonesWithModules
                 AddByte(data, Get4ByteInteger(CInt(dr("IDZona"))))
                 AddByte(data, CByte(0))
                 AddByte(data, CByte(0))
@@ -489,7 +489,7 @@ Partial Public Class FormCommunication
         Dim i As Integer
         Dim data As Byte()
         Dim warmup As Integer
-        Dim dummy As Integer
+        Dim maintenanceTime As Integer
         Dim dr As DataRow()
 
         file = New FileStream(folder & "\Settings.cfg", IO.FileMode.Create)
@@ -497,7 +497,7 @@ Partial Public Class FormCommunication
         Try
             data = Nothing
 
-            dummy = 0
+            maintenanceTime = 0
 
             ' Only the panel row with IDCent=1 is used. If that row is missing, dr(0) throws and
             ' the catch reports I/O Error.
@@ -509,7 +509,7 @@ Partial Public Class FormCommunication
             warmup = dr(0)("WarmupTime") * 60
             warmup += dr(0)("BuzzerReactTime") * 60 * 65536
 
-            dummy = dr(0)("MaintenanceTime")
+            maintenanceTime = dr(0)("MaintenanceTime")
 
             AddByte(data, Get2X2ByteInteger(warmup, _isBigEndian))
             AddByte(data, Get12ByteString(dr(0)("Company").ToString))
@@ -525,11 +525,9 @@ Partial Public Class FormCommunication
                 AddByte(data, CByte(0))
             End If
 
-            Dim iSlaveAddress As Byte = CByte(dr(0)("SlaveAddr"))
+            AddByte(data, CByte(dr(0)("SlaveAddr")))
 
-            AddByte(data, iSlaveAddress)
-
-            AddByte(data, CByte(dummy))
+            AddByte(data, CByte(maintenanceTime))
 
             ' Users with an empty password are left out, so they take no slot and are not counted.
             Dim technicianUsers = Globali.CurrentData.DatasetConfig.Tables("tab_UtentiCentrale").Select("IDTipoUtente=1 and password<>''", "")

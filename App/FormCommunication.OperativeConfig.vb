@@ -131,9 +131,9 @@ Partial Public Class FormCommunication
 
                 Dim r As New FileStream(Path.Combine(tempFolder, "RELAY.CFG"), FileMode.Open)
                 r.Read(data, 0, 2)
-                Dim numDems As Integer = MyConverter(2, data)
+                Dim numRelays As Integer = MyConverter(2, data)
                 r.Read(data, 0, 2)
-                For i As Integer = 1 To numDems
+                For i As Integer = 1 To numRelays
                     ' One relay record is 1060 bytes: two 2-byte delays, skip 24, two id bytes,
                     ' skip 6, skip 1024.
                     r.Read(data, 0, 2)
@@ -283,9 +283,9 @@ Partial Public Class FormCommunication
 
             Dim r As New FileStream(Path.Combine(tempFolder, "RELAY.CFG"), FileMode.Open)
             r.Read(data, 0, 2)
-            Dim numDems As Integer = MyConverter(2, data)
+            Dim numRelays As Integer = MyConverter(2, data)
             r.Read(data, 0, 2)
-            For i As Integer = 1 To numDems
+            For i As Integer = 1 To numRelays
                 ' One relay record is 39 + 4 * MAX_NUM_EQUAZIONI bytes: two 2-byte delays, skip
                 ' 24, two id bytes, skip 2, option byte, skip 6, then 4 bytes per equation.
                 r.Read(data, 0, 2)
@@ -429,9 +429,9 @@ Partial Public Class FormCommunication
 
                 Dim r As New FileStream(Path.Combine(tempFolder, "RELAY.CFG"), FileMode.Open)
                 r.Read(data, 0, 2)
-                Dim numDems As Integer = MyConverter(2, data)
+                Dim numRelays As Integer = MyConverter(2, data)
                 r.Read(data, 0, 2)
-                For i As Integer = 1 To numDems
+                For i As Integer = 1 To numRelays
                     r.Read(data, 0, 2)
                     Dim delayAtt As Integer = MyConverter(2, data)
                     r.Read(data, 0, 2)

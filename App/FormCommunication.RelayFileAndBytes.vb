@@ -28,13 +28,13 @@ Partial Public Class FormCommunication
             DV = New DataView(CurrentData.DatasetConfig.Tables("tab_Moduli"), _
                                 "(Address>0) and IDTipoMod in (" & exctypes & ")", "Address", DataViewRowState.CurrentRows)
 
-            Dim strChannel As String = "0"
+            Dim outModAddrs As String = "0"
             For i As Integer = 0 To DV.Count - 1
-                strChannel &= "," & DV.Item(i)("Address").ToString
+                outModAddrs &= "," & DV.Item(i)("Address").ToString
             Next
 
             DV = New DataView(CurrentData.DatasetConfig.Tables("tab_Channels"), _
-                                "ModAddr in (" & strChannel & ") and Status > 1", "ModAddr, Address", DataViewRowState.CurrentRows)
+                                "ModAddr in (" & outModAddrs & ") and Status > 1", "ModAddr, Address", DataViewRowState.CurrentRows)
 
             ' Only ever set to True here; an earlier True is not cleared.
             If DV.ToTable.Select("ModAddr < 1000").Length > 0 Then
@@ -269,16 +269,16 @@ Partial Public Class FormCommunication
     ''' byte. The text is cut to at most 12 bytes, then padded with spaces by character count.
     ''' </summary>
     Private Function Get12ByteString(ByVal value As String) As Byte()
-        Dim StrBytes As New System.Text.UTF8Encoding
+        Dim utf8 As New System.Text.UTF8Encoding
         value = RemoveUnicode(value)
         'Accorcio la stringa fino a quando non è compatibile con la lunghezza dei bytes
         'Questo controllo è fatto perche il Char() è UNICODE 16 bit per carattere
-        While StrBytes.GetBytes(value).Length > 12
+        While utf8.GetBytes(value).Length > 12
             value = value.Remove(value.Length - 1)
         End While
         'Passando ad array di bytes la stringa risultante è di un numero di caratteri variabile (conta 1 Carattere UNICODE = 1 carattere)
         'Mentre volendo 1 carattere sul LcdSide è un byte, bisogna allargare la Stringa a 12 caratteri prima della conversione
-        Return StrBytes.GetBytes(value.PadRight(12, ChrW(&H20)).Substring(0, 12))
+        Return utf8.GetBytes(value.PadRight(12, ChrW(&H20)).Substring(0, 12))
     End Function
 
     ''' <summary>
@@ -286,15 +286,15 @@ Partial Public Class FormCommunication
     ''' </summary>
     Private Function Get4ByteString(ByVal value As String) As Byte()
         'Conversione di una String di max 4 caratteri in 4 Bytes
-        Dim StrBytes As New System.Text.UTF8Encoding
+        Dim utf8 As New System.Text.UTF8Encoding
         value = RemoveUnicode(value)
         'Accorcio la stringa fino a quando non è compatibile con la lunghezza dei bytes
         'Questo controllo è fatto perche il Char() è UNICODE 16 bit per carattere
-        While StrBytes.GetBytes(value).Length > 4
+        While utf8.GetBytes(value).Length > 4
             value = value.Remove(value.Length - 1)
         End While
         'Passando ad array di bytes la stringa risultante è di un numero di caratteri variabile (conta 1 Carattere UNICODE = 1 carattere)
-        Return StrBytes.GetBytes(value.PadLeft(4, "0"c).Substring(0, 4))
+        Return utf8.GetBytes(value.PadLeft(4, "0"c).Substring(0, 4))
     End Function
 
     Private Function Get4ByteInteger(ByVal value As Integer) As Byte()

@@ -39,7 +39,7 @@ Partial Public Class FormCommunication
             If ser_set.Settings.Rows.Count > 0 Then
                 ' Only the first row of the settings table is used. Any further rows are ignored.
                 ComPortNumber = ser_set.Settings.Rows(0)("PortName")
-                serial_settings = "115200|N|8|1"
+                serial_settings = Globali.DEFAULTSERIALSETTINGS
                 ' The baud-rate token in the default string is replaced with the stored value, so
                 ' a BoundRate of 9600 gives "9600|N|8|1". Parity, data bits and stop bits always
                 ' stay N, 8 and 1.

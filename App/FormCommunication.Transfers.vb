@@ -17,7 +17,7 @@ Partial Public Class FormCommunication
         Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start download configuration from CPU", CurrentUser.Name, "Serial-COM")
         DownloadedConfigFileName = ""
 
-        Dim co As String = Path.GetTempPath & System.Guid.NewGuid().ToString
+        Dim tempDir As String = Path.GetTempPath & System.Guid.NewGuid().ToString
         Try
 
             If Not avoidLogin Then
@@ -54,29 +54,29 @@ Partial Public Class FormCommunication
             End If
 
             ' Directory.Delete without the recursive flag only removes an empty folder.
-            If Directory.Exists(co) Then
-                Directory.Delete(co)
+            If Directory.Exists(tempDir) Then
+                Directory.Delete(tempDir)
             End If
 
-            Directory.CreateDirectory(co)
+            Directory.CreateDirectory(tempDir)
 
-            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & tempDir, CurrentUser.Name, "Serial-COM")
 
             If Not only_zip Then
-                If Not DownloadFile(FileTransferMode.Detectors, co, 0) Then Return False
+                If Not DownloadFile(FileTransferMode.Detectors, tempDir, 0) Then Return False
                 If MustAbort() Then Return False
 
                 Threading.Thread.Sleep(1000)
             End If
 
             If Not only_zip Then
-                If Not DownloadFile(FileTransferMode.Relay, co, 0) Then Return False
+                If Not DownloadFile(FileTransferMode.Relay, tempDir, 0) Then Return False
                 If MustAbort() Then Return False
 
                 Threading.Thread.Sleep(1000)
             End If
 
-            If Not DownloadFile(FileTransferMode.Config, co, 0) Then Return False
+            If Not DownloadFile(FileTransferMode.Config, tempDir, 0) Then Return False
             If MustAbort() Then Return False
 
             Threading.Thread.Sleep(1000)
@@ -84,26 +84,26 @@ Partial Public Class FormCommunication
             If Not DoLogout() Then Return False
             If MustAbort() Then Return False
 
-            UnzipConfig2(co & "\cfg.zip", co & "\backup." & TipoCentrale.Item("FileExt").ToString())
+            UnzipConfig2(tempDir & "\cfg.zip", tempDir & "\backup." & TipoCentrale.Item("FileExt").ToString())
 
             Dim config As DALRITRO.GaldalorData.GaldalorData = Nothing
             ' UnzipConfig2 reports failure through feedback rather than throwing, so whether the
             ' backup file exists decides which path builds the operative configuration.
-            If System.IO.File.Exists(co & "\backup." & TipoCentrale.Item("FileExt").ToString()) Then
+            If System.IO.File.Exists(tempDir & "\backup." & TipoCentrale.Item("FileExt").ToString()) Then
                 ' A FormatoConfig other than "" or "PARK" leaves config as Nothing. The lookup
                 ' below then throws, and the outer Catch reports the error.
                 Select Case TipoCentrale.Item("FormatoConfig").ToString()
                     Case ""
-                        config = BuildOperativeConfig(co & "\backup." & TipoCentrale.Item("FileExt").ToString(), co & "\operative." & TipoCentrale.Item("FileExt").ToString(), co, only_zip)
+                        config = BuildOperativeConfig(tempDir & "\backup." & TipoCentrale.Item("FileExt").ToString(), tempDir & "\operative." & TipoCentrale.Item("FileExt").ToString(), tempDir, only_zip)
                     Case "PARK"
-                        config = BuildOperativeConfig_Park(co & "\backup." & TipoCentrale.Item("FileExt").ToString(), co & "\operative." & TipoCentrale.Item("FileExt").ToString(), co, only_zip)
+                        config = BuildOperativeConfig_Park(tempDir & "\backup." & TipoCentrale.Item("FileExt").ToString(), tempDir & "\operative." & TipoCentrale.Item("FileExt").ToString(), tempDir, only_zip)
                 End Select
             Else
                 Select Case TipoCentrale.Item("FormatoConfig").ToString()
                     Case ""
-                        config = UnzipOperativeConfig2(co & "\cfg.zip", co & "\operative." & TipoCentrale.Item("FileExt").ToString(), co)
+                        config = UnzipOperativeConfig2(tempDir & "\cfg.zip", tempDir & "\operative." & TipoCentrale.Item("FileExt").ToString(), tempDir)
                     Case "PARK"
-                        config = UnzipOperativeConfig2_Park(co & "\cfg.zip", co & "\operative." & TipoCentrale.Item("FileExt").ToString(), co)
+                        config = UnzipOperativeConfig2_Park(tempDir & "\cfg.zip", tempDir & "\operative." & TipoCentrale.Item("FileExt").ToString(), tempDir)
                 End Select
             End If
 
@@ -133,7 +133,7 @@ Partial Public Class FormCommunication
                 System.GC.Collect()
                 System.GC.WaitForPendingFinalizers()
                 System.Threading.Thread.Sleep(1000)
-                Directory.Delete(co, True)
+                Directory.Delete(tempDir, True)
             Catch Ex As Exception
             End Try
 
@@ -336,7 +336,7 @@ Partial Public Class FormCommunication
     Public Function PerformDownloadEventLog() As Boolean
         Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Start download event log from CPU", CurrentUser.Name, "Serial-COM")
 
-        Dim co As String = Path.GetTempPath & System.Guid.NewGuid().ToString
+        Dim tempDir As String = Path.GetTempPath & System.Guid.NewGuid().ToString
 
         Try
 
@@ -356,31 +356,31 @@ Partial Public Class FormCommunication
                 elSize = _serialComm.GetEventLogSize()
             End If
 
-            If Directory.Exists(co) Then
-                Directory.Delete(co)
+            If Directory.Exists(tempDir) Then
+                Directory.Delete(tempDir)
             End If
 
-            Directory.CreateDirectory(co)
+            Directory.CreateDirectory(tempDir)
 
-            If co.EndsWith("\") Then
-                co = co.Substring(0, co.Length - 1)
+            If tempDir.EndsWith("\") Then
+                tempDir = tempDir.Substring(0, tempDir.Length - 1)
             End If
-            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & co, CurrentUser.Name, "Serial-COM")
+            Logger.Log(DALRITRO.Logger.LogType.LTInfo, "Temp folder is " & tempDir, CurrentUser.Name, "Serial-COM")
 
             If elSize = 0 Then
                 ' A size of 0 means either a mini unit, which is never asked for its size, or a
                 ' unit reporting an empty log. In both cases the full NUM_RECORDS buffer plus 8
                 ' header bytes is requested, and no header is prepended afterwards.
-                If Not DownloadFile(FileTransferMode.Log, co, GALDALOR.Communication.SerialCommunicator.NUM_RECORDS * GALDALOR.Communication.SerialCommunicator.RECORD_SIZE + 8) Then Return False
+                If Not DownloadFile(FileTransferMode.Log, tempDir, GALDALOR.Communication.SerialCommunicator.NUM_RECORDS * GALDALOR.Communication.SerialCommunicator.RECORD_SIZE + 8) Then Return False
             Else
                 If elSize <= 3000 Then
-                    If Not DownloadFile(FileTransferMode.Log, co, elSize * GALDALOR.Communication.SerialCommunicator.RECORD_SIZE + 8) Then Return False
+                    If Not DownloadFile(FileTransferMode.Log, tempDir, elSize * GALDALOR.Communication.SerialCommunicator.RECORD_SIZE + 8) Then Return False
                 Else
                     ' Logs over 3000 records are capped at 3000 and fetched with DownloadEventLog
                     ' instead of a single DownloadFile. The cap also keeps the count within the
                     ' UInt16 written to the header.
                     elSize = 3000
-                    DownloadEventLog(co & "\log.log", elSize)
+                    DownloadEventLog(tempDir & "\log.log", elSize)
 
                 Dim ms As System.IO.MemoryStream = New IO.MemoryStream()
                 Dim bw As IO.BinaryWriter = New IO.BinaryWriter(ms)
@@ -404,8 +404,8 @@ Partial Public Class FormCommunication
                 End If
                 bw.Write(CType(0, UShort))
                 bw.Write(CType(0, UShort))
-                bw.Write(System.IO.File.ReadAllBytes(co & "\log.log"))
-                System.IO.File.WriteAllBytes(co & "\log.log", ms.ToArray)
+                bw.Write(System.IO.File.ReadAllBytes(tempDir & "\log.log"))
+                System.IO.File.WriteAllBytes(tempDir & "\log.log", ms.ToArray)
                 End If
             End If
 
@@ -418,10 +418,10 @@ Partial Public Class FormCommunication
             End If
 
             DownloadedLogFileName = strT & "\Log_" & Format(Now, "yyyyMMdd-HHmmss") & ".elog"
-            File.Copy(co & "\log.log", DownloadedLogFileName)
+            File.Copy(tempDir & "\log.log", DownloadedLogFileName)
 
             DownloadedConfigFileName = ""
-            ConvertiEventLog(co & "\log.log")
+            ConvertiEventLog(tempDir & "\log.log")
 
             ' The configuration is fetched again so the event log viewer gets the matching
             ' dataset. The True/True arguments skip the second login and device checks and the
@@ -437,14 +437,14 @@ Partial Public Class FormCommunication
             Dim f As New FormEventLog
             f.config = _currentConfig
             AddFeedbackText(FBStatus._OK, "", My.Resources.strLogLoading)
-            f.FileDaAprire = co & "\log.log"
+            f.FileDaAprire = tempDir & "\log.log"
             f.ShowDialog()
 
             Try
                 System.GC.Collect()
                 System.GC.WaitForPendingFinalizers()
                 System.Threading.Thread.Sleep(1000)
-                Directory.Delete(co, True)
+                Directory.Delete(tempDir, True)
             Catch ex As Exception
             End Try
 

@@ -48,7 +48,7 @@ Partial Public Class FormCommunication
     ''' <summary>
     ''' Pipe-separated serial settings: 115200 baud, no parity, 8 data bits, 1 stop bit.
     ''' </summary>
-    Private serial_settings As String = "115200|N|8|1" ' default settings
+    Private serial_settings As String = Globali.DEFAULTSERIALSETTINGS ' default settings
 
     Private rs485_devices As Boolean = False
 
