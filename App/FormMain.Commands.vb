@@ -134,16 +134,14 @@ Partial Public Class FormMain
             Dim tmpDir As String = System.IO.Path.GetTempPath()
             Dim myConfigDir As String
             Dim myConfig As String
-            Dim MyConfigFullName As String
             Dim OldProfilePath As String
             Dim ms1 As DataSet
             Dim uID As Object
             Dim PagesCanali As Object
             Dim PreviousVer As Long
 
-            Dim pippo2 As Guid = Guid.NewGuid
             ' A new GUID folder under the temp path keeps separate imports apart.
-            myConfigDir = tmpDir & pippo2.ToString
+            myConfigDir = tmpDir & Guid.NewGuid.ToString
 
             If System.IO.Directory.Exists(myConfigDir) Then
                 System.IO.Directory.Delete(myConfigDir)
@@ -159,9 +157,8 @@ Partial Public Class FormMain
             System.IO.File.Copy(dirInfo.GetFiles()(0).FullName, myConfig, True)
 
             OldProfilePath = "C:\profile.xml"
-            MyConfigFullName = System.IO.Path.Combine(myConfigDir, "myconfig")
             ms1 = New DataSet
-            ms1.ReadXml(MyConfigFullName, XmlReadMode.Auto)
+            ms1.ReadXml(myConfig, XmlReadMode.Auto)
 
             ' The unit type comes from the first tab_Centrale row of the SD configuration. If that
             ' type is not in lkp_TipiCentrale, the (0) index throws.
@@ -391,7 +388,7 @@ Partial Public Class FormMain
         _serialComm = SerialCommunicator.GetInstance(Logger, CPU_TYPE)
         ' The default is 115200 baud, no parity, 8 data bits, 1 stop bit. SerialSettings.xml
         ' overrides the port and the baud rate from its first row.
-        Dim serialParams As String = "115200|N|8|1"
+        Dim serialParams As String = Globali.DEFAULTSERIALSETTINGS
         Dim ds As New SerialSettingsDataSet
         If File.Exists(Configuration.GetApplicationVariable("AppDataPath") & "\SerialSettings.xml") Then
             ds.ReadXml(Configuration.GetApplicationVariable("AppDataPath") & "\SerialSettings.xml")

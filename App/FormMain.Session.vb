@@ -173,24 +173,24 @@ Partial Public Class FormMain
         ' therefore include the module that gets address 1001, or (0) throws.
         Row = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1001 and Address = 1")(0)
         Row("Status") = 2
-        Row("TipoRelay") = 2
+        Row("TipoRelay") = CInt(DALRITRO.GaldalorData.TipoRelayEnum.RelayGenerico)
         ' Channel 1 of module 1001 gets generic event 10 and is marked normally energised.
         CurrentData.AddEventGeneric(Row, 10)
         Row("NormalmenteEccitato") = True
 
         ' Only panel types 8 and 3 get a second relay channel, which is made redundant with
-        ' channel 1 through rando. Type 3 also gets channel 3 with event 13.
+        ' channel 1 through drChan1. Type 3 also gets channel 3 with event 13.
         If TIPO_CENTRALE = 8 Or TIPO_CENTRALE = 3 Then
             Row = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1001 and Address = 2")(0)
             Row("Status") = 2
-            Row("TipoRelay") = 2
-            Dim rando As DataRow = Nothing
-            rando = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1001 and Address = 1")(0)
-            CurrentData.ApplyRedundancy(rando, Row)
+            Row("TipoRelay") = CInt(DALRITRO.GaldalorData.TipoRelayEnum.RelayGenerico)
+            Dim drChan1 As DataRow = Nothing
+            drChan1 = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1001 and Address = 1")(0)
+            CurrentData.ApplyRedundancy(drChan1, Row)
             If TIPO_CENTRALE = 3 Then
                 Row = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = 1001 and Address = 3")(0)
                 Row("Status") = 2
-                Row("TipoRelay") = 2
+                Row("TipoRelay") = CInt(DALRITRO.GaldalorData.TipoRelayEnum.RelayGenerico)
                 CurrentData.AddEventGeneric(Row, 13)
                 Row("NormalmenteEccitato") = True
             End If
@@ -428,7 +428,7 @@ Partial Public Class FormMain
         Dim result As Integer = CurrentUser.Login(TextBoxUserName.Text, TextBoxPassword.Text)
         Dim l As New userLogObject
         LabelUser.Text = ""
-        If result = 1 Or isLoggedIn Then
+        If result = userObject.LoginResult.Accepted Or isLoggedIn Then
 
             chkParkCU.Checked = False
             chkRackCU.Checked = False
@@ -440,7 +440,7 @@ Partial Public Class FormMain
             PanelCUDetection.BringToFront()
             PanelLogin.Visible = False
             isLoggedIn = True
-        ElseIf result = 3 Then
+        ElseIf result = userObject.LoginResult.DataError Then
             If fromLogin Then
                 TextBoxUserName.Focus()
                 TextBoxUserName.SelectAll()
