@@ -87,8 +87,7 @@ Public Class AIMOverview
     Private Sub ChannelClicked(sender As Object, e As EventArgs) Handles uxChan1.Click, uxChan2.Click, uxChan3.Click, uxChan4.Click, uxChan5.Click, uxChan6.Click, uxChan7.Click, uxChan8.Click
         ' The channel number comes from the label name, so "uxChan5" gives 5; renaming the labels
         ' breaks this.
-        Dim addr = CInt(DirectCast(sender, Label).Name.Substring("uxChan".Length))
-        SelectedChannel = addr
+        SelectedChannel = CInt(DirectCast(sender, Label).Name.Substring("uxChan".Length))
     End Sub
 
     Private Sub ChannelMouseEnter(sender As Object, e As EventArgs) Handles uxChan1.MouseEnter, uxChan2.MouseEnter, uxChan3.MouseEnter, uxChan4.MouseEnter, uxChan5.MouseEnter, uxChan6.MouseEnter, uxChan7.MouseEnter, uxChan8.MouseEnter

@@ -32,8 +32,8 @@ Public Class AddModule
     Private Sub CaricaComboIndirizzi()
         Dim v As List(Of Integer) = Globali.CurrentData.GetAddresses(False)
 
-        'Numero di zone occupate da dispositivi esterni
-        Dim nExternalZones As UInt32 = CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoCent")
+        'Modello della centrale (IDTipoCent)
+        Dim idTipoCent As UInt32 = CurrentData.DatasetConfig.Tables("tab_Centrale").Rows(0)("IDTipoCent")
         Dim nCurrentDevices As UInt32 = 0
         If _input Then
             nCurrentDevices = CurrentData.DatasetConfig.Tables("tab_Channels").Select("Status > 2 AND ModAddr <> 1002 AND ModAddr <> 1001 AND IDProf IS NOT NULL").Length
@@ -47,7 +47,7 @@ Public Class AddModule
 
         Dim nFreeDevices As Integer = 0
 
-        If nExternalZones > 56 Then
+        If idTipoCent > 56 Then
             ' Keeps only the first 99 addresses. The list must hold at least 255 entries, or
             ' RemoveRange throws.
             v.RemoveRange(99, 156)
@@ -63,10 +63,10 @@ Public Class AddModule
             ' The lookup must have a row for IDTipoCent. Both operands are UInt32, so if more
             ' devices are in use than MaxInputMod, the subtraction throws instead of going
             ' negative. Example: 240 max and 10 in use offers counts 1 to 230.
-            nFreeDevices = CUInt(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & nExternalZones)(0)("MaxInputMod")) - nCurrentDevices
+            nFreeDevices = CUInt(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & idTipoCent)(0)("MaxInputMod")) - nCurrentDevices
         Else
             ' Same as inputs, but capped at 255.
-            nFreeDevices = Math.Min(CUInt(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & nExternalZones)(0)("MaxOutputMod")) - nCurrentDevices, 255)
+            nFreeDevices = Math.Min(CUInt(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & idTipoCent)(0)("MaxOutputMod")) - nCurrentDevices, 255)
         End If
 
         'Numero di sensori inseribili

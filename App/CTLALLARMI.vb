@@ -24,15 +24,15 @@ Partial Public Class CtlAllarmi
         ' With a PARK configuration format, the whole panel is replaced once by a CtlAllarmiPark
         ' and every later call is only forwarded to it.
         If Globali.TipoCentrale("FormatoConfig").ToString().Contains("PARK") Then
-            If IsNothing(CtlAllamiPark1) Then
+            If IsNothing(CtlAllarmiPark1) Then
                 Me.Controls.Remove(uxGroupInstantaneous)
                 Me.Controls.Remove(uxGroupAverage)
                 Me.Controls.Remove(uxPnlHyst)
                 Me.Controls.Remove(uxPnlOvr)
-                CtlAllamiPark1 = New CtlAllarmiPark
-                Me.Controls.Add(CtlAllamiPark1)
+                CtlAllarmiPark1 = New CtlAllarmiPark
+                Me.Controls.Add(CtlAllarmiPark1)
             End If
-            CtlAllamiPark1.SelectChannel(moduleAddress, channelAddress)
+            CtlAllarmiPark1.SelectChannel(moduleAddress, channelAddress)
             Exit Sub
         End If
         ' Kept True while the row is loaded, so the ValueChanging handlers accept stored values
@@ -502,8 +502,8 @@ Partial Public Class CtlAllarmi
     ''' <summary>
     ''' Created only for PARK configurations, the first time SelectChannel sees that format.
     ''' </summary>
-    Protected WithEvents CtlAllamiPark1 As CtlAllarmiPark
-    Private Sub CtlAllamiPark1_SoglieModificate(ByVal sender As Object, ByVal e As System.EventArgs) Handles CtlAllamiPark1.SoglieModificate
+    Protected WithEvents CtlAllarmiPark1 As CtlAllarmiPark
+    Private Sub CtlAllamiPark1_SoglieModificate(ByVal sender As Object, ByVal e As System.EventArgs) Handles CtlAllarmiPark1.SoglieModificate
         ' Raised again with Me as sender, so listeners see this control whichever panel made the
         ' edit.
         RaiseEvent SoglieModificate(Me, e)

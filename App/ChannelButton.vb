@@ -105,7 +105,7 @@ Public Class ChannelButton
         Else
             uxProfileImg.Visible = True
             If DrTypeMod("ModType").ToString = "OUT" Then
-                Select Case CStr(Dr("Gestione").ToString)
+                Select Case Dr("Gestione").ToString
                     Case "OR"
                         uxProfileImg.Image = My.Resources.or_icon
                     Case ""

@@ -156,12 +156,12 @@ Public Class CheckConfigurationOld
     Private Shared Function CheckDetectors() As Boolean
 
         Try
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\detectors.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\detectors.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             '' Lettura intestazione file
-            Dim sensorCount As Short = ReadInt16(bwStream)
+            Dim sensorCount As Short = ReadInt16(reader)
             ' The header is 4 bytes: a big-endian Int16 count followed by 2 unused bytes.
-            bwStream.ReadBytes(2)
+            reader.ReadBytes(2)
 
             ' Each detector record is 148 bytes: 25 big-endian Int32 values (100), flags and
             ' avgTime (4), three 12-byte ASCII fields (36) and eight single bytes. A zero or
@@ -169,50 +169,50 @@ Public Class CheckConfigurationOld
             For i As Integer = 1 To sensorCount
 
                 ' Lettura struttura sensore 
-                Dim soglia1 As Integer = ReadInt32(bwStream)
-                Dim soglia2 As Integer = ReadInt32(bwStream)
-                Dim soglia3 As Integer = ReadInt32(bwStream)
-                Dim soglia1ave As Integer = ReadInt32(bwStream)
-                Dim soglia2ave As Integer = ReadInt32(bwStream)
-                Dim soglia3ave As Integer = ReadInt32(bwStream)
-                Dim isteresi As Integer = ReadInt32(bwStream)
-                Dim overrange As Integer = ReadInt32(bwStream)
-                Dim underscale As Integer = ReadInt32(bwStream)
-                Dim fullscale As Integer = ReadInt32(bwStream)
-                Dim minA1 As Integer = ReadInt32(bwStream)
-                Dim maxA1 As Integer = ReadInt32(bwStream)
-                Dim minA2 As Integer = ReadInt32(bwStream)
-                Dim maxA2 As Integer = ReadInt32(bwStream)
-                Dim minA3 As Integer = ReadInt32(bwStream)
-                Dim maxA3 As Integer = ReadInt32(bwStream)
-                Dim minA1ave As Integer = ReadInt32(bwStream)
-                Dim maxA1ave As Integer = ReadInt32(bwStream)
-                Dim minA2ave As Integer = ReadInt32(bwStream)
-                Dim maxA2ave As Integer = ReadInt32(bwStream)
-                Dim minA3ave As Integer = ReadInt32(bwStream)
-                Dim maxA3ave As Integer = ReadInt32(bwStream)
-                Dim minIste As Integer = ReadInt32(bwStream)
-                Dim maxIste As Integer = ReadInt32(bwStream)
-                Dim funSc As Integer = ReadInt32(bwStream)
+                Dim soglia1 As Integer = ReadInt32(reader)
+                Dim soglia2 As Integer = ReadInt32(reader)
+                Dim soglia3 As Integer = ReadInt32(reader)
+                Dim soglia1ave As Integer = ReadInt32(reader)
+                Dim soglia2ave As Integer = ReadInt32(reader)
+                Dim soglia3ave As Integer = ReadInt32(reader)
+                Dim isteresi As Integer = ReadInt32(reader)
+                Dim overrange As Integer = ReadInt32(reader)
+                Dim underscale As Integer = ReadInt32(reader)
+                Dim fullscale As Integer = ReadInt32(reader)
+                Dim minA1 As Integer = ReadInt32(reader)
+                Dim maxA1 As Integer = ReadInt32(reader)
+                Dim minA2 As Integer = ReadInt32(reader)
+                Dim maxA2 As Integer = ReadInt32(reader)
+                Dim minA3 As Integer = ReadInt32(reader)
+                Dim maxA3 As Integer = ReadInt32(reader)
+                Dim minA1ave As Integer = ReadInt32(reader)
+                Dim maxA1ave As Integer = ReadInt32(reader)
+                Dim minA2ave As Integer = ReadInt32(reader)
+                Dim maxA2ave As Integer = ReadInt32(reader)
+                Dim minA3ave As Integer = ReadInt32(reader)
+                Dim maxA3ave As Integer = ReadInt32(reader)
+                Dim minIste As Integer = ReadInt32(reader)
+                Dim maxIste As Integer = ReadInt32(reader)
+                Dim funSc As Integer = ReadInt32(reader)
                 ' The flags word is built high byte first to match the big-endian layout. Example:
                 ' bytes 80 02 give 0x8002 = 32770, so bits 32768 and 2 are both set.
-                Dim flags As UInt16 = bwStream.ReadByte
+                Dim flags As UInt16 = reader.ReadByte
                 flags <<= 8
-                flags += bwStream.ReadByte
-                Dim avgTime As Short = ReadInt16(bwStream)
+                flags += reader.ReadByte
+                Dim avgTime As Short = ReadInt16(reader)
                 ' ASCII.GetString keeps any padding bytes, so the fixed 12-byte fields are not
                 ' trimmed.
-                Dim nomeGas As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim um As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim descr As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim indMod As Byte = bwStream.ReadByte
-                Dim indSens As Byte = bwStream.ReadByte
-                Dim manut As Byte = bwStream.ReadByte
-                Dim durata As Byte = bwStream.ReadByte
-                Dim stepTime As Byte = bwStream.ReadByte
-                Dim fattoreConv As Byte = bwStream.ReadByte
-                Dim numCifre As Byte = bwStream.ReadByte
-                Dim tipoSens As Byte = bwStream.ReadByte
+                Dim nomeGas As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim um As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim descr As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim indMod As Byte = reader.ReadByte
+                Dim indSens As Byte = reader.ReadByte
+                Dim manut As Byte = reader.ReadByte
+                Dim durata As Byte = reader.ReadByte
+                Dim stepTime As Byte = reader.ReadByte
+                Dim fattoreConv As Byte = reader.ReadByte
+                Dim numCifre As Byte = reader.ReadByte
+                Dim tipoSens As Byte = reader.ReadByte
 
                 _dtDetectors.Rows.Add(soglia1, soglia2, soglia3, soglia1ave, soglia2ave, soglia3ave, _
                   isteresi, overrange, underscale, fullscale, _
@@ -222,7 +222,7 @@ Public Class CheckConfigurationOld
                   nomeGas, um, descr, _
                   indMod, indSens, manut, durata, stepTime, fattoreConv, numCifre, tipoSens)
             Next
-            bwStream.Close()
+            reader.Close()
 
             ' The count is checked only after every record has been read, so a file shorter than
             ' its count fails with a read exception before this limit is reached.
@@ -372,36 +372,36 @@ Public Class CheckConfigurationOld
     Private Shared Function CheckEvents() As Boolean
 
         Try
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\events.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\events.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             '' Lettura intestazione file
-            Dim eqnCount As Short = ReadInt16(bwStream)
-            bwStream.ReadBytes(2)
+            Dim eqnCount As Short = ReadInt16(reader)
+            reader.ReadBytes(2)
 
             ' Each equation record is 72 bytes: an Int32 ID, voting, event count, 2 unused bytes,
             ' then 16 event slots of 4 bytes. All 16 slots are read to stay aligned; only the
             ' first eqnEvents are kept.
             For i As Integer = 1 To eqnCount
 
-                Dim eqnID As Integer = ReadInt32(bwStream)
-                Dim eqnVoting As Byte = bwStream.ReadByte
-                Dim eqnEvents As Byte = bwStream.ReadByte
-                bwStream.ReadBytes(2)
+                Dim eqnID As Integer = ReadInt32(reader)
+                Dim eqnVoting As Byte = reader.ReadByte
+                Dim eqnEvents As Byte = reader.ReadByte
+                reader.ReadBytes(2)
 
                 _dtEquations.Rows.Add(eqnID, eqnVoting, eqnEvents)
 
                 For j As Integer = 1 To 16
-                    Dim evIndMod As Byte = bwStream.ReadByte
-                    Dim evIndSens As Byte = bwStream.ReadByte
-                    Dim evType As Byte = bwStream.ReadByte
-                    Dim evFlags As Byte = bwStream.ReadByte
+                    Dim evIndMod As Byte = reader.ReadByte
+                    Dim evIndSens As Byte = reader.ReadByte
+                    Dim evType As Byte = reader.ReadByte
+                    Dim evFlags As Byte = reader.ReadByte
 
                     If j <= eqnEvents Then
                         _dtEvents.Rows.Add(eqnID, j, evIndMod, evIndSens, evType, evFlags)
                     End If
                 Next
             Next
-            bwStream.Close()
+            reader.Close()
 
             ' The limit is 256 equations when CPU_TYPE is 2 and 8192 otherwise, checked after
             ' reading.
@@ -493,23 +493,23 @@ Public Class CheckConfigurationOld
         Try
 
             ' Caricamento in memoria del contenuto del file gas.cfg
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\gas.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\gas.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             ' Lettura intestazione file
-            Dim gasCount As Byte = bwStream.ReadByte
-            bwStream.ReadBytes(3)
+            Dim gasCount As Byte = reader.ReadByte
+            reader.ReadBytes(3)
 
             ' Each gas record is 28 bytes: an Int32 ID and two 12-byte ASCII fields. The header is
             ' a 1-byte count plus 3 unused bytes.
             For i As Integer = 1 To gasCount
 
-                Dim gasId As Integer = ReadInt32(bwStream)
-                Dim gasName As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim gasUM As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
+                Dim gasId As Integer = ReadInt32(reader)
+                Dim gasName As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim gasUM As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
 
                 _dtGas.Rows.Add(gasId, gasName, gasUM)
             Next
-            bwStream.Close()
+            reader.Close()
 
             ' Galileo firmware can't manage more than 32 gases
             If CPU_TYPE = 2 Then
@@ -547,29 +547,29 @@ Public Class CheckConfigurationOld
         Try
 
             ' Caricamento in memoria del contenuto del file ModInput.cfg
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\ModInput.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\ModInput.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             ' Lettura intestazione file
-            Dim number As Byte = bwStream.ReadByte
-            bwStream.ReadBytes(3)
+            Dim number As Byte = reader.ReadByte
+            reader.ReadBytes(3)
 
             ' Each input-module record is 24 bytes: zone ID, serial number, 12-byte description,
             ' address, type, one ignored byte and loop. The header is a 1-byte count plus 3 unused
             ' bytes.
             For i As Integer = 1 To number
 
-                Dim zoneId As Integer = ReadInt32(bwStream)
-                Dim serialNo As Integer = ReadInt32(bwStream)
-                Dim descr As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim address As Byte = bwStream.ReadByte
-                Dim modType As Integer = bwStream.ReadByte
-                Dim notused As Byte = bwStream.ReadByte
-                Dim loop_ As Integer = bwStream.ReadByte
+                Dim zoneId As Integer = ReadInt32(reader)
+                Dim serialNo As Integer = ReadInt32(reader)
+                Dim descr As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim address As Byte = reader.ReadByte
+                Dim modType As Integer = reader.ReadByte
+                Dim notused As Byte = reader.ReadByte
+                Dim loop_ As Integer = reader.ReadByte
 
                 _dtMod.Rows.Add(zoneId, serialNo, descr, address, modType, loop_)
 
             Next
-            bwStream.Close()
+            reader.Close()
 
             'Verifica della coerenza dei moduli
             Dim LastAddress As Integer = -1
@@ -623,28 +623,28 @@ Public Class CheckConfigurationOld
         Try
 
             'CARICAMENTO IN MEMORIA DI "ModRelay.cfg"
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\ModRelay.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\ModRelay.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             'LETTURA DELL'HEADER DEL FILE
-            Dim numero As Byte = bwStream.ReadByte
-            bwStream.ReadBytes(3)
+            Dim numero As Byte = reader.ReadByte
+            reader.ReadBytes(3)
 
             For i As Integer = 1 To numero
 
                 ' The first field is stored in the IDZona column and checked against _dtZone, as
                 ' for input modules. The 24-byte layout matches ModInput.cfg.
-                Dim addr As Integer = ReadInt32(bwStream)
-                Dim snumber As Integer = ReadInt32(bwStream)
-                Dim descr As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim address As Byte = bwStream.ReadByte
-                Dim modType As Integer = bwStream.ReadByte
-                Dim notused As Byte = bwStream.ReadByte
-                Dim loop_ As Integer = bwStream.ReadByte
+                Dim zoneId As Integer = ReadInt32(reader)
+                Dim snumber As Integer = ReadInt32(reader)
+                Dim descr As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim address As Byte = reader.ReadByte
+                Dim modType As Integer = reader.ReadByte
+                Dim notused As Byte = reader.ReadByte
+                Dim loop_ As Integer = reader.ReadByte
 
-                _dtModRelay.Rows.Add(addr, snumber, descr, address, modType, loop_)
+                _dtModRelay.Rows.Add(zoneId, snumber, descr, address, modType, loop_)
 
             Next
-            bwStream.Close()
+            reader.Close()
 
             'Verifica della coerenza dei moduli
             'ordinamento in base all'indirizzo crescente
@@ -700,30 +700,30 @@ Public Class CheckConfigurationOld
             _dtRelayEq.Clear()
 
             'CARICAMENTO IN MEMORIA DI "relay.cfg"
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\relay.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\relay.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             'LETTURA DELL'HEADER DEL FILE
-            Dim relayCount As Short = ReadInt16(bwStream)
-            bwStream.ReadBytes(2)
+            Dim relayCount As Short = ReadInt16(reader)
+            reader.ReadBytes(2)
 
             For i As Integer = 1 To relayCount
                 Dim IDRelay As Integer = i
 
-                Dim aDelayAtt As Short = ReadInt16(bwStream)
-                Dim aDelayDis As Short = ReadInt16(bwStream)
-                Dim minAtt As Short = ReadInt16(bwStream)
-                Dim maxAtt As Short = ReadInt16(bwStream)
-                Dim minDisatt As Short = ReadInt16(bwStream)
-                Dim maxDisatt As Short = ReadInt16(bwStream)
-                Dim NumVoting As Short = ReadInt16(bwStream)
-                Dim NumEq As Short = ReadInt16(bwStream)
-                Dim sDescr As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-                Dim idMod As Byte = bwStream.ReadByte
-                Dim idSensore As Byte = bwStream.ReadByte
-                Dim tipoRelay As Byte = bwStream.ReadByte
-                Dim tipoAtt As Byte = bwStream.ReadByte
-                Dim flags As Byte = bwStream.ReadByte
-                bwStream.ReadBytes(3)
+                Dim aDelayAtt As Short = ReadInt16(reader)
+                Dim aDelayDis As Short = ReadInt16(reader)
+                Dim minAtt As Short = ReadInt16(reader)
+                Dim maxAtt As Short = ReadInt16(reader)
+                Dim minDisatt As Short = ReadInt16(reader)
+                Dim maxDisatt As Short = ReadInt16(reader)
+                Dim NumVoting As Short = ReadInt16(reader)
+                Dim NumEq As Short = ReadInt16(reader)
+                Dim sDescr As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+                Dim idMod As Byte = reader.ReadByte
+                Dim idSensore As Byte = reader.ReadByte
+                Dim tipoRelay As Byte = reader.ReadByte
+                Dim tipoAtt As Byte = reader.ReadByte
+                Dim flags As Byte = reader.ReadByte
+                reader.ReadBytes(3)
 
                 ' The row's IDRelay column gets idSensore, the channel byte read from the record.
                 ' The 1-based record position goes into ID and is also the key written to
@@ -734,10 +734,10 @@ Public Class CheckConfigurationOld
                 ' aligned with the next relay; only the first NumEq are kept. A relay record is
                 ' therefore 36 + 1024 = 1060 bytes.
                 For w As Integer = 1 To 256
-                    Dim indirMod As Byte = bwStream.ReadByte
-                    Dim indirSens As Byte = bwStream.ReadByte
-                    Dim tipoEvt As Byte = bwStream.ReadByte
-                    Dim flagsEq As Byte = bwStream.ReadByte
+                    Dim indirMod As Byte = reader.ReadByte
+                    Dim indirSens As Byte = reader.ReadByte
+                    Dim tipoEvt As Byte = reader.ReadByte
+                    Dim flagsEq As Byte = reader.ReadByte
 
                     If w <= NumEq Then
                         _dtRelayEq.Rows.Add(IDRelay, indirMod, indirSens, tipoEvt, flagsEq)
@@ -745,7 +745,7 @@ Public Class CheckConfigurationOld
 
                 Next
             Next
-            bwStream.Close()
+            reader.Close()
 
             If CPU_TYPE = 2 Then
                 ' Galileo firmware can't handle more than 16 relays
@@ -822,22 +822,22 @@ Public Class CheckConfigurationOld
 
         Try
 
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\settings.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\settings.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             ' The first 30 bytes (two Int16 values, two 12-byte strings, 2 bytes) are read only to
             ' reach BusArch.
-            Dim nu1 As Short = ReadInt16(bwStream)
-            Dim nu2 As Short = ReadInt16(bwStream)
-            Dim nu3 As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-            Dim nu4 As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
-            bwStream.ReadBytes(2)
+            Dim nu1 As Short = ReadInt16(reader)
+            Dim nu2 As Short = ReadInt16(reader)
+            Dim nu3 As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+            Dim nu4 As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
+            reader.ReadBytes(2)
 
-            Dim BusArch As Byte = bwStream.ReadByte
-            Dim SCADAAddress As Byte = bwStream.ReadByte
-            Dim nui As Byte = bwStream.ReadByte
-            Dim numOperatorPwd As Byte = bwStream.ReadByte
-            Dim numMaintenancePwd As Byte = bwStream.ReadByte
-            Dim numEngineerPwd As Byte = bwStream.ReadByte
+            Dim BusArch As Byte = reader.ReadByte
+            Dim SCADAAddress As Byte = reader.ReadByte
+            Dim nui As Byte = reader.ReadByte
+            Dim numOperatorPwd As Byte = reader.ReadByte
+            Dim numMaintenancePwd As Byte = reader.ReadByte
+            Dim numEngineerPwd As Byte = reader.ReadByte
 
             'Tabella delle password
             Dim passwordTable As New DataTable
@@ -848,16 +848,16 @@ Public Class CheckConfigurationOld
             ' passwords, 32-47 maintenance and 48-63 engineer. The offsets 32 and 48 below depend
             ' on this order.
             For i As Integer = 1 To 32
-                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(4)), "Operatore")
+                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(reader.ReadBytes(4)), "Operatore")
             Next
             For i As Integer = 1 To 16
-                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(4)), "Maintenance")
+                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(reader.ReadBytes(4)), "Maintenance")
             Next
             For i As Integer = 1 To 16
-                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(4)), "Engineer")
+                passwordTable.Rows.Add(System.Text.Encoding.ASCII.GetString(reader.ReadBytes(4)), "Engineer")
             Next
 
-            bwStream.Close()
+            reader.Close()
 
             If BusArch <> 0 AndAlso BusArch <> 1 Then
                 Trace("Wrong BUS Architecture: " & BusArch)
@@ -922,23 +922,23 @@ Public Class CheckConfigurationOld
         Try
 
             ' Caricamento in memoria del contenuto del file zone.cfg
-            Dim bwStream As New IO.BinaryReader(New IO.FileStream(_folder & "\zone.cfg", IO.FileMode.Open, IO.FileAccess.Read))
+            Dim reader As New IO.BinaryReader(New IO.FileStream(_folder & "\zone.cfg", IO.FileMode.Open, IO.FileAccess.Read))
 
             ' Lettura intestazione file
-            Dim zoneCount As Byte = bwStream.ReadByte
-            bwStream.ReadBytes(3)
+            Dim zoneCount As Byte = reader.ReadByte
+            reader.ReadBytes(3)
 
             ' Lettura delle zone
             For i As Integer = 1 To zoneCount
 
-                Dim zoneId As Integer = ReadInt32(bwStream)
-                bwStream.ReadBytes(4)
-                Dim descr As String = System.Text.Encoding.ASCII.GetString(bwStream.ReadBytes(12))
+                Dim zoneId As Integer = ReadInt32(reader)
+                reader.ReadBytes(4)
+                Dim descr As String = System.Text.Encoding.ASCII.GetString(reader.ReadBytes(12))
 
                 _dtZone.Rows.Add(zoneId, descr)
             Next
 
-            bwStream.Close()
+            reader.Close()
 
             'Verifica della coerenza delle zone
             'ordinamento in base allo zone ID

@@ -75,7 +75,7 @@ Friend Module Globali
     ' A module address with no row gives 0, so the next lookup searches IDTipoMod=0 and the shades
     ' fall to Case Else.
     Dim modType As Integer = Nz(CurrentData.ConfigLookup("IDTipoMod", "tab_Moduli", "Address = " & drChan("ModAddr").ToString), 0)
-    Dim relType As Integer = Nz(CurrentData.ConfigLookup("CodFw", "lkp_TipiMod", "IDTipoMod=" & modType), 0)
+    Dim modFwCode As Integer = Nz(CurrentData.ConfigLookup("CodFw", "lkp_TipiMod", "IDTipoMod=" & modType), 0)
 
     Dim cl As Color = Color.White
 
@@ -89,7 +89,7 @@ Friend Module Globali
         cl = Color.FromName("Gray")
 
       Case 3, 50
-        Select Case relType
+        Select Case modFwCode
           Case 10
             cl = Color.FromName("Gold")
           Case 20
@@ -99,7 +99,7 @@ Friend Module Globali
         End Select
 
       Case 4
-        Select Case relType
+        Select Case modFwCode
 
           Case 10
             cl = Color.FromName("Orange")

@@ -15,7 +15,7 @@ Public Class CtlManageEvents
     Private _loading As Boolean = False
 
 
-    Private _dvr As DataRow
+    Private _drRelay As DataRow
     Private _dve As DataView
     ''' <summary>
     ''' Set when a listed event with code 2, 3 or 4 comes from a channel with IDProf = 1. It forces
@@ -100,21 +100,21 @@ Public Class CtlManageEvents
             rbModulo.Visible = True
         End If
 
-        _dvr = Nothing
+        _drRelay = Nothing
         _dve = Nothing
 
         If _drChan IsNot Nothing Then
 
-            _dvr = Globali.CurrentData.GetChannel(_drChan!ModAddr, _drChan!Address)
-            If _dvr IsNot Nothing Then
-                _dve = Globali.CurrentData.GetEvents(_dvr)
+            _drRelay = Globali.CurrentData.GetChannel(_drChan!ModAddr, _drChan!Address)
+            If _drRelay IsNot Nothing Then
+                _dve = Globali.CurrentData.GetEvents(_drRelay)
                 ' A null TipoRelay loads as sensor. Values other than 0, 1 or 2 load no panel.
-                Dim tipoRelay = Nz(_dvr("TipoRelay"), 0)
-                If tipoRelay = 0 Then 'SENSORE
+                Dim tipoRelay = Nz(_drRelay("TipoRelay"), 0)
+                If tipoRelay = TipoRelayEnum.RelayDiSensore Then 'SENSORE
                     CaricaTipoSensore()
-                ElseIf tipoRelay = 1 Then 'MODULO
+                ElseIf tipoRelay = TipoRelayEnum.RelayDiModulo Then 'MODULO
                     CaricaTipoModulo()
-                ElseIf tipoRelay = 2 Then 'EVENTI GENERICI
+                ElseIf tipoRelay = TipoRelayEnum.RelayGenerico Then 'EVENTI GENERICI
                     CaricaTipoGenerico()
                 End If
                 If _drChan.Table.Columns.Contains("LatchingRelay") Then
@@ -259,32 +259,32 @@ Public Class CtlManageEvents
     ''' Label10's text in brackets when faults count as alarms.
     ''' </summary>
     Private Sub AggiornaVotingSensore()
-        If _dvr Is Nothing OrElse _dve Is Nothing Then Return
-        If _dvr("Gestione").ToString().ToUpper() = "OR" Then
+        If _drRelay Is Nothing OrElse _dve Is Nothing Then Return
+        If _drRelay("Gestione").ToString().ToUpper() = "OR" Then
             lblVotingSensor.Visible = False
             rbOrSensor.Checked = True
         Else
             lblVotingSensor.Visible = True
             rbVotingSensor.Checked = True
-            If CBool(_dvr("FaultAsAlarm")) Then
-                lblVotingSensor.Text = _dvr("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
+            If CBool(_drRelay("FaultAsAlarm")) Then
+                lblVotingSensor.Text = _drRelay("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
             Else
-                lblVotingSensor.Text = _dvr("Voting") & " - " & _dve.Count
+                lblVotingSensor.Text = _drRelay("Voting") & " - " & _dve.Count
             End If
         End If
     End Sub
     Private Sub AggiornaVotingModulo()
-        If _dvr Is Nothing OrElse _dve Is Nothing Then Return
-        If _dvr("Gestione").ToString().ToUpper() = "OR" Then
+        If _drRelay Is Nothing OrElse _dve Is Nothing Then Return
+        If _drRelay("Gestione").ToString().ToUpper() = "OR" Then
             lblVotingModulo.Visible = False
             rbOrModule.Checked = True
         Else
             lblVotingModulo.Visible = True
             rbVotingModule.Checked = True
-            If CBool(_dvr("FaultAsAlarm")) Then
-                lblVotingModulo.Text = _dvr("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
+            If CBool(_drRelay("FaultAsAlarm")) Then
+                lblVotingModulo.Text = _drRelay("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
             Else
-                lblVotingModulo.Text = _dvr("Voting") & " - " & _dve.Count
+                lblVotingModulo.Text = _drRelay("Voting") & " - " & _dve.Count
             End If
         End If
     End Sub
@@ -297,8 +297,8 @@ Public Class CtlManageEvents
             pnlRelaySensor.Visible = True
             pnlRelayModule.Visible = False
             pnlRelayGeneric.Visible = False
-            If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayDiSensore)
+            If Not _loading AndAlso _drRelay IsNot Nothing Then
+                Globali.CurrentData.SetTipoRelay(_drRelay, TipoRelayEnum.RelayDiSensore)
                 ApplicaModificheARidondante()
             End If
 
@@ -307,8 +307,8 @@ Public Class CtlManageEvents
             pnlRelaySensor.Visible = False
             pnlRelayModule.Visible = True
             pnlRelayGeneric.Visible = False
-            If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayDiModulo)
+            If Not _loading AndAlso _drRelay IsNot Nothing Then
+                Globali.CurrentData.SetTipoRelay(_drRelay, TipoRelayEnum.RelayDiModulo)
                 ApplicaModificheARidondante()
             End If
 
@@ -317,8 +317,8 @@ Public Class CtlManageEvents
             pnlRelaySensor.Visible = False
             pnlRelayModule.Visible = False
             pnlRelayGeneric.Visible = True
-            If Not _loading AndAlso _dvr IsNot Nothing Then
-                Globali.CurrentData.SetTipoRelay(_dvr, TipoRelayEnum.RelayGenerico)
+            If Not _loading AndAlso _drRelay IsNot Nothing Then
+                Globali.CurrentData.SetTipoRelay(_drRelay, TipoRelayEnum.RelayGenerico)
                 ApplicaModificheARidondante()
             End If
         End If
@@ -438,16 +438,16 @@ Public Class CtlManageEvents
         For k = 0 To dtEvents.Rows.Count - 1
             fr.ComboBoxVoting.Items.Add(k + 1)
         Next
-        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_dvr("Voting"), 0))
-        fr.CheckBoxIsFaultAlarm.Checked = Nz(_dvr("FaultAsAlarm"), False)
+        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_drRelay("Voting"), 0))
+        fr.CheckBoxIsFaultAlarm.Checked = Nz(_drRelay("FaultAsAlarm"), False)
         fr.ListViewSelectedEventsItemsCount = dtEvents.Rows.Count
 
         ' On OK, Gestione becomes VOTING with the chosen count. The redundant channel is updated
         ' even on Cancel.
         If fr.ShowDialog() = DialogResult.OK Then
-            _dvr("Gestione") = "VOTING"
-            _dvr("Voting") = fr.ComboBoxVoting.SelectedItem
-            _dvr("FaultAsAlarm") = fr.CheckBoxIsFaultAlarm.Checked
+            _drRelay("Gestione") = "VOTING"
+            _drRelay("Voting") = fr.ComboBoxVoting.SelectedItem
+            _drRelay("FaultAsAlarm") = fr.CheckBoxIsFaultAlarm.Checked
             AggiornaVotingSensore()
         End If
         ApplicaModificheARidondante()
@@ -462,23 +462,23 @@ Public Class CtlManageEvents
             fr.ComboBoxVoting.Items.Add(k + 1)
         Next
 
-        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_dvr("Voting"), 0))
-        fr.CheckBoxIsFaultAlarm.Checked = Nz(_dvr("FaultAsAlarm"), False)
+        fr.ComboBoxVoting.SelectedItem = CInt(Nz(_drRelay("Voting"), 0))
+        fr.CheckBoxIsFaultAlarm.Checked = Nz(_drRelay("FaultAsAlarm"), False)
         fr.ListViewSelectedEventsItemsCount = dtEvents.Rows.Count
 
         If fr.ShowDialog() = DialogResult.OK Then
-            _dvr("Gestione") = "VOTING"
-            _dvr("Voting") = fr.ComboBoxVoting.SelectedItem
-            _dvr("FaultAsAlarm") = fr.CheckBoxIsFaultAlarm.Checked
+            _drRelay("Gestione") = "VOTING"
+            _drRelay("Voting") = fr.ComboBoxVoting.SelectedItem
+            _drRelay("FaultAsAlarm") = fr.CheckBoxIsFaultAlarm.Checked
             AggiornaVotingModulo()
         End If
         ApplicaModificheARidondante()
     End Sub
     Private Sub rbOrSensor_CheckedChanged(sender As Object, e As EventArgs) Handles rbOrModule.CheckedChanged, rbOrSensor.CheckedChanged
-        If _loading OrElse _dvr Is Nothing OrElse Not CType(sender, RadioButton).Checked Then Return
+        If _loading OrElse _drRelay Is Nothing OrElse Not CType(sender, RadioButton).Checked Then Return
         ' Switching to OR clears the voting count.
-        _dvr("Gestione") = "OR"
-        _dvr("Voting") = DBNull.Value
+        _drRelay("Gestione") = "OR"
+        _drRelay("Voting") = DBNull.Value
         If sender Is rbOrModule Then AggiornaVotingModulo() Else AggiornaVotingSensore()
         ApplicaModificheARidondante()
     End Sub

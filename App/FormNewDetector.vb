@@ -1,7 +1,7 @@
 Public Class FormNewDetector
 
     Private setting_FS As Boolean = False
-    Private tipo_soglia As Byte = 1
+    Private tipo_soglia As Byte = TipoSoglie.Salita
     Private Enum TipoSoglie
         Salita = 1
         Discesa = 2
@@ -125,7 +125,7 @@ Public Class FormNewDetector
         ' Every other profile falls back to rising and lets the user choose.
         Select Case cmbProfile.SelectedValue
             Case 4
-                tipo_soglia = 2
+                tipo_soglia = TipoSoglie.Discesa
                 rbDown.Checked = True
 
                 rbDown.Enabled = False
@@ -133,7 +133,7 @@ Public Class FormNewDetector
                 rbMixed.Enabled = False
                 cmbUM.SelectedText = "% O2"
             Case 8
-                tipo_soglia = 3
+                tipo_soglia = TipoSoglie.Misto
                 rbMixed.Checked = True
 
                 rbDown.Enabled = False
@@ -239,17 +239,17 @@ Public Class FormNewDetector
     ''' Equal values always fail. Type 1 needs s1 &lt; s2 &lt; s3, type 2 needs s1 &gt; s2 &gt; s3,
     ''' and type 3 needs s2 &lt; s1 &lt; s3. Any other type passes.
     ''' </summary>
-    Private Function Check(ByVal s1 As Decimal, ByVal s2 As Decimal, ByVal s3 As Decimal, ByVal TipoSoglie As Integer) As Boolean
-        Select Case TipoSoglie
-            Case 1
+    Private Function Check(ByVal s1 As Decimal, ByVal s2 As Decimal, ByVal s3 As Decimal, ByVal tipo As Integer) As Boolean
+        Select Case tipo
+            Case TipoSoglie.Salita
                 If s1 >= s2 OrElse s2 >= s3 Then
                     Return False
                 End If
-            Case 2
+            Case TipoSoglie.Discesa
                 If s1 <= s2 OrElse s2 <= s3 Then
                     Return False
                 End If
-            Case 3
+            Case TipoSoglie.Misto
                 If s1 <= s2 OrElse s1 >= s3 Then
                     Return False
                 End If

@@ -13,11 +13,11 @@ Public Class KeyValues
     ''' skipped, and a repeated key makes Add throw.
     ''' </summary>
     Public Sub FromString(ByVal s As String)
-        Dim kv() As String = s.Split("|"c)
+        Dim entries() As String = s.Split("|"c)
         Me.Clear()
-        For i As Integer = 0 To kv.Length - 1
-            Dim xkv = kv(i).Split("="c)
-            If xkv.Length = 2 Then Me.Add(xkv(0), xkv(1))
+        For i As Integer = 0 To entries.Length - 1
+            Dim pair = entries(i).Split("="c)
+            If pair.Length = 2 Then Me.Add(pair(0), pair(1))
         Next
     End Sub
 

@@ -123,8 +123,7 @@ Public Class LOOPOverview
     Private Sub ChannelClicked(sender As Object, e As EventArgs) Handles uxChan9.Click, uxChan8.Click, uxChan7.Click, uxChan6.Click, uxChan5.Click, uxChan32.Click, uxChan31.Click, uxChan30.Click, uxChan3.Click, uxChan29.Click, uxChan28.Click, uxChan27.Click, uxChan26.Click, uxChan25.Click, uxChan24.Click, uxChan23.Click, uxChan22.Click, uxChan21.Click, uxChan20.Click, uxChan2.Click, uxChan19.Click, uxChan18.Click, uxChan17.Click, uxChan16.Click, uxChan15.Click, uxChan14.Click, uxChan13.Click, uxChan12.Click, uxChan11.Click, uxChan10.Click, uxChan1.Click, uxChan4.Click
         ' The channel number is parsed from the control name, so tiles must keep the "uxChanN"
         ' naming.
-        Dim i As Integer = CInt(DirectCast(sender, Label).Name.Substring("uxChan".Length))
-        SelectedChannel = i
+        SelectedChannel = CInt(DirectCast(sender, Label).Name.Substring("uxChan".Length))
     End Sub
 
     Private Sub ChannelMouseEnter(sender As Object, e As EventArgs) Handles uxChan9.MouseEnter, uxChan8.MouseEnter, uxChan7.MouseEnter, uxChan6.MouseEnter, uxChan5.MouseEnter, uxChan32.MouseEnter, uxChan31.MouseEnter, uxChan30.MouseEnter, uxChan3.MouseEnter, uxChan29.MouseEnter, uxChan28.MouseEnter, uxChan27.MouseEnter, uxChan26.MouseEnter, uxChan25.MouseEnter, uxChan24.MouseEnter, uxChan23.MouseEnter, uxChan22.MouseEnter, uxChan21.MouseEnter, uxChan20.MouseEnter, uxChan2.MouseEnter, uxChan19.MouseEnter, uxChan18.MouseEnter, uxChan17.MouseEnter, uxChan16.MouseEnter, uxChan15.MouseEnter, uxChan14.MouseEnter, uxChan13.MouseEnter, uxChan12.MouseEnter, uxChan11.MouseEnter, uxChan10.MouseEnter, uxChan1.MouseEnter, uxChan4.MouseEnter

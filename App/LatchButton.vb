@@ -23,7 +23,7 @@ Public Class LatchButton
     End Property
     Private Sub SetLatchPicture()
         ' State 0 shows Latch, any other state LatchNo; the Blk images are used while disabled.
-        If m_Latch = 0 Then
+        If m_Latch = LatchState.LatchOn Then
             If Me.Enabled Then
                 PictureBox1.Image = My.Resources.Resources.Latch
             Else
@@ -51,7 +51,7 @@ Public Class LatchButton
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         ' Clicks while disabled are ignored.
         If Me.Enabled Then
-            If Latch = 0 Then
+            If Latch = LatchState.LatchOn Then
                 Latch = LatchState.LatchOff
             Else
                 Latch = LatchState.LatchOn

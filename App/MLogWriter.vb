@@ -116,13 +116,13 @@ Public Class MLogWriter
                 Dim errCode As Integer = LogReadUInt16(LogFile)
                 ' Select(...)(0) throws when the code is missing from CodiciEventi.txt, so that
                 ' record is dropped.
-                Dim dr1 As DataRow = dterrmsg.Select("id = " & errCode.ToString)(0)
+                Dim messageRow As DataRow = dterrmsg.Select("id = " & errCode.ToString)(0)
                 Dim Lingua As String = My.Application.UICulture.Name
                 ' Only "it-IT" and "en-EN" columns exist; other UI cultures fall back to "en-EN".
                 If dterrmsg.Columns.Contains(Lingua) Then
-                    dr("EventDesc") = dr1(My.Application.UICulture.Name).ToString
+                    dr("EventDesc") = messageRow(My.Application.UICulture.Name).ToString
                 Else
-                    dr("EventDesc") = dr1("en-EN").ToString
+                    dr("EventDesc") = messageRow("en-EN").ToString
                 End If
                 LogReadByte(LogFile)
                 LogReadByte(LogFile)
@@ -183,24 +183,24 @@ Public Class MLogWriter
                 ' This layout carries no module address, so it is fixed to 0.
                 dr("ModuleAddress") = 0
 
-                Dim drx As DataRow = Nothing
+                Dim channelRow As DataRow = Nothing
 
                 ' Only AIM (1) and relay (3) devices are matched to a configured channel. The
                 ' first channel with that address is used, and none found throws.
                 Select Case dr("DeviceType")
                     Case 1
-                        drx = dsCfg.Tables("ChannelAIM").Select("ChannelAddress = " & dr("ChannelAddress").ToString)(0)
+                        channelRow = dsCfg.Tables("ChannelAIM").Select("ChannelAddress = " & dr("ChannelAddress").ToString)(0)
                     Case 3
-                        drx = dsCfg.Tables("ChannelRelay").Select("ChannelAddress = " & dr("ChannelAddress").ToString)(0)
+                        channelRow = dsCfg.Tables("ChannelRelay").Select("ChannelAddress = " & dr("ChannelAddress").ToString)(0)
                 End Select
 
                 ' UM is set only for a matched channel; otherwise it stays DBNull.
-                If drx IsNot Nothing Then
-                    Dim dtDsel As DataView = dsProf.Tables("dtDetector").DefaultView
+                If channelRow IsNot Nothing Then
+                    Dim detectorView As DataView = dsProf.Tables("dtDetector").DefaultView
                     'Carica i tipi disponibili
-                    dtDsel.RowFilter = String.Format("detectorID = {0}", drx("DetectorID"))
-                    If dtDsel.Count > 0 Then
-                        dr("UM") = dtDsel(0)("MiuFullScale").ToString
+                    detectorView.RowFilter = String.Format("detectorID = {0}", channelRow("DetectorID"))
+                    If detectorView.Count > 0 Then
+                        dr("UM") = detectorView(0)("MiuFullScale").ToString
                     Else
                         dr("UM") = ""
                     End If
@@ -478,36 +478,36 @@ Public Class MLogWriter
     ''' </summary>
     Private Sub CaricaRecordTestuale(ByVal dtLog As DataTable, ByVal Riga As String, ByVal dsCfg As DataSet, ByVal dsProf As DataSet)
 
-        Dim xRecord As DataRow
+        Dim logRow As DataRow
         Dim RigaSplit() As String
         Dim ix As Integer
 
         If Not Riga.Contains(Chr(26)) Then
-            xRecord = dtLog.NewRow
+            logRow = dtLog.NewRow
             RigaSplit = Riga.Split(",")
             If RigaSplit.Length = 10 Then
                 ' ix is reset for every line, so every text record gets ID 1.
                 ix = 1
                 ' Any parse failure drops the line without notice.
                 Try
-                    xRecord("ID") = ix
-                    xRecord("EventID") = ParseValLogTxt(RigaSplit(0))
-                    xRecord("EventDate") = ParseDateLogTxt(RigaSplit(9))
-                    xRecord("EventDesc") = ParseValLogTxt(RigaSplit(4))
-                    xRecord("Value") = ParseValLogTxt(RigaSplit(8))
-                    xRecord("UM") = ParseUMLogTxt(RigaSplit(8))
+                    logRow("ID") = ix
+                    logRow("EventID") = ParseValLogTxt(RigaSplit(0))
+                    logRow("EventDate") = ParseDateLogTxt(RigaSplit(9))
+                    logRow("EventDesc") = ParseValLogTxt(RigaSplit(4))
+                    logRow("Value") = ParseValLogTxt(RigaSplit(8))
+                    logRow("UM") = ParseUMLogTxt(RigaSplit(8))
 
-                    xRecord("CpuID") = ParseValLogTxt(RigaSplit(1))
-                    xRecord("UserID") = ParseValLogTxt(RigaSplit(2))
-                    xRecord("EventType") = ParseValLogTxt(RigaSplit(3))
-                    xRecord("DeviceType") = ParseValLogTxt(RigaSplit(5))
-                    xRecord("AreaID") = ParseValLogTxt(RigaSplit(6))
+                    logRow("CpuID") = ParseValLogTxt(RigaSplit(1))
+                    logRow("UserID") = ParseValLogTxt(RigaSplit(2))
+                    logRow("EventType") = ParseValLogTxt(RigaSplit(3))
+                    logRow("DeviceType") = ParseValLogTxt(RigaSplit(5))
+                    logRow("AreaID") = ParseValLogTxt(RigaSplit(6))
                     ' The field 7 value needs at least five characters: "01203" gives module 12
                     ' and channel 3.
-                    xRecord("ModuleAddress") = ParseValLogTxt(RigaSplit(7)).Substring(0, 3)
-                    xRecord("ChannelAddress") = ParseValLogTxt(RigaSplit(7)).Substring(3, 2)
+                    logRow("ModuleAddress") = ParseValLogTxt(RigaSplit(7)).Substring(0, 3)
+                    logRow("ChannelAddress") = ParseValLogTxt(RigaSplit(7)).Substring(3, 2)
 
-                    dtLog.Rows.Add(xRecord)
+                    dtLog.Rows.Add(logRow)
                     ix = ix + 1
                 Catch ex As Exception
 
@@ -524,7 +524,6 @@ Public Class MLogWriter
         Return field.Split(":")(1).Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "").Trim
     End Function
     Private Function ParseDateLogTxt(ByVal field As String) As Date
-        Dim res As DateTime
         Dim sArr() As String
         Dim format As String
         Dim provider As System.IFormatProvider
@@ -534,8 +533,7 @@ Public Class MLogWriter
         sArr = field.Split(" ")
         format = "dd\/MM\/yyyy HH\:mm"
         provider = System.Globalization.CultureInfo.CreateSpecificCulture("it-IT").DateTimeFormat
-        res = DateTime.ParseExact(sArr(1) & " " & sArr(2), format, provider)
-        Return res
+        Return DateTime.ParseExact(sArr(1) & " " & sArr(2), format, provider)
     End Function
 
     ''' <summary>
@@ -559,10 +557,8 @@ Public Class MLogWriter
 
     Private Function ParseTimeLogTxt(ByVal field As String) As String
         Dim sArr() As String
-        Dim tOra As String
         sArr = field.Split(":")
-        tOra = sArr(1).Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "").Trim & ":" & sArr(2).Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "").Trim & ":00"
-        Return tOra
+        Return sArr(1).Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "").Trim & ":" & sArr(2).Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "").Trim & ":00"
     End Function
 
 #End Region

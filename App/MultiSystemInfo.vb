@@ -1,6 +1,6 @@
 Public NotInheritable Class MultiSystemInfo
 
-  Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub MultiSystemInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Try
       ApplicationTitle.Text = Nz(TipoCentrale("DescTipoCent").ToString, "Configuratore Centrali Galileo")
       Version.Text &= Versione

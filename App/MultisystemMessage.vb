@@ -75,7 +75,7 @@
     Dim MultisystemStartMsg1() As Byte = {1, 1, 21, CByte(70), CByte(63)}
     Dim MultisystemStartMsg2() As Byte = {1, 1, 6, CByte(100), CByte(63)}
 
-    If byteCompare(byteValue) Then
+    If IsLongEnough(byteValue) Then
       Return True
     Else
       Return RaiseError(Modality, strSourceError, "Risposta non riconosciuta")
@@ -140,25 +140,25 @@
   ''' The result depends only on length. Three or more bytes give True, and every branch for shorter
   ''' arrays gives False.
   ''' </summary>
-  Private Shared Function byteCompare(ByRef byteValue() As Byte) As Boolean
+  Private Shared Function IsLongEnough(ByRef byteValue() As Byte) As Boolean
 
     If byteValue.Length < 3 Then
       If (byteValue(0) = 1) Then
         If byteValue(1) > 0 Then
           If (byteValue(2) <> 6) And (byteValue(2) <> 15) Then
 
-            byteCompare = False
+            IsLongEnough = False
           Else
-            byteCompare = False
+            IsLongEnough = False
           End If
         Else
-          byteCompare = False
+          IsLongEnough = False
         End If
       Else
-        byteCompare = False
+        IsLongEnough = False
       End If
     Else
-      byteCompare = True
+      IsLongEnough = True
     End If
 
   End Function

@@ -219,9 +219,9 @@ Public Class PageCanali
             End If
             PrintRedundantChannelInfo()
             lblMaintenance.Text = _drChan("MaintenanceInterval").ToString
-            lblProfile.Text = ComboBoxProfile.Text.ToString
-            lblGas.Text = ComboBoxGasType.Text.ToString
-            lblDetector.Text = ComboBoxFullscales.Text.ToString
+            lblProfile.Text = ComboBoxProfile.Text
+            lblGas.Text = ComboBoxGasType.Text
+            lblDetector.Text = ComboBoxFullscales.Text
 
             If Nz(_drChan("Status"), 0) <> 0 Then
                 ' True And x equals x, so Clone is enabled only for a set channel with InputType
@@ -292,8 +292,7 @@ Err_:
             ' The redundant partner receives the same combo values as the channel, so the pair
             ' stays alike.
             If CurrentData.HasRedundantChannel(_drChan) Then
-                Dim drRed As DataRow = CurrentData.GetRedundantChannel(_drChan)
-                Salva(drRed)
+                Salva(CurrentData.GetRedundantChannel(_drChan))
             End If
             ' The grid refresh moves the current cell. _loading keeps that move from reselecting
             ' the channel and reloading the editor during the save.

@@ -25,11 +25,11 @@ Public Class PageModuli
                 End If
 
                 ' A null "Zone" setting counts as False, which hides the zone description columns.
-                Dim zoneres As Boolean = Globali.Nz(TipoCentrale("Zone"), False)
-                Column2.Visible = zoneres
-                DataGridViewTextBoxColumn2.Visible = zoneres
-                DataGridViewTextBoxColumn7.Visible = zoneres
-                DataGridViewTextBoxColumn12.Visible = zoneres
+                Dim showZones As Boolean = Globali.Nz(TipoCentrale("Zone"), False)
+                Column2.Visible = showZones
+                DataGridViewTextBoxColumn2.Visible = showZones
+                DataGridViewTextBoxColumn7.Visible = showZones
+                DataGridViewTextBoxColumn12.Visible = showZones
             End If
         End If
     End Sub
@@ -218,8 +218,8 @@ Public Class PageModuli
 
     Private Sub ButtonDeleteModuleAIM_Click(sender As System.Object, e As System.EventArgs) Handles ButtonDeleteModuleAIM.Click
         If dgvAim.CurrentRow IsNot Nothing Then
-            Dim d As DataRow = CurrentData.GetModule(CInt(dgvAim.CurrentRow.DataBoundItem("Address")))
-            Dim iMod As Integer = CInt(d("Address"))
+            Dim moduleRow As DataRow = CurrentData.GetModule(CInt(dgvAim.CurrentRow.DataBoundItem("Address")))
+            Dim iMod As Integer = CInt(moduleRow("Address"))
             If CurrentData.IsModuleConfigured(iMod) Then
                 Dim dt As New DataTable
                 dt.Columns.Add("channel", GetType(Integer))
@@ -253,15 +253,15 @@ Public Class PageModuli
                 Next
 
 
-                Dim x As New FormConfCancMdl
-                x.Tabella = dt
+                Dim confirmDialog As New FormConfCancMdl
+                confirmDialog.Tabella = dt
                 ' If the user does not confirm, the handler exits without deleting anything.
-                If x.ShowDialog() <> DialogResult.OK Then GoTo theend
+                If confirmDialog.ShowDialog() <> DialogResult.OK Then GoTo theend
             End If
 
             ' Events that reference the module need an extra Yes/No confirmation, and No aborts
             ' the delete.
-            Dim vEventi As New DataView(CurrentData.DatasetConfig.Tables("tab_Eventi"), "ModAddr = " & d("Address"), "", DataViewRowState.CurrentRows)
+            Dim vEventi As New DataView(CurrentData.DatasetConfig.Tables("tab_Eventi"), "ModAddr = " & moduleRow("Address"), "", DataViewRowState.CurrentRows)
             If vEventi.Count > 0 AndAlso MsgBox(lblModuleWithRelays.Text + vbNewLine + lblContinue.Text, MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                 GoTo theend
             End If
@@ -363,9 +363,9 @@ theend:
                     dt.Rows.Add(dr1)
                 Next
 
-                Dim x As New FormConfCancMdl
-                x.Tabella = dt
-                If x.ShowDialog() <> DialogResult.OK Then GoTo theend
+                Dim confirmDialog As New FormConfCancMdl
+                confirmDialog.Tabella = dt
+                If confirmDialog.ShowDialog() <> DialogResult.OK Then GoTo theend
             End If
 
             Dim vEventi As New DataView(CurrentData.DatasetConfig.Tables("tab_Eventi"), "ModAddr = " & dr("Address"), "", DataViewRowState.CurrentRows)
@@ -436,10 +436,10 @@ theend:
                 dr("Loop") = ModifyModule.uxLoop.SelectedValue
                 dr("OtherInfo") = ModifyModule.TextBoxOtherInfo.Text
 
-                Dim x As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & TIPO_CENTRALE)(0)
+                Dim panelTypeRow As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("IDTipoCent = " & TIPO_CENTRALE)(0)
                 ' For panel types whose description does not contain this text, the checkbox alone
                 ' sets IDTipoMod to 4 (extension) or 3. This overrides the assignment above.
-                If Not x("DescTipoCent").ToString.Contains("Multiscan") AndAlso offset = 0 Then
+                If Not panelTypeRow("DescTipoCent").ToString.Contains("Multiscan") AndAlso offset = 0 Then
                     If ModifyModule.CheckBoxExtension.Checked Then
                         dr("IDTipoMod") = 4
                     Else
@@ -486,9 +486,9 @@ theend:
                     dt.Rows.Add(dr)
                 Next
 
-                Dim x As New FormConfCancMdl
-                x.Tabella = dt
-                If x.ShowDialog() <> DialogResult.OK Then
+                Dim confirmDialog As New FormConfCancMdl
+                confirmDialog.Tabella = dt
+                If confirmDialog.ShowDialog() <> DialogResult.OK Then
                     GoTo theend
                 End If
             End If
@@ -598,9 +598,9 @@ theend:
                     dt.Rows.Add(dr1)
                 Next
 
-                Dim x As New FormConfCancMdl
-                x.Tabella = dt
-                If x.ShowDialog() <> DialogResult.OK Then GoTo theend
+                Dim confirmDialog As New FormConfCancMdl
+                confirmDialog.Tabella = dt
+                If confirmDialog.ShowDialog() <> DialogResult.OK Then GoTo theend
             End If
 
             Dim vEventi As New DataView(CurrentData.DatasetConfig.Tables("tab_Eventi"), "ModAddr = " & dr("Address"), "", DataViewRowState.CurrentRows)
@@ -721,9 +721,9 @@ theend:
                     dt.Rows.Add(dr)
                 Next
 
-                Dim x As New FormConfCancMdl
-                x.Tabella = dt
-                If x.ShowDialog() <> DialogResult.OK Then GoTo theend
+                Dim confirmDialog As New FormConfCancMdl
+                confirmDialog.Tabella = dt
+                If confirmDialog.ShowDialog() <> DialogResult.OK Then GoTo theend
             End If
 
             CurrentData.DeleteModule(imod)

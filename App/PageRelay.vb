@@ -250,8 +250,7 @@ L0:
         Salva(_drChan)
 
         If CurrentData.HasRedundantChannel(_drChan) Then
-            Dim drCanRid = CurrentData.GetRedundantChannel(_drChan)
-            Salva(drCanRid)
+            Salva(CurrentData.GetRedundantChannel(_drChan))
         End If
 
         ' _loading stays True while the grid is rebound, so the selection moves it causes neither
@@ -373,14 +372,14 @@ L0:
             ' Display address: above 4000 subtract 4000, above 3000 subtract 3000, 1001 to 3000
             ' show 0, up to 1000 unchanged. For example 4005 gives 5, 3012 gives 12, 1001 gives 0,
             ' 7 gives 7.
-            For Each dr As DataGridViewRow In dgvCanali.Rows
-                dr.Cells("RealModAddr").Value = dr.Cells("ModAddr").Value
-                If dr.Cells("ModAddr").Value > 4000 Then
-                    dr.Cells("RealModAddr").Value = dr.Cells("ModAddr").Value - 4000
-                ElseIf dr.Cells("ModAddr").Value > 3000 Then
-                    dr.Cells("RealModAddr").Value = dr.Cells("ModAddr").Value - 3000
-                ElseIf dr.Cells("ModAddr").Value > 1000 Then
-                    dr.Cells("RealModAddr").Value = 0
+            For Each gridRow As DataGridViewRow In dgvCanali.Rows
+                gridRow.Cells("RealModAddr").Value = gridRow.Cells("ModAddr").Value
+                If gridRow.Cells("ModAddr").Value > 4000 Then
+                    gridRow.Cells("RealModAddr").Value = gridRow.Cells("ModAddr").Value - 4000
+                ElseIf gridRow.Cells("ModAddr").Value > 3000 Then
+                    gridRow.Cells("RealModAddr").Value = gridRow.Cells("ModAddr").Value - 3000
+                ElseIf gridRow.Cells("ModAddr").Value > 1000 Then
+                    gridRow.Cells("RealModAddr").Value = 0
                 End If
             Next
             ' seleziona la riga del canale corrente
@@ -647,8 +646,7 @@ L0:
                         chanAddr = dgvDataSource.Item(i)("Address")
                         ' Each target is passed as an Integer array {module, channel}. The list
                         ' may be empty.
-                        Dim arrChan() As Integer = {moduleAddr, chanAddr}
-                        listCheck.Add(arrChan)
+                        listCheck.Add(New Integer() {moduleAddr, chanAddr})
                     End If
                 End If
 

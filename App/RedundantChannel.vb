@@ -8,7 +8,7 @@ Public Class RedundantChannel
     Public RedundantChannelAction As Integer = 0
     Public RedundantChannelDataRow As DataRow = Nothing
 
-    Private Sub UserLogViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub RedundantChannel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Cleared on every load so a reused form never returns an earlier choice.
         RedundantChannelDataRow = Nothing
@@ -169,23 +169,23 @@ Public Class RedundantChannel
     ''' </summary>
     Private Function VerifyCompatibility(chan As DataRowView) As Integer
         ' Verifica compatibilità canali
-        Dim SelectedChan As DataRow = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & SourceChannelMod & " and Address = " & SourceChannelChan)(0)
+        Dim SourceChan As DataRow = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & SourceChannelMod & " and Address = " & SourceChannelChan)(0)
 
         Dim Result As Integer
 
-        If Nz(chan("IDProf"), 0) <> Nz(SelectedChan("IDProf"), 0) Then
+        If Nz(chan("IDProf"), 0) <> Nz(SourceChan("IDProf"), 0) Then
             Result = 1
-        ElseIf Nz(chan("IDGas"), 0) <> Nz(SelectedChan("IDGas"), 0) Then
+        ElseIf Nz(chan("IDGas"), 0) <> Nz(SourceChan("IDGas"), 0) Then
             Result = 2
-        ElseIf Nz(chan("Thr1"), 0) = Nz(SelectedChan("Thr1"), 0) And Nz(chan("Thr2"), 0) = Nz(SelectedChan("Thr2"), 0) And Nz(chan("Thr3"), 0) = Nz(SelectedChan("Thr3"), 0) And
-                Nz(chan("Overrange"), 0) = Nz(SelectedChan("Overrange"), 0) And Nz(chan("Hysteresis"), 0) = Nz(SelectedChan("Hysteresis"), 0) And
-                Nz(chan("AveThr1"), 0) = Nz(SelectedChan("AveThr1"), 0) And Nz(chan("AveThr2"), 0) = Nz(SelectedChan("AveThr2"), 0) And
-                Nz(chan("AveThr2"), 0) = Nz(SelectedChan("AveThr2"), 0) And Nz(chan("LatchingOverrange"), False) = Nz(SelectedChan("LatchingOverrange"), False) And
-               Nz(chan("DisableBuzzForThr1"), False) = Nz(SelectedChan("DisableBuzzForThr1"), False) Then
+        ElseIf Nz(chan("Thr1"), 0) = Nz(SourceChan("Thr1"), 0) And Nz(chan("Thr2"), 0) = Nz(SourceChan("Thr2"), 0) And Nz(chan("Thr3"), 0) = Nz(SourceChan("Thr3"), 0) And
+                Nz(chan("Overrange"), 0) = Nz(SourceChan("Overrange"), 0) And Nz(chan("Hysteresis"), 0) = Nz(SourceChan("Hysteresis"), 0) And
+                Nz(chan("AveThr1"), 0) = Nz(SourceChan("AveThr1"), 0) And Nz(chan("AveThr2"), 0) = Nz(SourceChan("AveThr2"), 0) And
+                Nz(chan("AveThr2"), 0) = Nz(SourceChan("AveThr2"), 0) And Nz(chan("LatchingOverrange"), False) = Nz(SourceChan("LatchingOverrange"), False) And
+               Nz(chan("DisableBuzzForThr1"), False) = Nz(SourceChan("DisableBuzzForThr1"), False) Then
 
             ' Both lists are sorted by IDEvt so that rows are paired by position.
             Dim rows() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & chan("ModAddr") & " and RelayChan = " & chan("Address"), "IDEvt")
-            Dim rows2() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & SelectedChan("ModAddr") & " and RelayChan = " & chan("Address"), "IDEvt")
+            Dim rows2() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & SourceChan("ModAddr") & " and RelayChan = " & chan("Address"), "IDEvt")
 
             ' Different counts return 5 before the loop, so the loop never indexes past the end of
             ' rows2.

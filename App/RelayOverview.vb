@@ -134,8 +134,7 @@ Public Class RelayOverview
 
     Private Sub ChannelClicked(sender As Object, e As EventArgs) Handles uxChan1.Click, uxChan10.Click, uxChan11.Click, uxChan12.Click, uxChan13.Click, uxChan14.Click, uxChan15.Click, uxChan16.Click, uxChan2.Click, uxChan3.Click, uxChan4.Click, uxChan5.Click, uxChan6.Click, uxChan7.Click, uxChan8.Click, uxChan9.Click
         ' The channel number comes from the label name, e.g. "uxChan12" gives 12.
-        Dim newChan As Integer = CType(sender, Label).Name.Substring("uxChan".Length)
-        SelectedChannel = newChan
+        SelectedChannel = CType(sender, Label).Name.Substring("uxChan".Length)
     End Sub
 
     Private Sub ChannelMouseEnter(sender As Object, e As EventArgs) Handles uxChan1.MouseEnter, uxChan10.MouseEnter, uxChan11.MouseEnter, uxChan12.MouseEnter, uxChan13.MouseEnter, uxChan14.MouseEnter, uxChan15.MouseEnter, uxChan16.MouseEnter, uxChan2.MouseEnter, uxChan3.MouseEnter, uxChan4.MouseEnter, uxChan5.MouseEnter, uxChan6.MouseEnter, uxChan7.MouseEnter, uxChan8.MouseEnter, uxChan9.MouseEnter

@@ -58,14 +58,14 @@ Public Class SerialSettings
         Try
             ' A stored "COM3" becomes 3. No selection or a non-numeric name throws, and the catch
             ' keeps the dialog open.
-            Dim portName As Integer = cmbSerialPort.SelectedItem.ToString.ToUpper.Replace("COM", "")
-            Dim boundrate As Integer = cmbSerialSpeed.SelectedItem
+            Dim portNumber As Integer = cmbSerialPort.SelectedItem.ToString.ToUpper.Replace("COM", "")
+            Dim baudRate As Integer = cmbSerialSpeed.SelectedItem
 
             ' Clearing first means the saved file always holds exactly one settings row.
             DatasetSerialSettings.Settings.Clear()
-            DatasetSerialSettings.Settings.AddSettingsRow(portName, boundrate, "", "", "", "", Convert.ToInt32(uxTimeout.Value), 0, 0)
+            DatasetSerialSettings.Settings.AddSettingsRow(portNumber, baudRate, "", "", "", "", Convert.ToInt32(uxTimeout.Value), 0, 0)
             DatasetSerialSettings.WriteXml(Configuration.GetApplicationVariable("AppDataPath") + "\SerialSettings.xml")
-            ComPortNumber = portName
+            ComPortNumber = portNumber
 
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
@@ -113,10 +113,8 @@ Public Class SerialSettings
         ' Names that are not both of the form COM# compare as equal.
         If x Like "COM*" AndAlso y Like "COM*" Then
             ' OK, they're both in the correct form
-            Dim xStr As String = x.ToString()
-            Dim yStr As String = y.ToString()
-            Dim xNum As Integer = xStr.Substring(3)
-            Dim yNum As Integer = yStr.Substring(3)
+            Dim xNum As Integer = x.ToString().Substring(3)
+            Dim yNum As Integer = y.ToString().Substring(3)
             If xNum < yNum Then
                 resultCode = -1
             ElseIf xNum > yNum Then
