@@ -297,8 +297,7 @@ Public Class GaldalorData
   End Function
 
   Public Function GetCentralUnits(Optional filter As String = "") As DataView
-    Dim dv As New DataView(DatasetConfig.Tables("lkp_tipicentrale"), filter, "DescTipoCent", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("lkp_tipicentrale"), filter, "DescTipoCent", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetSensorTypes() As DataView
@@ -443,8 +442,7 @@ Public Class GaldalorData
     ' An empty first entry with IDGas 0 is added. Sorted by DescGas, the empty string stays first.
     data.Rows.InsertAt(element, 0)
 
-    Dim final As New DataView(data, "", "DescGas", DataViewRowState.CurrentRows)
-    Return final
+    Return New DataView(data, "", "DescGas", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetDetector(detectorId As Integer) As DataRow
@@ -485,8 +483,7 @@ Public Class GaldalorData
     element("IDRiv") = 0
     data.Rows.InsertAt(element, 0)
 
-    Dim final As New DataView(data, "", "CodRiv", DataViewRowState.CurrentRows)
-    Return final
+    Return New DataView(data, "", "CodRiv", DataViewRowState.CurrentRows)
   End Function
 
   'Nel verbale di oggi é emerso che non ci sono vincoli fra la fullscale e il tipo di rilevatore (che una volta si chiamava detector ed ora rivelatore)
@@ -496,8 +493,7 @@ Public Class GaldalorData
     data.Columns.Add("CodRiv", GetType(System.String))
     data.Columns.Add("DescRiv", GetType(System.String))
 
-    Dim final As New DataView(data, "", "FullScale", DataViewRowState.CurrentRows)
-    Return final
+    Return New DataView(data, "", "FullScale", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetDetectorFromProfile(profileId As Integer, gasId As Integer, fullscale As Integer, detectorId As Integer) As DataRow
@@ -578,8 +574,7 @@ Public Class GaldalorData
   End Function
 
   Public Function GetZones() As DataView
-    Dim dv As New DataView(Me.DatasetConfig.Tables("tab_Zone"), "", "IDZona", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(Me.DatasetConfig.Tables("tab_Zone"), "", "IDZona", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetZone(address As Integer) As DataRow
@@ -664,18 +659,15 @@ Public Class GaldalorData
 
   ' METHODS RELATED TO MODULES '
   Public Function GetModules() As DataView
-    Dim dv As New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetModulesByZone(zoneId As Integer) As DataView
-    Dim dv As New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "IDZona = " & zoneId & " And Address <> 1001 And Address <> 1002", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "IDZona = " & zoneId & " And Address <> 1001 And Address <> 1002", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetModulesByLoop(loopNum As Integer) As DataView
-    Dim dv As New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "Loop = " & loopNum, "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(Me.DatasetConfig.Tables("tab_Moduli"), "Loop = " & loopNum, "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetModuleDescriptions() As List(Of String)
@@ -721,23 +713,19 @@ Public Class GaldalorData
   End Function
 
   Public Function GetInputModules(Optional all_inputs As Boolean = False) As DataView
-    Dim dv As New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod In (" & GetInputModulesInClause(all_inputs) & ")", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod In (" & GetInputModulesInClause(all_inputs) & ")", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetOutputModules(Optional all_outputs As Boolean = False) As DataView
-    Dim dv As New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetOutputModulesInClause(all_outputs) & ")", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetOutputModulesInClause(all_outputs) & ")", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetAimModules() As DataView
-    Dim dv As New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetInputModulesInClause() & ")", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetInputModulesInClause() & ")", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetLoopModules() As DataView
-    Dim dv As New DataView(DatasetConfig.Tables("tab_Moduli"), "IDTipoMod = 2", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("tab_Moduli"), "IDTipoMod = 2", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetSensorModules() As DataView
@@ -748,18 +736,15 @@ Public Class GaldalorData
       End If
     Next
 
-    Dim dv As New DataView(dt, "", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(dt, "", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetRelayModules() As DataView
-    Dim dv As New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetOutputModulesInClause() & ")", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Moduli"), "IDTipoMod IN (" & GetOutputModulesInClause() & ")", "Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetMonitors() As DataView
-    Dim dv As New DataView(DatasetConfig.Tables("tab_Moduli"), "IDTipoMod = 42", "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("tab_Moduli"), "IDTipoMod = 42", "Address", DataViewRowState.CurrentRows)
   End Function
 
   ''' <summary>
@@ -965,13 +950,11 @@ Public Class GaldalorData
     End If
 
 
-    Dim dv As New DataView(DatasetConfig.Tables("lkp_TipiEvtRelay"), filter, "IDTipoEvtRelay", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("lkp_TipiEvtRelay"), filter, "IDTipoEvtRelay", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetEventiModuli() As DataView
-    Dim dv As New DataView(DatasetConfig.Tables("lkp_TipiEvtRelay"), "Modulo = True", "IDTipoEvtRelay", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("lkp_TipiEvtRelay"), "Modulo = True", "IDTipoEvtRelay", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetTipoRelay(relay As DataRow) As TipoRelayEnum
@@ -1138,8 +1121,7 @@ Public Class GaldalorData
   End Function
 
   Public Function GetChannels(moduleAddress As Integer) As DataView
-    Dim dv As New DataView(Me.DatasetConfig.Tables("tab_Channels"), "ModAddr = " & moduleAddress, "Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(Me.DatasetConfig.Tables("tab_Channels"), "ModAddr = " & moduleAddress, "Address", DataViewRowState.CurrentRows)
   End Function
 
   ''' <summary>
@@ -1174,8 +1156,7 @@ Public Class GaldalorData
       clause = "ModAddr In (" & filter & ")"
     End If
 
-    Dim dv As New DataView(_dsConfig.Tables("tab_Channels"), clause, "ModAddr, Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Channels"), clause, "ModAddr, Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetInputChannelsGrid() As DataView
@@ -1211,8 +1192,7 @@ Public Class GaldalorData
       End If
     Next
 
-    Dim dv As New DataView(dt, "ModType <> 'OUT'", "ModAddr, Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(dt, "ModType <> 'OUT'", "ModAddr, Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetOutputChannelsGrid() As DataView
@@ -1244,8 +1224,7 @@ Public Class GaldalorData
       End If
     Next
 
-    Dim dv As New DataView(dt, "ModType = 'OUT'", "ModAddr, Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(dt, "ModType = 'OUT'", "ModAddr, Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetOutputChannels() As DataView
@@ -1264,8 +1243,7 @@ Public Class GaldalorData
       clause = "ModAddr not in (" & filter & ")"
     End If
 
-    Dim dv As New DataView(_dsConfig.Tables("tab_Channels"), clause, "ModAddr, Address", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(_dsConfig.Tables("tab_Channels"), clause, "ModAddr, Address", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetRedundantChannel(drChan As DataRow) As DataRow
@@ -1455,8 +1433,7 @@ Public Class GaldalorData
 
   Public Function GetEvents(relay As DataRow) As DataView
 
-    Dim dv As New DataView(DatasetConfig.Tables("tab_Eventi"), "RelayMod = " & relay("ModAddr").ToString & " and RelayChan = " & relay("Address").ToString, "IDEvt", DataViewRowState.CurrentRows)
-    Return dv
+    Return New DataView(DatasetConfig.Tables("tab_Eventi"), "RelayMod = " & relay("ModAddr").ToString & " and RelayChan = " & relay("Address").ToString, "IDEvt", DataViewRowState.CurrentRows)
   End Function
 
   Public Function GetEventTypeFromEventCode(eventCode As Integer) As DataRow

@@ -53,8 +53,7 @@ namespace Encryption {
             byte[] encryptedBytes = memoryStream.ToArray();
             memoryStream.Close();
             cryptostream.Close();
-            string InputTextEncrypted = System.Convert.ToBase64String(encryptedBytes);
-            return InputTextEncrypted;
+            return System.Convert.ToBase64String(encryptedBytes);
         }
 
         public static string DecryptString(string InputText, string Password) {
@@ -71,8 +70,7 @@ namespace Encryption {
                 while ((n = cryptostream.Read(originalBytes, read, originalBytes.Length - read)) > 0) read += n;
                 memoryStream.Close();
                 cryptostream.Close();
-                string InputTextDecrypted = Encoding.Unicode.GetString(originalBytes, 0, read);
-                return InputTextDecrypted;
+                return Encoding.Unicode.GetString(originalBytes, 0, read);
             } catch {
                 return "";
             }
@@ -82,8 +80,7 @@ namespace Encryption {
             StreamReader reader = File.OpenText(FileLocation);
             string decryptedText = DecryptString(reader.ReadToEnd(), Password);
             reader.Close();
-            StringReader inputStringReader = new StringReader(decryptedText);
-            return inputStringReader;
+            return new StringReader(decryptedText);
         }
     }
 }

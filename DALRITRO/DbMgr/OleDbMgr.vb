@@ -326,8 +326,7 @@ Namespace DbMgr
 
         Public Function Quote(value As Object) As String Implements IDbMgr.Quote
             ' effettua il quote del valore per poterlo inserire in query o gestire con VB
-            Dim s As String = value.ToString.Replace("'", "''")
-            Return s
+            Return value.ToString.Replace("'", "''")
         End Function
 
         ''' <summary>

@@ -80,8 +80,7 @@ Public Class Encryption
         Dim ReadFile As StreamReader = File.OpenText(FileLocation)
         Dim DecryptedText As String = DecryptString(ReadFile.ReadToEnd(), Password)
         ReadFile.Close()
-        Dim sReader As New StringReader(DecryptedText)
-        Return sReader
+        Return New StringReader(DecryptedText)
     End Function
 
     Private Shared Function InlineAssignHelper(Of T)(ByRef target As T, ByVal value As T) As T

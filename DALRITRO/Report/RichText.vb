@@ -174,28 +174,23 @@ Public Class RichText
 
 
         Private Shared Function Fuentes(ByVal pRtf As String) As String
-            Dim vReturn As String = BuscarTag(pRtf, cFuentes)
-            Return vReturn
+            Return BuscarTag(pRtf, cFuentes)
         End Function
 
         Private Shared Function Colores(ByVal pRtf As String) As String
-            Dim vReturn As String = BuscarTag(pRtf, cColores)
-            Return vReturn
+            Return BuscarTag(pRtf, cColores)
         End Function
 
         Private Shared Function HojaEstilos(ByVal pRtf As String) As String
-            Dim vReturn As String = BuscarTag(pRtf, cHojaEstilos)
-            Return vReturn
+            Return BuscarTag(pRtf, cHojaEstilos)
         End Function
 
         Private Shared Function Almacen(ByVal pRtf As String) As String
-            Dim vReturn As String = BuscarTag(pRtf, cAlmacen)
-            Return vReturn
+            Return BuscarTag(pRtf, cAlmacen)
         End Function
 
         Private Shared Function EstilosLatentes(ByVal pRtf As String) As String
-            Dim vReturn As String = BuscarTag(pRtf, cEstilosLatentes)
-            Return vReturn
+            Return BuscarTag(pRtf, cEstilosLatentes)
         End Function
 
 
