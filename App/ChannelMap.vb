@@ -50,17 +50,17 @@ Public Class ChannelMap
                 End If
             End If
             Me.uxAddress.Text = foundrowsLkp.Item("DescTipoMod").ToString + Extra
-            Dim t As Integer
-            Dim Temp As DataView
+            Dim numChan As Integer
+            Dim channelsView As DataView
             ' Addresses of 1000 or more are not shown next to the type.
             If foundrows(0)("Address") < 1000 Then
                 Me.uxAddress.Text += " - " + foundrows(0)("Address").ToString
             End If
             Me.uxAddress.TextAlign = ContentAlignment.MiddleLeft
-            t = foundrowsLkp.Item("NumChan")
-            ' Over 16 channels uses two rows of 17 columns at 80 px; otherwise one row of t+1
+            numChan = foundrowsLkp.Item("NumChan")
+            ' Over 16 channels uses two rows of 17 columns at 80 px; otherwise one row of numChan + 1
             ' columns, e.g. 8 channels give 9 columns.
-            If t > 16 Then
+            If numChan > 16 Then
                 Me.Height = 80
                 Me.uxChannels.Height = 80
                 Me.uxChannels.RowCount = 2
@@ -68,14 +68,14 @@ Public Class ChannelMap
             Else
                 Me.Height = 40
                 Me.uxChannels.Height = 40
-                Me.uxChannels.ColumnCount = t + 1
+                Me.uxChannels.ColumnCount = numChan + 1
             End If
 
             ' Sorting by Address lays the buttons out in channel order.
-            Temp = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Channels"), "ModAddr = " & _address, "Address", DataViewRowState.CurrentRows)
+            channelsView = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Channels"), "ModAddr = " & _address, "Address", DataViewRowState.CurrentRows)
 
-            For idx As Integer = 0 To Temp.Count - 1
-                Dim rowChan As DataRow = Temp(idx).Row
+            For idx As Integer = 0 To channelsView.Count - 1
+                Dim rowChan As DataRow = channelsView(idx).Row
                 Dim it As New ChannelButton
                 it.Address = _address
                 it.Channel = rowChan.Item("Address")

@@ -84,13 +84,13 @@ Public Class FormCompare
         Dim dv As New DataView(CurrentData.DatasetConfig.Tables("lkp_TipiCentrale"), "IDTipoCent = " & TipoCentrale("IDTipoCent").ToString, "", DataViewRowState.CurrentRows)
         ' ModSupported is a comma-separated list of module type ids, e.g. "1,4,7" gives three
         ' lookups.
-        Dim tm() As String = dv.ToTable.Rows(0).Item("ModSupported").ToString.Split(",")
+        Dim supportedTypeIds() As String = dv.ToTable.Rows(0).Item("ModSupported").ToString.Split(",")
         Dim res As String = ""
         Dim i As Integer = 0
         ' The loop index counts every supported type, even those with no modules, so the same type
         ' gets the same "modcount" key in both columns. This holds even if only one column shows
         ' that row.
-        For Each id As String In tm
+        For Each id As String In supportedTypeIds
             ' The (0) index throws if the id is missing from lkp_TipiMod.
             Dim rr As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiMod").Select("IDTipoMod=" & id)(0)
             Dim cnt As Integer = CurrentData.DatasetConfig.Tables("tab_Moduli").Select("IDTipoMod=" & rr("IDtipoMod").ToString).Length
@@ -131,7 +131,7 @@ Public Class FormCompare
         ' This reuses the supported-type list read from the current configuration, so both columns
         ' list the same types in the same order. Each id must also exist in the other
         ' configuration's lkp_TipiMod, or the (0) index throws.
-        For Each id As String In tm
+        For Each id As String In supportedTypeIds
             Dim rr As DataRow = _ds2.Tables("lkp_TipiMod").Select("IDTipoMod=" & id)(0)
             Dim cnt As Integer = _ds2.Tables("tab_Moduli").Select("IDTipoMod=" & rr("IDtipoMod").ToString).Length
             If cnt > 0 Then res &= "<tr><td>" & HtmlText(rr("DescTipoMod")) & "</td><td xcmp='modcount" & i & "'>" & cnt & "</td></tr>"
@@ -167,14 +167,14 @@ Public Class FormCompare
         Dim res As New StringBuilder
         ' The list starts with "0" so the IN filter is never empty. With types 3 and 5 it becomes
         ' "0,3,5"; with none it is just "0".
-        Dim inii As String = "0"
+        Dim typeIds As String = "0"
 
         Dim drs As DataRow() = ds.Tables("lkp_TipiMod").Select("ModType='" & classe & "'")
         For Each dd As DataRow In drs
-            inii &= "," & dd("IDTipoMod")
+            typeIds &= "," & dd("IDTipoMod")
         Next
 
-        Dim dvr As New DataView(ds.Tables("tab_Moduli"), "IDTipoMod in (" & inii & ")", "Address", DataViewRowState.CurrentRows)
+        Dim dvr As New DataView(ds.Tables("tab_Moduli"), "IDTipoMod in (" & typeIds & ")", "Address", DataViewRowState.CurrentRows)
 
         For Each drv As DataRowView In dvr
             ' The module address is padded to three digits, e.g. 7 gives "007". It keys the
