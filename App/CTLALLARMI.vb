@@ -503,7 +503,7 @@ Partial Public Class CtlAllarmi
     ''' Created only for PARK configurations, the first time SelectChannel sees that format.
     ''' </summary>
     Protected WithEvents CtlAllarmiPark1 As CtlAllarmiPark
-    Private Sub CtlAllamiPark1_SoglieModificate(ByVal sender As Object, ByVal e As System.EventArgs) Handles CtlAllarmiPark1.SoglieModificate
+    Private Sub CtlAllarmiPark1_SoglieModificate(ByVal sender As Object, ByVal e As System.EventArgs) Handles CtlAllarmiPark1.SoglieModificate
         ' Raised again with Me as sender, so listeners see this control whichever panel made the
         ' edit.
         RaiseEvent SoglieModificate(Me, e)
