@@ -153,7 +153,7 @@ Namespace DbMgr
 
                     Case "r"
                         ' valuta
-                        Dim x As Object = ParseDecimal(params(i).ToString)
+                        Dim x As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString))
 
                         If IsNumeric(x) Then
                             cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, OleDb.OleDbType.Double)).Value = x
@@ -171,12 +171,12 @@ Namespace DbMgr
 
                     Case "m"
                         ' valuta
-                        Dim x As Object = ParseDecimal(params(i).ToString)
+                        Dim x As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString))
 
                         If IsNumeric(x) Then
-                            cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, SqlDbType.Money)).Value = x
+                            cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, OleDb.OleDbType.Currency)).Value = x
                         Else
-                            cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, SqlDbType.Money)).Value = DBNull.Value
+                            cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, OleDb.OleDbType.Currency)).Value = DBNull.Value
                         End If
 
                     ' An unknown type code adds no parameter, so every later "?" is bound one
@@ -355,7 +355,7 @@ Namespace DbMgr
 
                 Case "r"
                     If IsNumeric(value) Then
-                        s = CDbl(value).ToString
+                        s = CDbl(value).ToString(System.Globalization.CultureInfo.InvariantCulture)
                     End If
 
                 Case "b"
@@ -499,8 +499,7 @@ Namespace DbMgr
         End Property
 
         Public Sub Close() Implements IDbMgr.Close
-            ' This throws if no connection has been opened yet.
-            _conn.Close()
+            If Not _conn Is Nothing Then _conn.Close()
         End Sub
 
     End Class
