@@ -88,6 +88,7 @@ Public Class Scaffhold
         Public Sub ComboClicked(sender As Object, e As EventArgs)
             If (Control.ModifierKeys And (Keys.KeyCode Or Keys.Modifiers)) <> 0 Then
                 If FormLkpEditor.Apri(Me.DbMgr, TableName, EditorTitle) Then
+                    RemoveHandler CType(sender, Windows.Forms.ComboBox).Click, AddressOf Me.ComboClicked
                     BindLookupCombo(Me.DbMgr, sender, Sql, ValueMember, DisplayMember, InsertEmptyItem, True)
                 End If
             End If
