@@ -89,14 +89,20 @@ Public Class SqLiteDbMgr
             sb.Append(sql)
         Else
             If sql.ToLower Like "*select top*" Then
-                Dim pattern As String = "(top)\s+\d"
+                Dim pattern As String = "(top)\s+(\d+)"
                 Dim rgx As Object = New System.Text.RegularExpressions.Regex(pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                Dim limite As String = rgx.Match(sql).Groups(2).Value
+                If limite = "" Then limite = "1"
                 sql = rgx.Replace(sql, "")
                 pattern = ".*?(?:[a-z][a-z]+).*?((?:[a-z][a-z]+))"
                 rgx = New System.Text.RegularExpressions.Regex(pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                 Dim m As Object = rgx.Match(sql)
                 If m.Success Then
-                    sql = sql & " ORDER BY " & m.Groups(1).Value & " LIMIT 1"
+                    If sql.ToLower.Contains("order by") Then
+                        sql = sql & " LIMIT " & limite
+                    Else
+                        sql = sql & " ORDER BY " & m.Groups(1).Value & " LIMIT " & limite
+                    End If
                 End If
             End If
             Do While i < sql.Length
@@ -183,7 +189,7 @@ Public Class SqLiteDbMgr
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.DateTime).Value = DBNull.Value
                         End If
                     Case "r" 'reale
-                        Dim val As Object = ParseDecimal(params(i).ToString())
+                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Single).Value = val
                         Else
@@ -194,7 +200,7 @@ Public Class SqLiteDbMgr
                     Case "x" 'byte array
                         cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Binary).Value = params(i)
                     Case "m" 'decimal
-                        Dim val As Object = ParseDecimal(params(i).ToString())
+                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Decimal).Value = val
                         Else
@@ -377,7 +383,7 @@ Public Class SqLiteDbMgr
                 s = value.ToString().Replace("'", "''")
             Case "d" 'd=Data:     TipoPagamento = SQLiteDbMgr.quote(.CmbTipoPagamento.cboControl.Value,"d")
                 If IsDate(value) Then
-                    s = "#" & Format(CDate(value), "MM/dd/yyyy") & "#"
+                    s = "'" & Format(CDate(value), "yyyy-MM-dd") & "'"
                 End If
             Case "n" 'n=Numero:   Numero = SQLiteDbMgr.quote(txtNumero.Text, "n")
                 If IsNumeric(value) Then
@@ -385,7 +391,7 @@ Public Class SqLiteDbMgr
                 End If
             Case "r" 'r=Reale:    Totale = SQLiteDbMgr.quote(txtTotale, "r")
                 If IsNumeric(value) Then
-                    s = CDbl(value).ToString 'importante la virgola decimale
+                    s = CDbl(value).ToString(System.Globalization.CultureInfo.InvariantCulture) 'importante la virgola decimale
                 End If
             Case "b" 'b=Boolean:  Valido = SQLiteDbMgr.quote(chkValido.Value, "b")
                 Dim b As Boolean
@@ -565,7 +571,7 @@ Public Class SqLiteDbMgr
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.DateTime).Value = DBNull.Value
                         End If
                     Case "r" 'reale
-                        Dim val As Object = ParseDecimal(params(i).ToString())
+                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Single).Value = val
                         Else
@@ -576,7 +582,7 @@ Public Class SqLiteDbMgr
                     Case "x" 'byte array
                         cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Binary).Value = params(i)
                     Case "m" 'decimal
-                        Dim val As Object = ParseDecimal(params(i).ToString())
+                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Decimal).Value = val
                         Else
@@ -670,7 +676,7 @@ Public Class SqLiteDbMgr
         If Not dominio.Trim.ToLower.StartsWith("select") Then
             dominio = "SELECT [" & espressione & "] FROM " & dominio
         End If
-        If Not dominio.ToLower.Contains("where") Then
+        If Not dominio.ToLower.Contains("where") AndAlso criteri <> "" Then
             dominio = dominio & " where " & criteri
         End If
         Dim dt As DataTable = Read(dominio)
@@ -701,7 +707,7 @@ Public Class SqLiteDbMgr
     End Property
 
     Public Sub Close() Implements IDbMgr.Close
-        _conn.Close()
+        If Not _conn Is Nothing Then _conn.Close()
     End Sub
 End Class
 End Namespace
