@@ -190,7 +190,7 @@ Public Class SqlDbMgr
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.DateTime)).Value = DBNull.Value
                         End If
                     Case "r"
-                        Dim num = ParseDecimal(params(ptr).ToString)
+                        Dim num = ParseDecimal(Convert.ToString(params(ptr)))
                         If IsNumeric(num) Then
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.Real)).Value = num
                         Else
@@ -201,7 +201,7 @@ Public Class SqlDbMgr
                     Case "x"
                         cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.VarBinary)).Value = params(ptr)
                     Case "m"
-                        Dim num = ParseDecimal(params(ptr).ToString)
+                        Dim num = ParseDecimal(Convert.ToString(params(ptr)))
                         If IsNumeric(num) Then
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.Money)).Value = num
                         Else
@@ -233,7 +233,7 @@ Public Class SqlDbMgr
             Else
                 If c = "-" And ptr = 0 Then
                     str.Insert(0, c)
-                ElseIf trovatoSeparatore Then
+                ElseIf trovatoSeparatore OrElse (c <> "." AndAlso c <> "," AndAlso c <> simboloDecimale) Then
                     ' Non lo aggiunge
                 Else
                     str.Insert(0, simboloDecimale)
@@ -390,7 +390,7 @@ Public Class SqlDbMgr
                 res = value.ToString.Replace("'", "''")
             Case "d" ' data
                 If IsDate(value) Then
-                    res = "#" + Format(CDate(value), "MM/dd/yyyy") + "#"
+                    res = "'" + Format(CDate(value), "yyyyMMdd") + "'"
                 End If
             Case "n" ' intero
                 If IsNumeric(value) Then
@@ -398,7 +398,7 @@ Public Class SqlDbMgr
                 End If
             Case "r" ' reale
                 If IsNumeric(value) Then
-                    res = CDbl(value).ToString
+                    res = CDbl(value).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 End If
             Case "b"
                 Dim retval As Boolean
@@ -599,7 +599,7 @@ Public Class SqlDbMgr
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.DateTime)).Value = DBNull.Value
                         End If
                     Case "r"
-                        Dim num = ParseDecimal(params(ptr).ToString)
+                        Dim num = ParseDecimal(Convert.ToString(params(ptr)))
                         If IsNumeric(num) Then
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.Real)).Value = num
                         Else
@@ -610,7 +610,7 @@ Public Class SqlDbMgr
                     Case "x"
                         cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.VarBinary)).Value = params(ptr)
                     Case "m"
-                        Dim num = ParseDecimal(params(ptr).ToString)
+                        Dim num = ParseDecimal(Convert.ToString(params(ptr)))
                         If IsNumeric(num) Then
                             cmd.Parameters.Add(New SqlParameter("@P" & (ptr + 1), SqlDbType.Money)).Value = num
                         Else
@@ -705,7 +705,7 @@ Public Class SqlDbMgr
         If Not dominio.Trim.ToLower.StartsWith("select") Then
             dominio = "SELECT [" & espressione & "] FROM " & dominio
         End If
-        If Not dominio.ToLower.Contains("where") Then
+        If criteri <> "" AndAlso Not dominio.ToLower.Contains("where") Then
             dominio &= " where " & criteri
         End If
         Dim tab = Read(dominio)
@@ -738,7 +738,7 @@ Public Class SqlDbMgr
     End Property
 
     Public Sub Close() Implements IDbMgr.Close
-        _conn.Close()
+        If Not _conn Is Nothing Then _conn.Close()
     End Sub
 
 End Class
