@@ -25,8 +25,8 @@ Public Class Scaffhold
                 Dim val As String = dr(valueTag).ToString
                 Dim lbl As String = dr(labelTag).ToString
 
-                val = val.Replace("'", "\'").Replace(vbCr, "").Replace(vbLf, "")
-                lbl = lbl.Replace("'", "\'").Replace(vbCr, "").Replace(vbLf, "")
+                val = val.Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "").Replace(vbLf, "")
+                lbl = lbl.Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "").Replace(vbLf, "")
 
                 If val <> "" Then lst.Add(String.Format("{{value:'{0}', label:'{1}'}}", val, lbl))
             Next
@@ -67,6 +67,7 @@ Public Class Scaffhold
                             dr(col) = DALRITRO.DbMgr.Scaffhold.Nz(CType(ctrl, DropDownList).SelectedValue, DBNull.Value)
                     End Select
                 Catch ex As Exception
+                    Throw
                 End Try
             End If
         Next
