@@ -70,6 +70,7 @@ Public Class ModuleOverview
             ' unit image.
             lblCUName.Parent = PictureBox1
             lblCUName.BackColor = Color.Transparent
+            lblCUName.Visible = True
             lblCUName.BringToFront()
             lblCUName.Text = DescrizioneTipoCentrale
 
@@ -128,7 +129,12 @@ Public Class ModuleOverview
         tab = New DataView(_Configurazione.Tables("tab_Moduli"), "NOT (Address >= 1000 And Address <= 2999)", "Address", DataViewRowState.CurrentRows).ToTable(True, "Address", "IDTipoMod", "Loop")
         modulesRow = tab.Rows
 
+        Dim oldIcons(uxIconContainer.Controls.Count - 1) As Control
+        uxIconContainer.Controls.CopyTo(oldIcons, 0)
         uxIconContainer.Controls.Clear()
+        For Each oldIcon As Control In oldIcons
+            oldIcon.Dispose()
+        Next
         ' Starts at zero so the width grows to the longest loop row.
         uxIconContainer.Width = 0
 
