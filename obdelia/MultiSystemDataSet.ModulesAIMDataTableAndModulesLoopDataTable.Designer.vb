@@ -210,7 +210,11 @@ Partial Public Class MultiSystemDataSet
         End Sub
 
         Private Sub ModulesLoopDataTable_ModulesLoopRowDeleted(sender As Object, e As ModulesLoopRowChangeEvent) Handles Me.ModulesLoopRowDeleted
-            CType(Me.DataSet, MultiSystemDataSet).parentForm.verifyIntegrity()
+            Try
+                CType(Me.DataSet, MultiSystemDataSet).parentForm.verifyIntegrity()
+            Catch ex As Exception
+
+            End Try
 
 
             Try
