@@ -50,9 +50,12 @@ Partial Public Class MultiSystemDataSet
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     Public Sub SaveData(ByVal fileName As String)
         Dim tmpFile As String = IO.Path.GetDirectoryName(fileName) & "\~" & IO.Path.GetFileName(fileName)
-        Me.WriteXml(tmpFile)
-        Encryption.Encryption.EncryptFile(tmpFile, fileName, "ENCRYPTION_PASSWORD")
-        System.IO.File.Delete(tmpFile)
+        Try
+            Me.WriteXml(tmpFile)
+            Encryption.Encryption.EncryptFile(tmpFile, fileName, "ENCRYPTION_PASSWORD")
+        Finally
+            System.IO.File.Delete(tmpFile)
+        End Try
     End Sub
 
     Public Function LoadData(ByVal fileName As String) As Integer
@@ -62,9 +65,12 @@ Partial Public Class MultiSystemDataSet
                 Me.ReadXml(fileName, System.Data.XmlReadMode.ReadSchema)
             Else
                 Dim tmpFile As String = IO.Path.GetDirectoryName(fileName) & "\~" & IO.Path.GetFileName(fileName)
-                Encryption.Encryption.DecryptFile(fileName, tmpFile, "ENCRYPTION_PASSWORD")
-                Me.ReadXml(tmpFile, System.Data.XmlReadMode.ReadSchema)
-                System.IO.File.Delete(tmpFile)
+                Try
+                    Encryption.Encryption.DecryptFile(fileName, tmpFile, "ENCRYPTION_PASSWORD")
+                    Me.ReadXml(tmpFile, System.Data.XmlReadMode.ReadSchema)
+                Finally
+                    System.IO.File.Delete(tmpFile)
+                End Try
             End If
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(My.Resources.strTheFile + " " + fileName + " " + My.Resources.strIsNotValid, My.Resources.strLoadingDS, Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
