@@ -54,7 +54,7 @@ Partial Public Class UserManagerDataSet
             MyBase.Columns.Add(Me.columnPermID)
             Me.columnUserName = New Global.System.Data.DataColumn("UserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUserName)
-            Me.columnCanModify.Caption = "CanRead"
+            Me.columnCanModify.Caption = "CanModify"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
