@@ -131,7 +131,7 @@ Partial Public Class UserManagerDataSet
             MyBase.Columns.Add(Me.columnCanModify)
             Me.columnCanRead = New Global.System.Data.DataColumn("CanRead", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCanRead)
-            Me.columnCanModify.Caption = "CanRead"
+            Me.columnCanModify.Caption = "CanModify"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
