@@ -65,19 +65,30 @@ Public Class AIMOverview
                     uxAddress.Text = 0
                 End If
 
+                ' Labels go back to the designer's blank before this module's channels are drawn.
+                For i As Integer = 1 To 8
+                    Dim lblReset = DirectCast(Me.Controls("uxChan" & CStr(i)), Label)
+                    If lblReset IsNot Nothing Then
+                        lblReset.Text = " "
+                        lblReset.BackColor = Color.FromArgb(255, 192, 192)
+                    End If
+                Next
                 Dim ChanDrs = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & CStr(_address), "Address")
                 For Each cdr In ChanDrs
                     ' Rows are sorted by Address, so only the first eight are shown.
                     If Array.IndexOf(ChanDrs, cdr) >= 8 Then
                         Exit For
                     End If
-                    ' A channel Address outside 1 to 8 finds no label, and the error ends the loop
-                    ' inside the empty Catch.
+                    ' A channel Address outside 1 to 8 finds no label and is skipped.
                     Dim lblChan = DirectCast(Me.Controls("uxChan" & cdr("Address")), Label)
+                    If lblChan Is Nothing Then
+                        Continue For
+                    End If
                     lblChan.Text = cdr("Address").ToString
                     lblChan.BackColor = GetChannelColor(cdr)
                 Next
             Catch ex As Exception
+                System.Diagnostics.Trace.TraceError(ex.ToString)
 
             End Try
         End If
@@ -121,6 +132,7 @@ Public Class AIMOverview
         _address = modAddr
         _selectedChannel = chanAddr
         Carica()
+        uxSelected.Visible = False
         EvidenziaCanale()
     End Sub
 End Class
