@@ -75,6 +75,8 @@ Partial Public Class CtlAllarmi
             ' and hysteresis keep their previous limits until they are set below.
             ResetControlli()
 
+            uxInstBmp.Visible = True
+            uxAveBmp.Visible = True
             Select Case Globali.Nz(_drCh("TipoSoglie"), 0)
                 Case 1
                     uxInstBmp.Image = My.Resources.soglie_up
@@ -373,18 +375,22 @@ Partial Public Class CtlAllarmi
         ' Each assignment is attempted on its own. A column that cannot be written is skipped and
         ' the remaining ones are still written.
         On Error Resume Next
-        dr("Thr1") = uxInstA1Soglia.Value
-        dr("Thr2") = uxInstA2Soglia.Value
-        dr("Thr3") = uxInstA3Soglia.Value
+        If Globali.Nz(_drCh("UseInstantThr"), False) Then
+            dr("Thr1") = uxInstA1Soglia.Value
+            dr("Thr2") = uxInstA2Soglia.Value
+            dr("Thr3") = uxInstA3Soglia.Value
+        End If
         dr("Overrange") = uxOvrSoglia.Value
         dr("Hysteresis") = uxHystSoglia.Value
         dr("AveThr1") = uxAveA1Soglia.Value
         dr("AveThr2") = uxAveA2Soglia.Value
         dr("AveThr3") = uxAveA3Soglia.Value
         dr("AverageTime") = uxAverageTime.Value
-        dr("LatchingAlarm1") = uxInstA1Soglia.LatchOn
-        dr("LatchingAlarm2") = uxInstA2Soglia.LatchOn
-        dr("LatchingAlarm3") = uxInstA3Soglia.LatchOn
+        If Globali.Nz(_drCh("UseInstantThr"), False) Then
+            dr("LatchingAlarm1") = uxInstA1Soglia.LatchOn
+            dr("LatchingAlarm2") = uxInstA2Soglia.LatchOn
+            dr("LatchingAlarm3") = uxInstA3Soglia.LatchOn
+        End If
         dr("LatchingAlarm1A") = uxAveA1Soglia.LatchOn
         dr("LatchingAlarm2A") = uxAveA2Soglia.LatchOn
         dr("LatchingAlarm3A") = uxAveA3Soglia.LatchOn
@@ -433,7 +439,7 @@ Partial Public Class CtlAllarmi
         AggiornaDataset()
     End Sub
 
-    Private Sub uxAveA3Soglia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxAveA3Soglia.Load
+    Private Sub uxAveA3Soglia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxAveA3Soglia.Load, uxAveA3Soglia.LatchChanged
         AggiornaDataset()
     End Sub
 
@@ -460,7 +466,7 @@ Partial Public Class CtlAllarmi
     ''' </summary>
     Private Function CheckSoglie(ByVal s1 As Decimal, ByVal s2 As Decimal, ByVal s3 As Decimal) As Boolean
         If _drCh Is Nothing Then Return True
-        Select Case _drCh("TipoSoglie")
+        Select Case Globali.Nz(_drCh("TipoSoglie"), 0)
             Case 1
                 If s1 < s2 AndAlso s2 < s3 Then
                     Return True

@@ -215,6 +215,27 @@ Public Class ChannelRelayJobsTests
     End Sub
 
     <Fact>
+    Public Sub AverageThresholdEditedAfterAnotherChannelKeepsTheChannelsOwnInstantThresholds()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            ' Channel 1.1 has instant thresholds, 1.2 average ones only.
+            For Each c As Integer In {1, 2}
+                Dim chan As DataRow = d.GetChannel(1, c)
+                chan("IDProf") = 2 : chan("FullScale") = 300 : chan("TipoSoglie") = 1
+                chan("MinThr") = 3 : chan("MaxThr") = 300 : chan("MinAveThr") = 3 : chan("MaxAveThr") = 300
+                chan("Thr1") = 30 * c : chan("Thr2") = 60 * c : chan("Thr3") = 90 * c
+                chan("AveThr1") = 25 : chan("AveThr2") = 50 : chan("AveThr3") = 100
+                chan("UseInstantThr") = (c = 1) : chan("UseAveThr") = True
+            Next
+            ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 1)
+            Dim alarms As CtlAllarmi = Find(Of CtlAllarmi)(ShowChannel(f, "TabPageCanaliIn", "PageCanali1", 1, 2), "CtlAllarmi1")
+            Find(Of CtlSogliaEditor)(alarms, "uxAveA1Soglia").Value = 26
+            Dim second As DataRow = d.GetChannel(1, 2)
+            Assert.Equal({26.0, 60.0, 120.0, 180.0}, {"AveThr1", "Thr1", "Thr2", "Thr3"}.Select(Function(c) CDbl(second(c))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChannelDescriptionEditedAfterASaveIsStoredWithTheChannelsZone()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".cfg")
         Using f As FormMain = WithInputModule(False)
