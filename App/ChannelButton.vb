@@ -54,9 +54,13 @@ Public Class ChannelButton
 
         uxDescr.Text = Dr("DescChan").ToString
 
+        uxProfileImg.Image = Nothing
+        uxSoglia.Image = Nothing
+
         If DrTypeMod("ModType").ToString <> "OUT" Then
             If Nz(Dr("IDProf"), 0) > 0 Then
-                Dim DrProfile As DataRow = CurrentData.DatasetProfile.Tables("tab_Profiles").Select("IDProf = " & Dr("IDProf"))(0)
+                Dim DrProfiles() As DataRow = CurrentData.DatasetProfile.Tables("tab_Profiles").Select("IDProf = " & Dr("IDProf"))
+                Dim DrProfile As DataRow = If(DrProfiles.Length > 0, DrProfiles(0), Nothing)
                 Select Case Dr("IDProf")
                     Case 1
                         uxProfileImg.Image = My.Resources.LelImg
@@ -85,7 +89,7 @@ Public Class ChannelButton
                         uxProfileImg.Image = My.Resources.CancelImg
                 End Select
 
-                ' A TipoSoglie outside 1 to 3 leaves whatever threshold image was already there.
+                ' A TipoSoglie outside 1 to 3 leaves no threshold image.
                 Select Case Dr("TipoSoglie").ToString
                     Case "1"
                         uxSoglia.Image = My.Resources.SoglieUpImg
