@@ -71,6 +71,9 @@ Public Class ChannelMap
                 Me.uxChannels.ColumnCount = numChan + 1
             End If
 
+            While Me.uxChannels.Controls.Count > 0
+                Me.uxChannels.Controls(0).Dispose()
+            End While
             ' Sorting by Address lays the buttons out in channel order.
             channelsView = New DataView(Globali.CurrentData.DatasetConfig.Tables("tab_Channels"), "ModAddr = " & _address, "Address", DataViewRowState.CurrentRows)
 
@@ -98,8 +101,8 @@ Public Class ChannelMap
                 End If
             Next
             Me.uxChannels.Visible = True
-            Me.ResumeLayout()
         End If
+        Me.ResumeLayout()
     End Sub
 
     Private Sub ButtonClicked(sender As Object, e As EventArgs)
@@ -137,6 +140,10 @@ Public Class ChannelMap
 
     Private Sub OnChannelDisabling(ByVal sender As Object, ByVal e As System.EventArgs)
         RaiseEvent ChannelDisabling(sender, e)
+    End Sub
+
+    Private Sub ChannelMap_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        _infoWin.Dispose()
     End Sub
 
 End Class
