@@ -35,6 +35,7 @@ Public Class CheckConfiguration
             Return False
         End If
 
+        IsCorrect = True
         Return True
     End Function
     Private Shared Sub SetError(msg As String)
