@@ -109,7 +109,7 @@ Public Class CloneChannel
 
     Private Sub dgv1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv1.CellContentClick
         ' Rows above Status 2 are already counted in use, so clicks on them change nothing.
-        If dgv1.CurrentRow.DataBoundItem.Row("Status") <= 2 Then
+        If e.ColumnIndex = dgv1.Columns("Check").Index AndAlso dgv1.CurrentRow.DataBoundItem.Row("Status") <= 2 Then
             If Nz(dgv1.Rows(e.RowIndex).Cells("Check").Value, False) = False Then
                 dgv1.Rows(e.RowIndex).Cells("Check").Value = True
 
