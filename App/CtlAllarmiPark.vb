@@ -50,6 +50,7 @@ Public Class CtlAllarmiPark
                 Dim sogliecfg As Object
                 sogliecfg = Globali.Nz(_Channel("TipoSoglie"), 0)
                 ' TipoSoglie picks the threshold-order picture. Any other value hides it.
+                Me.uxAveBmp.Visible = True
                 Select Case sogliecfg
                     Case 1
                         Me.uxAveBmp.Image = My.Resources.soglie_up
@@ -389,7 +390,7 @@ Public Class CtlAllarmiPark
         AggiornaDataset()
     End Sub
 
-    Private Sub uxAveA3Soglia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxAveA3Soglia.Load
+    Private Sub uxAveA3Soglia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxAveA3Soglia.Load, uxAveA3Soglia.LatchChanged
         AggiornaDataset()
     End Sub
 
