@@ -31,6 +31,8 @@ Public Class CtlOperationMode
 
         'CpuChanged per quanto riguarda l'operation mode
         Dim idTipoCent As Integer = CurrentData.ConfigLookup("IDTipoCent", "tab_Centrale", "IDCent=1")
+        chkDisableCpu1.Checked = Nz(_drChan("DisableCpu1"), False)
+        chkDisableCpu2.Checked = Nz(_drChan("DisableCpu2"), False)
         ' The per-CPU disable options are hidden for these station types.
         If idTipoCent = 4 OrElse idTipoCent = 5 OrElse idTipoCent = 7 OrElse idTipoCent > 8 Then
             pnlDisableCpu.Visible = False
@@ -39,9 +41,6 @@ Public Class CtlOperationMode
         End If
 
         chkNormallyEnergized.Checked = Nz(_drChan("NormalmenteEccitato"), False)
-
-        chkDisableCpu1.Checked = Nz(_drChan("DisableCpu1"), False)
-        chkDisableCpu2.Checked = Nz(_drChan("DisableCpu2"), False)
 
         ' A null mode counts as steady. Any value other than S, P or T leaves all three buttons
         ' unchecked.
@@ -189,9 +188,9 @@ Public Class CtlOperationMode
     ''' 0.
     ''' </summary>
     Private Sub txtSteadyActDelay_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSteadyActDelay.Validating
-        If Not IsNumeric(txtSteadyActDelay.Text) OrElse CInt(txtSteadyActDelay.Text) < 0 OrElse CInt(txtSteadyActDelay.Text) > 300 Then
+        If Not IsNumeric(txtSteadyActDelay.Text) OrElse Math.Round(CDbl(txtSteadyActDelay.Text)) < 0 OrElse Math.Round(CDbl(txtSteadyActDelay.Text)) > 300 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangeSteadyAct.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtSteadyActDelay.Text) AndAlso CInt(txtSteadyActDelay.Text) > 300 Then
+            If IsNumeric(txtSteadyActDelay.Text) AndAlso Math.Round(CDbl(txtSteadyActDelay.Text)) > 300 Then
                 txtSteadyActDelay.Text = 300
             Else
                 txtSteadyActDelay.Text = 0
@@ -200,9 +199,9 @@ Public Class CtlOperationMode
         End If
     End Sub
     Private Sub txtSteadyDeactDelay_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSteadyDeactDelay.Validating
-        If Not IsNumeric(txtSteadyDeactDelay.Text) OrElse CInt(txtSteadyDeactDelay.Text) < 0 OrElse CInt(txtSteadyDeactDelay.Text) > 300 Then
+        If Not IsNumeric(txtSteadyDeactDelay.Text) OrElse Math.Round(CDbl(txtSteadyDeactDelay.Text)) < 0 OrElse Math.Round(CDbl(txtSteadyDeactDelay.Text)) > 300 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangeSteadyDeact.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtSteadyDeactDelay.Text) AndAlso CInt(txtSteadyDeactDelay.Text) > 300 Then
+            If IsNumeric(txtSteadyDeactDelay.Text) AndAlso Math.Round(CDbl(txtSteadyDeactDelay.Text)) > 300 Then
                 txtSteadyDeactDelay.Text = 300
             Else
                 txtSteadyDeactDelay.Text = 0
@@ -212,9 +211,9 @@ Public Class CtlOperationMode
     End Sub
 
     Private Sub txtTimedActDelay_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtTimedActDelay.Validating
-        If Not IsNumeric(txtTimedActDelay.Text) OrElse CInt(txtTimedActDelay.Text) < 0 OrElse CInt(txtTimedActDelay.Text) > 300 Then
+        If Not IsNumeric(txtTimedActDelay.Text) OrElse Math.Round(CDbl(txtTimedActDelay.Text)) < 0 OrElse Math.Round(CDbl(txtTimedActDelay.Text)) > 300 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangeTimedAct.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtTimedActDelay.Text) AndAlso CInt(txtTimedActDelay.Text) > 300 Then
+            If IsNumeric(txtTimedActDelay.Text) AndAlso Math.Round(CDbl(txtTimedActDelay.Text)) > 300 Then
                 txtTimedActDelay.Text = 300
             Else
                 txtTimedActDelay.Text = 0
@@ -224,9 +223,9 @@ Public Class CtlOperationMode
     End Sub
     Private Sub txtTimedDeactDelay_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtTimedDeactDelay.Validating
         ' The timed deactivation delay must be at least 1, not 0. Invalid input falls back to 1.
-        If Not IsNumeric(txtTimedDeactDelay.Text) OrElse CInt(txtTimedDeactDelay.Text) < 1 OrElse CInt(txtTimedDeactDelay.Text) > 300 Then
+        If Not IsNumeric(txtTimedDeactDelay.Text) OrElse Math.Round(CDbl(txtTimedDeactDelay.Text)) < 1 OrElse Math.Round(CDbl(txtTimedDeactDelay.Text)) > 300 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangeTimedDeact.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtTimedDeactDelay.Text) AndAlso CInt(txtTimedDeactDelay.Text) > 300 Then
+            If IsNumeric(txtTimedDeactDelay.Text) AndAlso Math.Round(CDbl(txtTimedDeactDelay.Text)) > 300 Then
                 txtTimedDeactDelay.Text = 300
             Else
                 txtTimedDeactDelay.Text = 1
@@ -237,9 +236,9 @@ Public Class CtlOperationMode
 
     Private Sub txtPulsedOn_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPulsedOn.Validating
         ' Pulsed delays are limited to 2..10. For example, 15 becomes 10 and 1 becomes 2.
-        If Not IsNumeric(txtPulsedOn.Text) OrElse CInt(txtPulsedOn.Text) < 2 OrElse CInt(txtPulsedOn.Text) > 10 Then
+        If Not IsNumeric(txtPulsedOn.Text) OrElse Math.Round(CDbl(txtPulsedOn.Text)) < 2 OrElse Math.Round(CDbl(txtPulsedOn.Text)) > 10 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangePulsedOn.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtPulsedOn.Text) AndAlso CInt(txtPulsedOn.Text) > 10 Then
+            If IsNumeric(txtPulsedOn.Text) AndAlso Math.Round(CDbl(txtPulsedOn.Text)) > 10 Then
                 txtPulsedOn.Text = 10
             Else
                 txtPulsedOn.Text = 2
@@ -248,9 +247,9 @@ Public Class CtlOperationMode
         End If
     End Sub
     Private Sub txtPulsedOff_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPulsedOff.Validating
-        If Not IsNumeric(txtPulsedOff.Text) OrElse CInt(txtPulsedOff.Text) < 2 OrElse CInt(txtPulsedOff.Text) > 10 Then
+        If Not IsNumeric(txtPulsedOff.Text) OrElse Math.Round(CDbl(txtPulsedOff.Text)) < 2 OrElse Math.Round(CDbl(txtPulsedOff.Text)) > 10 Then
             MessageBox.Show(Label1.Text & vbCrLf & "(" & lblRangePulsedOff.Text & ")", My.Resources.strWarning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If IsNumeric(txtPulsedOff.Text) AndAlso CInt(txtPulsedOff.Text) > 10 Then
+            If IsNumeric(txtPulsedOff.Text) AndAlso Math.Round(CDbl(txtPulsedOff.Text)) > 10 Then
                 txtPulsedOff.Text = 10
             Else
                 txtPulsedOff.Text = 2
