@@ -151,17 +151,20 @@ Partial Public Class FormCommunication
         If fserial_pwd.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Not _serialComm.Login(fserial_pwd.Password) Then
                 AddFeedbackText(FBStatus._HiError, "Login", _serialComm.ReturnValue.Description)
+                fserial_pwd.Dispose()
                 Return False
             Else
                 AddFeedbackText(FBStatus._HiOK, "Login", Label2.Text)
                 ' The password is cached only after the unit has accepted it.
                 PasswordSeriale = fserial_pwd.Password
+                fserial_pwd.Dispose()
                 MainForm.uxTmrSerialPass.Stop()
                 MainForm.uxTmrSerialPass.Start()
                 Return True
             End If
         Else
             ' A cancelled dialog returns False without adding a feedback line.
+            fserial_pwd.Dispose()
             Return False
         End If
     End Function
@@ -208,7 +211,7 @@ Partial Public Class FormCommunication
         AddFeedbackText(FBStatus._Warning, Label8.Text, "")
         If Not _serialComm.SetDate(Now) Then
             AddFeedbackText(FBStatus._Error, Label9.Text, _serialComm.ReturnValue.Description)
-            Return True
+            Return False
         Else
             AddFeedbackText(FBStatus._OK, Label9.Text, Label2.Text)
             Return True
