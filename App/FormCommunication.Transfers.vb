@@ -461,7 +461,7 @@ Partial Public Class FormCommunication
 
     Public Sub ConvertiEventLog(ByVal src As String)
 
-        Dim s As New FileStream(src, FileMode.Open)
+        Using s As New FileStream(src, FileMode.Open)
 
         CurrentData.DatasetConfig.Tables("tab_Eventlog").Clear()
         Dim dest As DataTable = CurrentData.DatasetConfig.Tables("tab_Eventlog")
@@ -546,16 +546,19 @@ Partial Public Class FormCommunication
             If dest.Rows.Count > 0 Then
                 dest.DefaultView.Sort = "IdEvento"
                 Dim dest2 As DataTable = dest.Clone()
-                For Each row As DataRow In dest.DefaultView.Table.Rows
+                For Each row As DataRowView In dest.DefaultView
                     If row("Evento") <> "No errors" Then
-                        dest2.ImportRow(row)
+                        dest2.ImportRow(row.Row)
                     End If
                 Next
-                dest = dest2
+                dest.Clear()
+                For Each row As DataRow In dest2.Rows
+                    dest.ImportRow(row)
+                Next
             End If
         End If
 
-        s.Close()
+        End Using
 
     End Sub
 #End Region
