@@ -233,6 +233,8 @@ Partial Public Class FormCommunication
         ' SendFile runs synchronously on the UI thread. Progress and abort arrive through
         ' OnProgressChanged while it runs.
         If Not _serialComm.SendFile(ftm, folder & "\" & FileName) Then
+            RemoveHandler _serialComm.ProgressChanged, AddressOf OnProgressChanged
+            uxPbDownload.Visible = False
             AddFeedbackText(FBStatus._Error, "Send " & FileTypeToUpload & " File", _serialComm.ReturnValue.Description)
             retVal = False
         Else
