@@ -74,7 +74,7 @@ Partial Public Class FormCommunication
         AddByte(_byteArray, Get4ByteInteger(System.Math.Round((Globali.Nz(_dri("AveThr1"), 0) * 100 / _FS) * 1000)))
         AddByte(_byteArray, Get4ByteInteger(System.Math.Round((Globali.Nz(_dri("AveThr2"), 0) * 100 / _FS) * 1000)))
         AddByte(_byteArray, Get4ByteInteger(System.Math.Round((Globali.Nz(_dri("AveThr3"), 0) * 100 / _FS) * 1000)))
-        AddByte(_byteArray, Get4ByteInteger(System.Math.Min((Globali.Nz(_dri("Hysteresis"), 0) * _FS * 1000 / 100), (Globali.Nz(_dri("MaxHysteresis"), 0) * _FS * 1000 / 100))))
+        AddByte(_byteArray, Get4ByteInteger(System.Math.Min((Globali.Nz(_dri("Hysteresis"), 0) * 100 / _FS * 1000), (Globali.Nz(_dri("MaxHysteresis"), 0) * 100 / _FS * 1000))))
         AddByte(_byteArray, Get4ByteInteger(System.Math.Round((Globali.Nz(_dri("OverRange"), 0) * 100 / _FS) * 1000)))
         ' Negative underscale is clamped to 0 before scaling.
         Dim _US As Integer = CInt(Globali.Nz(_dri("UnderScale"), 0))

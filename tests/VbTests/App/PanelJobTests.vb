@@ -239,6 +239,10 @@ Public Class PanelJobTests
     <Fact>
     Public Sub SentConfigurationComesBackFromThePanel()
         Dim cfg As String = Config()
+        ' A set ppm channel (full scale 300) with a hysteresis of 3.
+        Dim db As New DALRITRO.DbMgr.OleDbMgr("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cfg & ";")
+        db.Write("insert into tab_Channels (ModAddr, Address, Status, IDZona, IDProf, IDGas, IDRiv, UseInstantThr, FullScale, UM, TipoSoglie, Thr1, Thr2, Thr3, Hysteresis, MaxHysteresis, MaintenanceInterval, LifeTime, ConversionFactor) values (1, 1, 3, 1, 2, 2, 2, True, 300, @s, 1, 30, 60, 150, 3, 5, 6, 60, 1)", "ppm")
+        db.Connection.Close()
         Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), New Byte(63) {}))
             Using f As New FormMain()
                 Start(f, panel.Port)
@@ -250,6 +254,11 @@ Public Class PanelJobTests
                 Assert.Equal("0", panel.State("events"))
                 Assert.NotEqual("", panel.State("date"))
                 Assert.Equal("0", panel.State("mode"))
+                ' The detectors file (transfer 9) holds the hysteresis as its thresholds, in thousandths
+                ' of a percent of full scale (3 of 300 is 1%), after the 4-byte header, the zone and
+                ' the six thresholds, in either byte order.
+                Dim hysteresis As Byte() = File.ReadAllBytes(Path.Combine(panel.Dir, "files", "9.bin")).Skip(32).Take(4).ToArray()
+                Assert.Contains(1000, {BitConverter.ToInt32(hysteresis, 0), BitConverter.ToInt32(hysteresis.Reverse().ToArray(), 0)})
             End Using
             _windows.Clear()
             Using f As New FormMain()
