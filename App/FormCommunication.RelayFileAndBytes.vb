@@ -187,7 +187,7 @@ Partial Public Class FormCommunication
                             rTrouble = 224
                         End If
 
-                        If DV.Item(i)("Gestione").ToString <> "OR" AndAlso DV.Item(i)("FaultAsAlarm") Then
+                        If DV.Item(i)("Gestione").ToString <> "OR" AndAlso CBool(Nz(DV.Item(i)("FaultAsAlarm"), False)) Then
                             rTrouble = 224
                         End If
 
