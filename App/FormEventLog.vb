@@ -306,7 +306,10 @@ Public Class FormEventLog
         Dim csvExportDialog = New SaveFileDialog
         ' The separator follows the user's regional list setting, falling back to ; when the value
         ' is missing.
-        Dim separatore As String = Registry.CurrentUser.OpenSubKey("Control Panel\International", False).GetValue("sList", ";")
+        Dim separatore As String
+        Using intlKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Control Panel\International", False)
+            separatore = intlKey.GetValue("sList", ";")
+        End Using
 
         'header
         For Each column As DataGridViewColumn In Me.DGVLogEventi.Columns
@@ -322,7 +325,7 @@ Public Class FormEventLog
                 csvData += cell.Value.ToString + separatore
             Next
 
-            csvData = csvData.TrimEnd(separatore)
+            If csvData.EndsWith(separatore) Then csvData = csvData.Remove(csvData.Length - separatore.Length)
             csvData += vbCrLf
         Next
 
