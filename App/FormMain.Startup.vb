@@ -62,6 +62,7 @@ Partial Public Class FormMain
                 MainForm = Me
             Catch ex As Exception
                 MsgBox(ex.Message)
+                End
             End Try
         End If
 
@@ -220,8 +221,8 @@ Partial Public Class FormMain
             Dim DestFileInfo As New FileInfo(Path.Combine(DestPath, srcFile.Name))
 
             ' Listed files are never overwritten, which keeps the user's own config, database and
-            ' event codes. The name test is case-sensitive.
-            If srcFile.Name <> "config.ini" And srcFile.Name <> "GALDALOR.gmsdb" And srcFile.Name <> "Profile.gmsp" And srcFile.Name <> "Config.base" And srcFile.Name <> "CodiciEventi.txt" Then
+            ' event codes. The config.ini test ignores case; the other name tests are case-sensitive.
+            If Not String.Equals(srcFile.Name, "config.ini", StringComparison.OrdinalIgnoreCase) And srcFile.Name <> "GALDALOR.gmsdb" And srcFile.Name <> "Profile.gmsp" And srcFile.Name <> "Config.base" And srcFile.Name <> "CodiciEventi.txt" Then
                 If Not DestFileInfo.Exists() Then
                     srcFile.CopyTo(DestFileInfo.FullName)
                 Else
