@@ -54,7 +54,7 @@ Partial Public Class FormMain
     Private Function VerifyCPUPassword() As Boolean
         'returns true if all 3 types of users have a password
 
-        If TipoCentrale("HardwareKey") Then
+        If Nz(TipoCentrale("HardwareKey"), False) Then
             Return True
         End If
 
@@ -345,6 +345,7 @@ Partial Public Class FormMain
         ' because Process.Start in CloseAction comes after that return.
         If CloseAction() = Windows.Forms.DialogResult.Cancel Then
             e.Cancel = True
+            continueChangingLanguage = False
         End If
 
     End Sub
@@ -561,12 +562,14 @@ Partial Public Class FormMain
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            Dim backupPath As String = ""
             Try ' gestire eccezzione fuori banda
 
                 ' An existing profile is first renamed with a yyyyMMddHHmmss prefix, so CopyTo
                 ' below, which does not overwrite, finds the target name free.
                 If New FileInfo(GetApplicationVariable("APPDATAPATH_MIROZA") & "\Profile.gmsp").Exists Then
-                    System.IO.File.Move(GetApplicationVariable("APPDATAPATH_MIROZA") & "\Profile.gmsp", GetApplicationVariable("APPDATAPATH_MIROZA") & "\" & ((Now.Year & Now.Month.ToString.PadLeft(2, "0") & Now.Day.ToString.PadLeft(2, "0") & Now.Hour.ToString.PadLeft(2, "0") & Now.Minute.ToString.PadLeft(2, "0") & Now.Second.ToString.PadLeft(2, "0"))) & "_Profile.gmsp")
+                    backupPath = GetApplicationVariable("APPDATAPATH_MIROZA") & "\" & ((Now.Year & Now.Month.ToString.PadLeft(2, "0") & Now.Day.ToString.PadLeft(2, "0") & Now.Hour.ToString.PadLeft(2, "0") & Now.Minute.ToString.PadLeft(2, "0") & Now.Second.ToString.PadLeft(2, "0"))) & "_Profile.gmsp"
+                    System.IO.File.Move(GetApplicationVariable("APPDATAPATH_MIROZA") & "\Profile.gmsp", backupPath)
                 End If
 
                 'now copy the new file from the original location to application folder
@@ -577,6 +580,10 @@ Partial Public Class FormMain
                 MsgBox(My.Resources.Resources.strWarning & vbNewLine & My.Resources.Resources.strNewProfImported & vbNewLine & My.Resources.Resources.strCloseReopen, MsgBoxStyle.Exclamation)
 
             Catch ex As Exception
+                If backupPath <> "" AndAlso Not System.IO.File.Exists(GetApplicationVariable("APPDATAPATH_MIROZA") & "\Profile.gmsp") Then
+                    System.IO.File.Move(backupPath, GetApplicationVariable("APPDATAPATH_MIROZA") & "\Profile.gmsp")
+                End If
+                MessageBox.Show(ex.Message, My.Resources.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
         End If
@@ -720,9 +727,10 @@ Partial Public Class FormMain
             If r = Windows.Forms.DialogResult.Cancel Then
                 Return r
             ElseIf r = Windows.Forms.DialogResult.Yes Then
-                ' Cancelling the Save dialog here does not stop the close. The changes are then
-                ' accepted below and dropped.
-                SalvaConfig(False)
+                ' Cancelling the Save dialog here stops the close, like Cancel on the prompt.
+                If SalvaConfig(False) = "" Then
+                    Return Windows.Forms.DialogResult.Cancel
+                End If
             End If
 
         End If

@@ -273,6 +273,28 @@ Public Class ConfigJobsTests
     End Function
 
     <Fact>
+    Public Sub SaveDialogCancelledAfterYesToTheCloseQuestionKeepsTheConfigurationOpen()
+        Using f As FormMain = NewConfiguration(False)
+            Data().InsertZone(2, "Boiler room")
+            ' The question is answered Yes, the Save dialog then closed (cancelled).
+            Dim t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If o Is f Then Continue For
+                                       Dim yes As Button = o.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                                       If yes IsNot Nothing Then yes.PerformClick() Else o.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            Dim result As Object = f.GetType().GetMethod("CloseAction", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+            t.Dispose()
+            Assert.Equal(DialogResult.Cancel, result)
+            Assert.True(Data().ConfigurationChanged)
+            Assert.True(Find(Of TabControl)(f, "TabControlMain").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DuplicateIsOfferedOnlyWhileAConfigurationIsOpen()
         Using f As FormMain = NewConfiguration(False)
             Dim offered = Function() {"DuplicateToolStripMenuItem", "ToolStripButtonDuplicate"}.Select(Function(n) CType(f.GetType().GetProperty(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ToolStripItem).Available)
