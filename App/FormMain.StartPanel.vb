@@ -88,7 +88,7 @@ Partial Public Class FormMain
             Globali.UsersDataSet.LastFileSaved.Clear()
             Globali.UsersDataSet.LastFileSaved.ReadXml(LastFileSavedFile)
         Catch ex As Exception
-
+            If System.IO.File.Exists(LastFileSavedFile) Then Exit Sub
         End Try
 
         filteredRows = Globali.UsersDataSet.LastFileSaved.Select("user=" & Globali.CurrentUser.Id, "order")
@@ -154,6 +154,7 @@ Partial Public Class FormMain
     Private Sub LinkLabelSerialPort_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelSerialPort.LinkClicked
         Dim serial As New SerialSettings
         serial.ShowDialog()
+        serial.Dispose()
     End Sub
 
     Private Sub LinkLabelImportProfile_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelImportProfile.LinkClicked
@@ -199,6 +200,7 @@ Partial Public Class FormMain
             formCP.UserLabelInfo.Text = Me.lblUserPlease.Text
         End If
         formCP.ShowDialog()
+        formCP.Dispose()
     End Sub
 
     Private Sub LinkLabelHelp_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelHelp.LinkClicked
