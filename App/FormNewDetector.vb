@@ -86,7 +86,7 @@ Public Class FormNewDetector
         CtlSoglia2.MinimumScale = CtlFS.Value * 0.01
         CtlSoglia2.Maximum = IIf(cmbUM.Text = "%LFL", CtlFS.Value * 0.6, CtlFS.Value)
         CtlSoglia2.MaximumScale = IIf(cmbUM.Text = "%LFL", CtlFS.Value * 0.6, CtlFS.Value)
-        CtlSoglia2.Value = IIf(tipo_soglia = TipoSoglie.Salita, CtlFS.Value * 0.2, CtlFS.Value - CtlFS.Value * 3 / 10)
+        CtlSoglia2.Value = IIf(tipo_soglia = TipoSoglie.Salita, CtlFS.Value * 0.2, IIf(tipo_soglia = TipoSoglie.Misto, CtlFS.Value * 0.01, CtlFS.Value - CtlFS.Value * 3 / 10))
         CtlSoglia2.Step = CtlFS.Value * 0.01
 
         CtlSoglia3.Minimum = CtlFS.Value * 0.01
@@ -131,7 +131,7 @@ Public Class FormNewDetector
                 rbDown.Enabled = False
                 rbUp.Enabled = False
                 rbMixed.Enabled = False
-                cmbUM.SelectedText = "% O2"
+                cmbUM.Text = "% O2"
             Case 8
                 tipo_soglia = TipoSoglie.Misto
                 rbMixed.Checked = True
@@ -139,7 +139,7 @@ Public Class FormNewDetector
                 rbDown.Enabled = False
                 rbUp.Enabled = False
                 rbMixed.Enabled = False
-                cmbUM.SelectedText = "% O2"
+                cmbUM.Text = "% O2"
             Case 5
                 tipo_soglia = TipoSoglie.Salita
                 rbUp.Checked = True
@@ -147,7 +147,7 @@ Public Class FormNewDetector
                 rbDown.Enabled = False
                 rbUp.Enabled = False
                 rbMixed.Enabled = False
-                cmbUM.SelectedText = "% O2"
+                cmbUM.Text = "% O2"
             Case 1
                 tipo_soglia = TipoSoglie.Salita
                 rbUp.Checked = True
@@ -155,7 +155,7 @@ Public Class FormNewDetector
                 rbDown.Enabled = False
                 rbUp.Enabled = False
                 rbMixed.Enabled = False
-                cmbUM.SelectedText = "%LFL"
+                cmbUM.Text = "%LFL"
             Case Else
                 rbUp.Checked = True
 
@@ -201,6 +201,7 @@ Public Class FormNewDetector
             CtlFS.MaximumScale = 10000
             CtlFS.Value = 10000
         End If
+        Check_all()
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
@@ -259,6 +260,7 @@ Public Class FormNewDetector
 
     Private Sub rb_CheckedChanged(sender As Object, e As EventArgs) Handles rbUp.CheckedChanged, rbDown.CheckedChanged, rbMixed.CheckedChanged
 
+        setting_FS = True
         If rbUp.Checked Then
             ' Each threshold is 1% away from the one before it. For example, T1 = 10 rising gives
             ' 10.1 and then 10.201. Threshold 2 must be set before threshold 3 reads it.
@@ -274,6 +276,7 @@ Public Class FormNewDetector
             CtlSoglia3.Value = CtlSoglia1.Value + (CtlSoglia1.Value * 1) / 100
             tipo_soglia = TipoSoglie.Misto
         End If
+        setting_FS = False
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
