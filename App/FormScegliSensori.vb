@@ -126,7 +126,7 @@ Public Class FormScegliSensori
             Dim IDtipoMod As Integer
             IDtipoMod = CurrentData.ConfigLookup("IDTipoMod", "tab_Moduli", "Address=" & dv2(k)("ModAddr").ToString)
 
-            If Nz(CurrentData.ConfigLookup("ModType", "lkp_TipiMod", "IDTipoMod=" & IDtipoMod), 0) <> "OUT" Then
+            If Nz(CurrentData.ConfigLookup("ModType", "lkp_TipiMod", "IDTipoMod=" & IDtipoMod), "") <> "OUT" Then
                 Dim dr As DataRow = _dt.NewRow
                 dr("Check") = False
                 ' Channel code is a 3-digit module followed by a 2-digit channel, e.g. ModAddr 5,
