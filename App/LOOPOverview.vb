@@ -6,6 +6,8 @@ Public Class LOOPOverview
 
     Private _selectedChannel As Integer = -1
 
+    Private _tileColors As System.Drawing.Color()
+
     Public Property SelectedChannel As Integer
         Get
             Return _selectedChannel
@@ -79,6 +81,18 @@ Public Class LOOPOverview
             ' carica canali associati al modulo
             Dim drsCh As DataRow() = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & _address, "Address")
             SistemaUI(drsMod(0))
+
+            ' riporta tutte le caselle allo stato iniziale
+            If _tileColors Is Nothing Then
+                _tileColors = New System.Drawing.Color(32) {}
+                For i = 1 To 32
+                    _tileColors(i) = Controls("uxChan" & i).BackColor
+                Next
+            End If
+            For i = 1 To 32
+                Controls("uxChan" & i).Text = i.ToString
+                Controls("uxChan" & i).BackColor = _tileColors(i)
+            Next
 
             For Each r As DataRow In drsCh
 
