@@ -37,13 +37,13 @@ Class ListViewComparer
 
     If m_SortOrder = SortOrder.Ascending Then
       If IsNumeric(string_x) And IsNumeric(string_y) Then
-        result = Val(string_x).CompareTo(Val(string_y))
+        result = CDbl(string_x).CompareTo(CDbl(string_y))
       Else
         result = String.Compare(string_x, string_y)
       End If
     Else
       If IsNumeric(string_x) And IsNumeric(string_y) Then
-        result = Val(string_y).CompareTo(Val(string_x))
+        result = CDbl(string_y).CompareTo(CDbl(string_x))
       Else
         result = String.Compare(string_y, string_x)
       End If
