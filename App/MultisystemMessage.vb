@@ -143,7 +143,7 @@
   Private Shared Function IsLongEnough(ByRef byteValue() As Byte) As Boolean
 
     If byteValue.Length < 3 Then
-      If (byteValue(0) = 1) Then
+      If byteValue.Length > 2 AndAlso (byteValue(0) = 1) Then
         If byteValue(1) > 0 Then
           If (byteValue(2) <> 6) And (byteValue(2) <> 15) Then
 
