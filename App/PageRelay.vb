@@ -464,8 +464,8 @@ L0:
         Dim moduleAddr As Integer = uxOverviewRelay.Address
         Dim chanAddr As Integer = uxOverviewRelay.SelectedChannel
 
-        ' The page must sit exactly three parents below FormMain, or this cast fails.
-        CType(Parent.Parent.Parent, FormMain).PageCanali1.TabControl1.TabPages(0).Select()
+        ' mostra la griglia canali di questa pagina
+        TabControl1.SelectedTab = TabPage2
 
         ' itera le righe della griglia alla ricerca del canale selezionato
         For Each row As DataGridViewRow In dgvCanali.Rows
@@ -492,7 +492,7 @@ L0:
         ' Redundancy can be set only on a channel that is already set. The UI is refreshed whether
         ' or not the dialog was confirmed.
         If CurrentData.IsSet(_drChan) Then
-            Dim dlgRid As New RedundantChannel()
+            Using dlgRid As New RedundantChannel()
             dlgRid.IsRelay = True
             dlgRid.SourceChannelMod = Nz(_drChan("ModAddr"), 0)
             dlgRid.SourceChannelChan = Nz(_drChan("Address"), 0)
@@ -515,6 +515,7 @@ L0:
                 End If
 
             End If
+            End Using
 
             ' aggiorna la interfaccia
             _loading = True
@@ -584,7 +585,7 @@ L0:
 
     Private Sub btnResetChannelRelay_Click(sender As Object, e As EventArgs) Handles btnResetChannelRelay.Click
         If CurrentData.IsSet(_drChan) Then
-            Dim dlg As New ChannelReset
+            Using dlg As New ChannelReset
             Dim doReset As Boolean = False
             Dim resetRedundancy As Boolean = False
             Dim moduleAddr As Integer = _drChan("ModAddr")
@@ -614,6 +615,7 @@ L0:
                 CType(ParentForm, FormMain).SetCurrentChannel(moduleAddr, chanAddr)
 
             End If
+            End Using
         End If
     End Sub
 
@@ -623,7 +625,7 @@ L0:
         Dim chanAddr As Integer
         Dim chanCheck As Boolean
         'devo fare il clone delle uscite e dei moduli.
-        Dim dlgClone As New CloneChannel
+        Using dlgClone As New CloneChannel
         dlgClone.SourceChannelMod = _drChan("ModAddr")
         dlgClone.SourceChannelChan = _drChan("Address")
         dlgClone.ShowType = CloneChannel.ShowTypeEnum.ShowOutputs
@@ -662,6 +664,7 @@ L0:
             CType(ParentForm, FormMain).SetCurrentChannel(_drChan("ModAddr"), _drChan("Address"))
 
         End If
+        End Using
     End Sub
 
     ''' <summary>
