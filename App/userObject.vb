@@ -19,6 +19,7 @@ Public Class userObject
     CategoryName = ""
     Name = ""
     SurName = ""
+    UserName = ""
 
   End Sub
 
@@ -32,7 +33,7 @@ Public Class userObject
     Dim categoryFile As String = DocumentsFolder & categoryFileName
 
     If UsersDataSet Is Nothing Then
-      Return False
+      Return LoginResult.DataError
     End If
 
     Dim rec() As DataRow = UsersDataSet.Users.Select("UserName='" & Replace(UserName, "'", "''") & "'")
