@@ -266,7 +266,7 @@ Public Class CtlManageEvents
         Else
             lblVotingSensor.Visible = True
             rbVotingSensor.Checked = True
-            If CBool(_drRelay("FaultAsAlarm")) Then
+            If CBool(Nz(_drRelay("FaultAsAlarm"), False)) Then
                 lblVotingSensor.Text = _drRelay("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
             Else
                 lblVotingSensor.Text = _drRelay("Voting") & " - " & _dve.Count
@@ -281,7 +281,7 @@ Public Class CtlManageEvents
         Else
             lblVotingModulo.Visible = True
             rbVotingModule.Checked = True
-            If CBool(_drRelay("FaultAsAlarm")) Then
+            If CBool(Nz(_drRelay("FaultAsAlarm"), False)) Then
                 lblVotingModulo.Text = _drRelay("Voting") & " - " & _dve.Count & " (" & Me.Label10.Text & ")"
             Else
                 lblVotingModulo.Text = _drRelay("Voting") & " - " & _dve.Count
