@@ -404,8 +404,10 @@ Partial Public Class FormMain
             If fs.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' Each failed open shows the settings dialog and retries. This repeats until the
                 ' port opens or the user cancels.
+                fs.Dispose()
                 Return AutoDetectCentralUnit()
             Else
+                fs.Dispose()
                 Return False
             End If
         Else
@@ -440,14 +442,17 @@ Partial Public Class FormMain
             Dim fp As New FormSerialPwd
             If fp.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 If Not _serialComm.Login(fp.Password) Then
+                    fp.Dispose()
                     Return False
                 Else
                     PasswordSeriale = fp.Password
+                    fp.Dispose()
                     MainForm.uxTmrSerialPass.Stop()
                     MainForm.uxTmrSerialPass.Start()
                     Return True
                 End If
             Else
+                fp.Dispose()
                 Return False
             End If
         End If

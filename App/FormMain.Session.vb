@@ -781,6 +781,7 @@ Partial Public Class FormMain
 
         Dim frm As New SerialSettings
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -909,6 +910,7 @@ Partial Public Class FormMain
     Private Sub SerialToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SerialToolStripButton.Click
         Dim frm As New SerialSettings
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub UserManagementToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserManagerToolStripButton.Click

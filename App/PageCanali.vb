@@ -730,6 +730,7 @@ Err_:
                 _loading = False
                 CType(Me.ParentForm, FormMain).SetCurrentChannel(modAddr, chanAddr)
             End If
+            crf.Dispose()
         End If
     End Sub
 
@@ -759,6 +760,7 @@ Err_:
             _loading = False
             CType(Me.ParentForm, FormMain).SetCurrentChannel(CType(_drChan("ModAddr"), Integer), CType(_drChan("Address"), Integer))
         End If
+        cChan.Dispose()
     End Sub
 
 
@@ -779,6 +781,7 @@ Err_:
                     CurrentData.ApplyRedundancy(_drChan, dr)
                 End If
             End If
+            frm.Dispose()
 
             ' The grid, map and editor are refreshed even when the dialog was cancelled.
             _loading = True
