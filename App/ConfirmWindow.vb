@@ -15,11 +15,11 @@ Public Class ConfirmWindow
     ''' <remarks></remarks>
     Public Shared Function OpenDialog(ByVal message As String, ByVal caption As String) As DialogResult
         Using confirmForm As New ConfirmWindow()
-        confirmForm.Text = caption
-        confirmForm.Label1.Text = message
-        ' Enter triggers Button1, giving Yes, and Escape triggers Button3, giving Cancel; with
-        ' ControlBox off there is no close button.
-        Return confirmForm.ShowDialog()
+            confirmForm.Text = caption
+            confirmForm.Label1.Text = message
+            ' Enter triggers Button1, giving Yes, and Escape triggers Button3, giving Cancel; with
+            ' ControlBox off there is no close button.
+            Return confirmForm.ShowDialog()
         End Using
     End Function
 

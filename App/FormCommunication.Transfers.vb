@@ -463,100 +463,100 @@ Partial Public Class FormCommunication
 
         Using s As New FileStream(src, FileMode.Open)
 
-        CurrentData.DatasetConfig.Tables("tab_Eventlog").Clear()
-        Dim dest As DataTable = CurrentData.DatasetConfig.Tables("tab_Eventlog")
+            CurrentData.DatasetConfig.Tables("tab_Eventlog").Clear()
+            Dim dest As DataTable = CurrentData.DatasetConfig.Tables("tab_Eventlog")
 
-        ' A wrong signature only shows a message. Parsing still goes ahead with whatever the file
-        ' holds.
-        If GaldalorReadUInt16(s) <> TipoCentrale.Item("EventLogSignature") Then
-            MessageBox.Show(lblIncorrectSign.Text)
-        End If
-
-        ' The two words after the count are the zero padding of the 8-byte header.
-        Dim eventLogLength As Short = GaldalorReadInt16(s)
-        GaldalorReadInt16(s)
-        GaldalorReadInt16(s)
-
-        If Nz(TipoCentrale.Item("FlagMini"), False) = False Or TipoCentrale.Item("Kinetis") = True Then
-            Dim elSize As Integer = GALDALOR.Communication.SerialCommunicator.RECORD_SIZE
-            For i As Integer = 0 To eventLogLength - 1
-                ' A truncated file stops the loop at the last whole record instead of throwing.
-                ' The table then holds fewer rows than the header count.
-                If s.Length - s.Position < elSize Then
-                    Exit For
-                End If
-                Dim rw As DataRow = dest.NewRow()
-                rw("IDCent") = 1
-                rw("IDEvento") = GaldalorReadInt32(s)
-                ' Timestamps are seconds since 1970-01-01, with no time-zone conversion. For
-                ' example, 86400 becomes 1970-01-02 00:00:00.
-                rw("Data") = DateAdd(DateInterval.Second, GaldalorReadInt32(s), New DateTime(1970, 1, 1, 0, 0, 0))
-                rw("Evento") = GaldalorReadString(s, 32)
-                rw("Valore") = GaldalorReadString(s, 8)
-                rw("UM") = GaldalorReadString(s, 4)
-                rw("CPU") = s.ReadByte()
-                rw("IDUtenteCent") = s.ReadByte()
-                rw("CodTipoEvt") = s.ReadByte()
-                rw("CodTipoDev") = s.ReadByte()
-                rw("IDZona") = s.ReadByte()
-                rw("AddrMod") = s.ReadByte()
-                rw("AddrCh") = s.ReadByte()
-                s.ReadByte()
-                rw("Loop") = Chr(s.ReadByte())
-                s.ReadByte()
-                s.ReadByte()
-                s.ReadByte()
-                dest.Rows.Add(rw)
-            Next
-        Else
-            ' A mini record is 28 bytes: 4 id, 4 time, 2 type, 2 skipped, 8 value and 8 single
-            ' bytes.
-            Dim elSize As Integer = 28
-            For i As Integer = 0 To eventLogLength - 1
-                If s.Length - s.Position < elSize Then
-                    Exit For
-                End If
-                Dim rw As DataRow = dest.NewRow()
-                rw("IDCent") = 1
-                rw("IDEvento") = GaldalorReadInt32(s)
-                rw("Data") = DateAdd(DateInterval.Second, GaldalorReadInt32(s), New DateTime(1970, 1, 1, 0, 0, 0))
-                Dim tipoEvento As Integer = GaldalorReadInt16(s)
-                ' An event type missing from lkp_TipiEvtMini makes Select return an empty array,
-                ' and indexing it throws.
-                rw("Evento") = CurrentData.DatasetConfig.Tables("lkp_TipiEvtMini").Select("IdEventMini = " & tipoEvento)(0).Item("DescEventMini").ToString
-                s.ReadByte()
-                s.ReadByte()
-                rw("Valore") = GaldalorReadString(s, 8)
-                rw("CPU") = s.ReadByte()
-                rw("CodTipoDev") = s.ReadByte()
-                rw("CodTipoEvt") = s.ReadByte()
-                rw("IDUtenteCent") = s.ReadByte()
-                s.ReadByte()
-                rw("AddrCh") = s.ReadByte()
-                s.ReadByte()
-                s.ReadByte()
-                rw("UM") = ""
-                rw("IDZona") = 1
-                rw("AddrMod") = 1
-                rw("Loop") = 1
-                dest.Rows.Add(rw)
-                If s.Position = s.Length Then Exit For
-            Next
-
-            If dest.Rows.Count > 0 Then
-                dest.DefaultView.Sort = "IdEvento"
-                Dim dest2 As DataTable = dest.Clone()
-                For Each row As DataRowView In dest.DefaultView
-                    If row("Evento") <> "No errors" Then
-                        dest2.ImportRow(row.Row)
-                    End If
-                Next
-                dest.Clear()
-                For Each row As DataRow In dest2.Rows
-                    dest.ImportRow(row)
-                Next
+            ' A wrong signature only shows a message. Parsing still goes ahead with whatever the file
+            ' holds.
+            If GaldalorReadUInt16(s) <> TipoCentrale.Item("EventLogSignature") Then
+                MessageBox.Show(lblIncorrectSign.Text)
             End If
-        End If
+
+            ' The two words after the count are the zero padding of the 8-byte header.
+            Dim eventLogLength As Short = GaldalorReadInt16(s)
+            GaldalorReadInt16(s)
+            GaldalorReadInt16(s)
+
+            If Nz(TipoCentrale.Item("FlagMini"), False) = False Or TipoCentrale.Item("Kinetis") = True Then
+                Dim elSize As Integer = GALDALOR.Communication.SerialCommunicator.RECORD_SIZE
+                For i As Integer = 0 To eventLogLength - 1
+                    ' A truncated file stops the loop at the last whole record instead of throwing.
+                    ' The table then holds fewer rows than the header count.
+                    If s.Length - s.Position < elSize Then
+                        Exit For
+                    End If
+                    Dim rw As DataRow = dest.NewRow()
+                    rw("IDCent") = 1
+                    rw("IDEvento") = GaldalorReadInt32(s)
+                    ' Timestamps are seconds since 1970-01-01, with no time-zone conversion. For
+                    ' example, 86400 becomes 1970-01-02 00:00:00.
+                    rw("Data") = DateAdd(DateInterval.Second, GaldalorReadInt32(s), New DateTime(1970, 1, 1, 0, 0, 0))
+                    rw("Evento") = GaldalorReadString(s, 32)
+                    rw("Valore") = GaldalorReadString(s, 8)
+                    rw("UM") = GaldalorReadString(s, 4)
+                    rw("CPU") = s.ReadByte()
+                    rw("IDUtenteCent") = s.ReadByte()
+                    rw("CodTipoEvt") = s.ReadByte()
+                    rw("CodTipoDev") = s.ReadByte()
+                    rw("IDZona") = s.ReadByte()
+                    rw("AddrMod") = s.ReadByte()
+                    rw("AddrCh") = s.ReadByte()
+                    s.ReadByte()
+                    rw("Loop") = Chr(s.ReadByte())
+                    s.ReadByte()
+                    s.ReadByte()
+                    s.ReadByte()
+                    dest.Rows.Add(rw)
+                Next
+            Else
+                ' A mini record is 28 bytes: 4 id, 4 time, 2 type, 2 skipped, 8 value and 8 single
+                ' bytes.
+                Dim elSize As Integer = 28
+                For i As Integer = 0 To eventLogLength - 1
+                    If s.Length - s.Position < elSize Then
+                        Exit For
+                    End If
+                    Dim rw As DataRow = dest.NewRow()
+                    rw("IDCent") = 1
+                    rw("IDEvento") = GaldalorReadInt32(s)
+                    rw("Data") = DateAdd(DateInterval.Second, GaldalorReadInt32(s), New DateTime(1970, 1, 1, 0, 0, 0))
+                    Dim tipoEvento As Integer = GaldalorReadInt16(s)
+                    ' An event type missing from lkp_TipiEvtMini makes Select return an empty array,
+                    ' and indexing it throws.
+                    rw("Evento") = CurrentData.DatasetConfig.Tables("lkp_TipiEvtMini").Select("IdEventMini = " & tipoEvento)(0).Item("DescEventMini").ToString
+                    s.ReadByte()
+                    s.ReadByte()
+                    rw("Valore") = GaldalorReadString(s, 8)
+                    rw("CPU") = s.ReadByte()
+                    rw("CodTipoDev") = s.ReadByte()
+                    rw("CodTipoEvt") = s.ReadByte()
+                    rw("IDUtenteCent") = s.ReadByte()
+                    s.ReadByte()
+                    rw("AddrCh") = s.ReadByte()
+                    s.ReadByte()
+                    s.ReadByte()
+                    rw("UM") = ""
+                    rw("IDZona") = 1
+                    rw("AddrMod") = 1
+                    rw("Loop") = 1
+                    dest.Rows.Add(rw)
+                    If s.Position = s.Length Then Exit For
+                Next
+
+                If dest.Rows.Count > 0 Then
+                    dest.DefaultView.Sort = "IdEvento"
+                    Dim dest2 As DataTable = dest.Clone()
+                    For Each row As DataRowView In dest.DefaultView
+                        If row("Evento") <> "No errors" Then
+                            dest2.ImportRow(row.Row)
+                        End If
+                    Next
+                    dest.Clear()
+                    For Each row As DataRow In dest2.Rows
+                        dest.ImportRow(row)
+                    Next
+                End If
+            End If
 
         End Using
 

@@ -493,28 +493,28 @@ L0:
         ' or not the dialog was confirmed.
         If CurrentData.IsSet(_drChan) Then
             Using dlgRid As New RedundantChannel()
-            dlgRid.IsRelay = True
-            dlgRid.SourceChannelMod = Nz(_drChan("ModAddr"), 0)
-            dlgRid.SourceChannelChan = Nz(_drChan("Address"), 0)
+                dlgRid.IsRelay = True
+                dlgRid.SourceChannelMod = Nz(_drChan("ModAddr"), 0)
+                dlgRid.SourceChannelChan = Nz(_drChan("Address"), 0)
 
 
-            If dlgRid.ShowDialog() = DialogResult.OK Then
-                ' cerca se esiste una zona rid e
-                ' se c'è cancellala
-                Dim drCanRid As DataRow = dlgRid.RedundantChannelDataRow
+                If dlgRid.ShowDialog() = DialogResult.OK Then
+                    ' cerca se esiste una zona rid e
+                    ' se c'è cancellala
+                    Dim drCanRid As DataRow = dlgRid.RedundantChannelDataRow
 
-                ' rimuovi una zona rid già esistente
-                If CurrentData.HasRedundantChannel(_drChan) Then
-                    CurrentData.RemoveRedundancy(_drChan)
+                    ' rimuovi una zona rid già esistente
+                    If CurrentData.HasRedundantChannel(_drChan) Then
+                        CurrentData.RemoveRedundancy(_drChan)
+                    End If
+
+                    ' Any existing redundancy was already removed. It is applied again only when the
+                    ' action is 1, so any other action leaves the channel without redundancy.
+                    If dlgRid.RedundantChannelAction = 1 Then
+                        CurrentData.ApplyRedundancy(_drChan, drCanRid)
+                    End If
+
                 End If
-
-                ' Any existing redundancy was already removed. It is applied again only when the
-                ' action is 1, so any other action leaves the channel without redundancy.
-                If dlgRid.RedundantChannelAction = 1 Then
-                    CurrentData.ApplyRedundancy(_drChan, drCanRid)
-                End If
-
-            End If
             End Using
 
             ' aggiorna la interfaccia
@@ -586,35 +586,35 @@ L0:
     Private Sub btnResetChannelRelay_Click(sender As Object, e As EventArgs) Handles btnResetChannelRelay.Click
         If CurrentData.IsSet(_drChan) Then
             Using dlg As New ChannelReset
-            Dim doReset As Boolean = False
-            Dim resetRedundancy As Boolean = False
-            Dim moduleAddr As Integer = _drChan("ModAddr")
-            Dim chanAddr As Integer = _drChan("Address")
+                Dim doReset As Boolean = False
+                Dim resetRedundancy As Boolean = False
+                Dim moduleAddr As Integer = _drChan("ModAddr")
+                Dim chanAddr As Integer = _drChan("Address")
 
-            If CurrentData.HasRedundantChannel(_drChan) Then
-                ' With a redundant partner the ChannelReset dialog offers its choice; otherwise a
-                ' Yes/No box asks.
-                doReset = dlg.ShowDialog() = DialogResult.OK
-            Else
-                doReset = MsgBox(My.Resources.strWarning & vbCrLf & My.Resources.strDeleteSure, MsgBoxStyle.YesNo) = MsgBoxResult.Yes
-            End If
+                If CurrentData.HasRedundantChannel(_drChan) Then
+                    ' With a redundant partner the ChannelReset dialog offers its choice; otherwise a
+                    ' Yes/No box asks.
+                    doReset = dlg.ShowDialog() = DialogResult.OK
+                Else
+                    doReset = MsgBox(My.Resources.strWarning & vbCrLf & My.Resources.strDeleteSure, MsgBoxStyle.YesNo) = MsgBoxResult.Yes
+                End If
 
-            If doReset Then
-                ' This reads the dialog's radio button even when only the Yes/No box was shown, so
-                ' for a channel without redundancy its initial state decides.
-                resetRedundancy = dlg.RadioButtonChannelResetAll.Checked
+                If doReset Then
+                    ' This reads the dialog's radio button even when only the Yes/No box was shown, so
+                    ' for a channel without redundancy its initial state decides.
+                    resetRedundancy = dlg.RadioButtonChannelResetAll.Checked
 
-                ' effettua il reset del canale
-                CurrentData.ResetChannel(moduleAddr, chanAddr, resetRedundancy)
+                    ' effettua il reset del canale
+                    CurrentData.ResetChannel(moduleAddr, chanAddr, resetRedundancy)
 
-                ' aggiorna la UI
-                _loading = True
-                AggiornaGrigliaCanali()
-                _loading = False
+                    ' aggiorna la UI
+                    _loading = True
+                    AggiornaGrigliaCanali()
+                    _loading = False
 
-                CType(ParentForm, FormMain).SetCurrentChannel(moduleAddr, chanAddr)
+                    CType(ParentForm, FormMain).SetCurrentChannel(moduleAddr, chanAddr)
 
-            End If
+                End If
             End Using
         End If
     End Sub
@@ -626,44 +626,44 @@ L0:
         Dim chanCheck As Boolean
         'devo fare il clone delle uscite e dei moduli.
         Using dlgClone As New CloneChannel
-        dlgClone.SourceChannelMod = _drChan("ModAddr")
-        dlgClone.SourceChannelChan = _drChan("Address")
-        dlgClone.ShowType = CloneChannel.ShowTypeEnum.ShowOutputs
+            dlgClone.SourceChannelMod = _drChan("ModAddr")
+            dlgClone.SourceChannelChan = _drChan("Address")
+            dlgClone.ShowType = CloneChannel.ShowTypeEnum.ShowOutputs
 
-        If dlgClone.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim listCheck As New List(Of Object)
-            dgvDataSource = dlgClone.dgv1.DataSource
-            For i As Integer = 0 To dgvDataSource.Count - 1
-                chanCheck = Nz(dgvDataSource.Item(i)("Check"), False)
-                If chanCheck = True Then 'solo se è checkato
-                    ' Module 1001 channel 1 is never a clone target. Each checked occurrence shows
-                    ' the message and is left out.
-                    If dgvDataSource.Item(i)("Modaddr") = 1001 And dgvDataSource.Item(i)("Address") = 1 Then
-                        MsgBox(lblChangeNotPossibile.Text & vbCrLf &
-                               lblChIgnored.Text,
-                               MsgBoxStyle.Information)
+            If dlgClone.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Dim listCheck As New List(Of Object)
+                dgvDataSource = dlgClone.dgv1.DataSource
+                For i As Integer = 0 To dgvDataSource.Count - 1
+                    chanCheck = Nz(dgvDataSource.Item(i)("Check"), False)
+                    If chanCheck = True Then 'solo se è checkato
+                        ' Module 1001 channel 1 is never a clone target. Each checked occurrence shows
+                        ' the message and is left out.
+                        If dgvDataSource.Item(i)("Modaddr") = 1001 And dgvDataSource.Item(i)("Address") = 1 Then
+                            MsgBox(lblChangeNotPossibile.Text & vbCrLf &
+                                   lblChIgnored.Text,
+                                   MsgBoxStyle.Information)
 
-                    Else
-                        moduleAddr = dgvDataSource.Item(i)("ModAddr")
-                        chanAddr = dgvDataSource.Item(i)("Address")
-                        ' Each target is passed as an Integer array {module, channel}. The list
-                        ' may be empty.
-                        listCheck.Add(New Integer() {moduleAddr, chanAddr})
+                        Else
+                            moduleAddr = dgvDataSource.Item(i)("ModAddr")
+                            chanAddr = dgvDataSource.Item(i)("Address")
+                            ' Each target is passed as an Integer array {module, channel}. The list
+                            ' may be empty.
+                            listCheck.Add(New Integer() {moduleAddr, chanAddr})
+                        End If
                     End If
-                End If
 
-            Next
+                Next
 
-            CurrentData.CloneChannel(_drChan("ModAddr"), _drChan("Address"), listCheck.ToArray, dlgClone.uxCloneDescription.Checked)
+                CurrentData.CloneChannel(_drChan("ModAddr"), _drChan("Address"), listCheck.ToArray, dlgClone.uxCloneDescription.Checked)
 
-            ' aggiorna la UI
-            _loading = True
-            AggiornaGrigliaCanali()
+                ' aggiorna la UI
+                _loading = True
+                AggiornaGrigliaCanali()
 
-            _loading = False
-            CType(ParentForm, FormMain).SetCurrentChannel(_drChan("ModAddr"), _drChan("Address"))
+                _loading = False
+                CType(ParentForm, FormMain).SetCurrentChannel(_drChan("ModAddr"), _drChan("Address"))
 
-        End If
+            End If
         End Using
     End Sub
 
