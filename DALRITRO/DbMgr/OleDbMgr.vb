@@ -153,7 +153,7 @@ Namespace DbMgr
 
                     Case "r"
                         ' valuta
-                        Dim x As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString))
+                        Dim x As Object = ParseDecimal(Convert.ToString(params(i)))
 
                         If IsNumeric(x) Then
                             cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, OleDb.OleDbType.Double)).Value = x
@@ -171,7 +171,7 @@ Namespace DbMgr
 
                     Case "m"
                         ' valuta
-                        Dim x As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString))
+                        Dim x As Object = ParseDecimal(Convert.ToString(params(i)))
 
                         If IsNumeric(x) Then
                             cmd.Parameters.Add(New OleDb.OleDbParameter("@P" & i + 1, OleDb.OleDbType.Currency)).Value = x

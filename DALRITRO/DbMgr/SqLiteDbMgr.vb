@@ -189,7 +189,7 @@ Public Class SqLiteDbMgr
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.DateTime).Value = DBNull.Value
                         End If
                     Case "r" 'reale
-                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
+                        Dim val As Object = ParseDecimal(Convert.ToString(params(i)))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Single).Value = val
                         Else
@@ -200,7 +200,7 @@ Public Class SqLiteDbMgr
                     Case "x" 'byte array
                         cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Binary).Value = params(i)
                     Case "m" 'decimal
-                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
+                        Dim val As Object = ParseDecimal(Convert.ToString(params(i)))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Decimal).Value = val
                         Else
@@ -571,7 +571,7 @@ Public Class SqLiteDbMgr
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.DateTime).Value = DBNull.Value
                         End If
                     Case "r" 'reale
-                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
+                        Dim val As Object = ParseDecimal(Convert.ToString(params(i)))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Single).Value = val
                         Else
@@ -582,7 +582,7 @@ Public Class SqLiteDbMgr
                     Case "x" 'byte array
                         cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Binary).Value = params(i)
                     Case "m" 'decimal
-                        Dim val As Object = ParseDecimal(If(params(i) Is Nothing, "", params(i).ToString()))
+                        Dim val As Object = ParseDecimal(Convert.ToString(params(i)))
                         If IsNumeric(val) Then
                             cmd.Parameters.Add("@P" & CStr(i + 1), DbType.Decimal).Value = val
                         Else
