@@ -67,11 +67,8 @@ Public Class AIMOverview
 
                 ' Labels go back to the designer's blank before this module's channels are drawn.
                 For i As Integer = 1 To 8
-                    Dim lblReset = DirectCast(Me.Controls("uxChan" & CStr(i)), Label)
-                    If lblReset IsNot Nothing Then
-                        lblReset.Text = " "
-                        lblReset.BackColor = Color.FromArgb(255, 192, 192)
-                    End If
+                    Me.Controls("uxChan" & CStr(i)).Text = " "
+                    Me.Controls("uxChan" & CStr(i)).BackColor = Color.FromArgb(255, 192, 192)
                 Next
                 Dim ChanDrs = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & CStr(_address), "Address")
                 For Each cdr In ChanDrs

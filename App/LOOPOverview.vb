@@ -6,8 +6,6 @@ Public Class LOOPOverview
 
     Private _selectedChannel As Integer = -1
 
-    Private _tileColors As System.Drawing.Color()
-
     Public Property SelectedChannel As Integer
         Get
             Return _selectedChannel
@@ -82,16 +80,10 @@ Public Class LOOPOverview
             Dim drsCh As DataRow() = CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & _address, "Address")
             SistemaUI(drsMod(0))
 
-            ' riporta tutte le caselle allo stato iniziale
-            If _tileColors Is Nothing Then
-                _tileColors = New System.Drawing.Color(32) {}
-                For i = 1 To 32
-                    _tileColors(i) = Controls("uxChan" & i).BackColor
-                Next
-            End If
+            ' riporta tutte le caselle allo stato iniziale (il colore del designer)
             For i = 1 To 32
                 Controls("uxChan" & i).Text = i.ToString
-                Controls("uxChan" & i).BackColor = _tileColors(i)
+                Controls("uxChan" & i).BackColor = System.Drawing.Color.LightCoral
             Next
 
             For Each r As DataRow In drsCh
