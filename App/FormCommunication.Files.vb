@@ -136,34 +136,44 @@ Partial Public Class FormCommunication
         If _abort Then cancel = True
     End Sub
 
-    Public Sub PrepareFilesForUpload(ByVal folder As String)
+    ''' <summary>
+    ''' Stops at the first file that could not be written and returns its result; else the result
+    ''' of the last file (code 0).
+    ''' </summary>
+    Public Function PrepareFilesForUpload(ByVal folder As String) As CommunicationReturnValue
         Dim retVal As New CommunicationReturnValue()
 
         'Zone
-        InitZoneFile(folder)
+        retVal = InitZoneFile(folder)
+        If retVal.Code <> 0 Then Return retVal
 
         'ModRelay
-        InitModRelayFile(folder)
+        retVal = InitModRelayFile(folder)
+        If retVal.Code <> 0 Then Return retVal
 
         'ModInput
-        InitModInputFile(folder)
+        retVal = InitModInputFile(folder)
+        If retVal.Code <> 0 Then Return retVal
 
         'Detectors
         Select Case Globali.TipoCentrale("FormatoConfig").ToString
             ' Any other FormatoConfig value writes no Detectors file at all.
             Case ""
-                InitDetectorsFile(folder)
+                retVal = InitDetectorsFile(folder)
             Case "PARK"
-                InitDetectorsFile_Park(folder)
+                retVal = InitDetectorsFile_Park(folder)
         End Select
+        If retVal.Code <> 0 Then Return retVal
 
         'Relay
-        InitRelayFile(folder)
+        retVal = InitRelayFile(folder)
+        If retVal.Code <> 0 Then Return retVal
 
         'Settings
-        InitSettingsFile(folder)
+        retVal = InitSettingsFile(folder)
 
-    End Sub
+        Return retVal
+    End Function
 
     Private Function UploadFile(ByVal ftm As FileTransferMode, ByVal folder As String) As Boolean
         Dim retVal As Boolean = True

@@ -28,7 +28,7 @@ Partial Public Class FormCommunication
             dtTempInMod.Columns.Add("Loop", GetType(Integer))
             'Seleziona quelli che vengono comandato da un canale
             For Each drMod As DataRow In CurrentData.DatasetConfig.Tables("tab_Moduli").Rows
-                If CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & drMod("Address") & " AND (status = 3 OR status = 4) OR ModAddr > 2000").Length > 0 Then
+                If CurrentData.DatasetConfig.Tables("tab_Channels").Select("ModAddr = " & drMod("Address") & " AND (status = 3 OR status = 4 OR ModAddr > 2000)").Length > 0 Then
                     ' Loop is written zero-based, so loop 1 becomes 0.
                     Dim CurLoop As Integer = drMod("Loop") - 1
                     ' Indexing with (0) throws when no type row matches, which also ends in the

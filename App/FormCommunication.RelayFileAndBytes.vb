@@ -526,7 +526,8 @@ Partial Public Class FormCommunication
             ' and that plain text is what gets archived.
             Dim cs As String = DALRITRO.Encryption.Encryption.DecryptString(File.ReadAllText(tmpFile).Substring(8), "YOUR_ENCRYPTION_KEY")
             File.WriteAllText(tmpFile1, cs)
-            SevenZip(tmpFile1, dest, True)
+            Dim exitCode As Integer = SevenZip(tmpFile1, dest, True)
+            If exitCode <> 0 Then Throw New IOException("7za.exe " & exitCode & ": " & dest)
 
             'Chiudo lo StepBar
             AddFeedbackText(FBStatus._HiOK, Label32.Text, Label2.Text)

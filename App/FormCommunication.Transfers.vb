@@ -236,7 +236,13 @@ Partial Public Class FormCommunication
 
             AddFeedbackText(FBStatus._OK, "", Me.Label16.Text)
 
-            PrepareFilesForUpload(tempDir)
+            ' A file that could not be written stops the upload, as a failed firmware read does.
+            Dim prepared As GALDALOR.Communication.CommunicationReturnValue = PrepareFilesForUpload(tempDir)
+            If prepared.Code <> 0 Then
+                AddFeedbackText(FBStatus._Error, My.Resources.strError, prepared.Description)
+                _serialComm.BackToSCADA()
+                Return False
+            End If
 
             AddFeedbackText(FBStatus._OK, "", Me.Label17.Text)
 

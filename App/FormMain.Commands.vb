@@ -559,11 +559,14 @@ Partial Public Class FormMain
             Directory.CreateDirectory(tmpDir)
             ' SistemaCanali runs before the upload files are prepared from the current data.
             CurrentData.SistemaCanali()
-            fc.PrepareFilesForUpload(tmpDir)
+            Dim prepared As CommunicationReturnValue = fc.PrepareFilesForUpload(tmpDir)
             Try
-                fc.ZipConfig2(tmpDir & "\cfg.7z")
-                SevenZip(tmpDir & "\*", sfd.FileName, False)
+                If prepared.Code <> 0 Then Throw New IOException(prepared.Description)
+                If Not fc.ZipConfig2(tmpDir & "\cfg.7z") Then Throw New IOException(tmpDir & "\cfg.7z")
+                Dim exitCode As Integer = SevenZip(tmpDir & "\*", sfd.FileName, False)
+                If exitCode <> 0 Then Throw New IOException("7za.exe " & exitCode & ": " & sfd.FileName)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, My.Resources.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
         End If
     End Sub

@@ -241,14 +241,26 @@ Public Class PanelJobTests
         Dim cfg As String = Config()
         ' A set ppm channel (full scale 300) with a hysteresis of 3.
         Dim db As New DALRITRO.DbMgr.OleDbMgr("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & cfg & ";")
-        db.Write("insert into tab_Channels (ModAddr, Address, Status, IDZona, IDProf, IDGas, IDRiv, UseInstantThr, FullScale, UM, TipoSoglie, Thr1, Thr2, Thr3, Hysteresis, MaxHysteresis, MaintenanceInterval, LifeTime, ConversionFactor) values (1, 1, 3, 1, 2, 2, 2, True, 300, @s, 1, 30, 60, 150, 3, 5, 6, 60, 1)", "ppm")
+        db.Write("insert into tab_Channels (ModAddr, Address, Status, IDZona, IDProf, IDGas, IDRiv, UseInstantThr, FullScale, UM, TipoSoglie, Thr1, Thr2, Thr3, Hysteresis, MaxHysteresis, LifeTime, ConversionFactor) values (1, 1, 3, 1, 2, 2, 2, True, 300, @s, 1, 30, 60, 150, 3, 5, 60, 1)", "ppm")
+        ' Input module 2 drives no channel; module 2005 (above 2000) has one, not set.
+        db.Write("insert into tab_Moduli values (1, 2, 6, @s, 1, NULL, 8)", "Gate")
+        db.Write("insert into tab_Moduli values (1, 2005, 6, @s, 1, NULL, 9)", "Far")
+        db.Write("insert into tab_Channels (ModAddr, Address, Status, IDZona) values (2005, 1, 0, 1)")
         db.Connection.Close()
         Using panel As New PanelStandIn("", Sub(d) File.WriteAllBytes(Path.Combine(d, "eventlog.bin"), New Byte(63) {}))
             Using f As New FormMain()
                 Start(f, panel.Port)
                 f.OpenConfig(cfg)
+                ' Without its maintenance interval the channel's detectors file cannot be written,
+                ' and nothing is sent.
+                Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
+                Assert.False(_status.StartsWith("Logout"), _status)
+                Assert.False(File.Exists(Path.Combine(panel.Dir, "files", "9.bin")))
+                ConfigJobsTests.Data().GetChannel(1, 1)("MaintenanceInterval") = 6
                 Drive(Sub() MenuItem(f, "SequenzaSendToCPUToolStripMenuItem").PerformClick())
                 Assert.StartsWith("Logout", _status)
+                ' The input modules file lists the modules that channels command: 1 and 2005.
+                Assert.Equal(2, CInt(File.ReadAllBytes(Path.Combine(panel.Dir, "files", "8.bin"))(0)))
                 ' The event log is reset and the date set before the files are sent; the end of
                 ' configuration puts the panel back in normal mode.
                 Assert.Equal("0", panel.State("events"))
@@ -451,7 +463,15 @@ Public Class PanelJobTests
             Start(f, 1)
             f.OpenConfig(Config())
             Drive(Sub() MenuItem(f, "BlackMagicFileToolStripMenuItem").PerformClick(), Sub(w) ChooseFile(w, zip))
+            Assert.Contains("cfg.7z", Encoding.ASCII.GetString(File.ReadAllBytes(zip)))
+            ' A set channel without its maintenance interval: the detectors file cannot be written,
+            ' which is said, and no file is made.
+            File.Delete(zip)
+            _windows.Clear()
+            ConfigJobsTests.Data().GetChannel(1, 1)("Status") = 3
+            Drive(Sub() MenuItem(f, "BlackMagicFileToolStripMenuItem").PerformClick(), Sub(w) ChooseFile(w, zip))
+            Assert.Contains("MessageBoxForm", _windows)
+            Assert.False(File.Exists(zip))
         End Using
-        Assert.Contains("cfg.7z", Encoding.ASCII.GetString(File.ReadAllBytes(zip)))
     End Sub
 End Class
