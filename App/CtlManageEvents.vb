@@ -117,7 +117,8 @@ Public Class CtlManageEvents
                 ElseIf tipoRelay = TipoRelayEnum.RelayGenerico Then 'EVENTI GENERICI
                     CaricaTipoGenerico()
                 End If
-                If _drChan.Table.Columns.Contains("LatchingRelay") Then
+                ' The stored value is shown unless an LFL event has locked the latch on.
+                If _drChan.Table.Columns.Contains("LatchingRelay") AndAlso Not (tipoRelay = TipoRelayEnum.RelayDiSensore AndAlso contains_LFL) Then
                     If Nz(_drChan("LatchingRelay"), False) Then
                         LatchButton1.Latch = LatchState.LatchOn
                     Else
@@ -126,13 +127,13 @@ Public Class CtlManageEvents
                 End If
                 LatchButton1.Visible = Nz(Globali.TipoCentrale("LatchEventi"), False)
                 lblLatchDescription.Visible = Nz(Globali.TipoCentrale("LatchEventi"), False)
-                ' The button state is written back, so LatchingRelay matches what is shown after
-                ' every load.
+                ' The button state is written back, where the table has the column, so
+                ' LatchingRelay matches what is shown after every load.
                 If LatchButton1.Latch = LatchState.LatchOn Then
-                    _drChan("LatchingRelay") = True
+                    If _drChan.Table.Columns.Contains("LatchingRelay") Then _drChan("LatchingRelay") = True
                     lblLatchDescription.Text = lblLatchOn.Text
                 Else
-                    _drChan("LatchingRelay") = False
+                    If _drChan.Table.Columns.Contains("LatchingRelay") Then _drChan("LatchingRelay") = False
                     lblLatchDescription.Text = lblLatchingOff.Text
                 End If
 

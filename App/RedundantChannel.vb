@@ -185,7 +185,7 @@ Public Class RedundantChannel
 
             ' Both lists are sorted by IDEvt so that rows are paired by position.
             Dim rows() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & chan("ModAddr") & " and RelayChan = " & chan("Address"), "IDEvt")
-            Dim rows2() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & SourceChan("ModAddr") & " and RelayChan = " & chan("Address"), "IDEvt")
+            Dim rows2() As DataRow = CurrentData.DatasetConfig.Tables("tab_Eventi").Select("RelayMod = " & SourceChan("ModAddr") & " and RelayChan = " & SourceChan("Address"), "IDEvt")
 
             ' Different counts return 5 before the loop, so the loop never indexes past the end of
             ' rows2.

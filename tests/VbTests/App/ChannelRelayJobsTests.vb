@@ -108,6 +108,13 @@ Public Class ChannelRelayJobsTests
             d.AddEventChannel(d.GetChannel(1001, 3), d.GetChannel(1, 2), 2)
             Dim events As Control = Find(Of CtlManageEvents)(ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2), "CtlManageEvents1")
             Dim latch As LatchButton = Find(Of LatchButton)(events, "LatchButton1")
+            ' Shown after a latched relay, the LFL relay, stored unlatched, shows and stores its latch on.
+            d.GetChannel(1001, 2)("LatchingRelay") = True
+            f.SetCurrentChannel(1001, 2)
+            d.GetChannel(1001, 2)("LatchingRelay") = False
+            f.SetCurrentChannel(1001, 3)
+            Assert.Equal(LatchState.LatchOn, latch.Latch)
+            Assert.True(CBool(d.GetChannel(1001, 3)("LatchingRelay")))
             Dim apply = Sub(chan As Integer)
                             f.SetCurrentChannel(1001, chan)
                             Find(Of DataGridView)(events, "dgvEventsSensors").Rows(0).Selected = True
@@ -138,6 +145,30 @@ Public Class ChannelRelayJobsTests
             d.ApplyRedundancy(d.GetChannel(1001, 2), d.GetChannel(1001, 3))
             Assert.Equal("00105", RedundantShown(f, "TabPageCanaliIn", "PageCanali1", 1, 4))
             Assert.Equal("100103", RedundantShown(f, "TabPageCanaliOut", "PageRelay1", 1001, 2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RedundantRelayWithOtherEventsIsNotTakenUnconfirmed()
+        Using f As FormMain = WithInputModule(False)
+            Dim d As DALRITRO.GaldalorData.GaldalorData = ConfigJobsTests.Data()
+            Dim relay As DataRow = RelayOnAlarm2()
+            relay("Status") = 3
+            ' Relay 1001.3 takes 1001.2's settings, but none of its events.
+            For Each c As DataColumn In relay.Table.Columns
+                If c.ColumnName <> "ModAddr" AndAlso c.ColumnName <> "Address" Then d.GetChannel(1001, 3)(c) = relay(c)
+            Next
+            Dim page As Control = ShowChannel(f, "TabPageCanaliOut", "PageRelay1", 1001, 2)
+            Find(Of TabControl)(page, "TabControlEventsManager").SelectedTab = Find(Of TabPage)(page, "TabPageRedundancy")
+            ' The assignment dialog asks, and is closed.
+            ConfigJobsTests.ClickWithDialog(Of RedundantChannel)(f, Find(Of Button)(page, "ButtonChangeRedundantRelay"),
+                                                                 Sub(dialog)
+                                                                     Dim grid As DataGridView = Find(Of DataGridView)(dialog, "dgv1")
+                                                                     Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(CType(r.DataBoundItem, DataRowView)("ModAddr")) = 1001 AndAlso CInt(CType(r.DataBoundItem, DataRowView)("Address")) = 3)
+                                                                     grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                                                                     Find(Of Button)(dialog, "ButtonRedundantChannelAccept").PerformClick()
+                                                                 End Sub)
+            Assert.Equal("", relay("RedundantChannelMod").ToString())
         End Using
     End Sub
 
