@@ -59,6 +59,9 @@ Partial Public Class PageGeneralSettings
             If TipoCentrale("DescTipoCent") <> "Galileo 8" Then
                 'Se non è un G8 (quindi è 2 o 4), limito la scelta a TN singolo
                 IDTipoBus.DataSource = New DataView(CurrentData.DatasetConfig.Tables("lkp_TipiBus"), "LoopAperti = False AND NumLoop = 1", "Pos", DataViewRowState.CurrentRows)
+            Else
+                ' Galileo 8: every bus type.
+                IDTipoBus.DataSource = New DataView(CurrentData.DatasetConfig.Tables("lkp_TipiBus"), "", "Pos", DataViewRowState.CurrentRows)
             End If
         End If
         ' Under Mono a combo on a view of the data set loses its selection, with no event, each
@@ -111,19 +114,19 @@ Partial Public Class PageGeneralSettings
 
     Private Sub WarmupTime_Validating(sender As Object, e As EventArgs) Handles WarmupTime.Validating
         ' Clamps to 2..10, so 15 becomes 10 and 1 becomes 2, before the binding writes the text to
-        ' the row. The comparison converts the text implicitly.
-        If WarmupTime.Text > 10 Then
+        ' the row. Val reads an empty or non-numeric text as 0, which clamps to the minimum.
+        If Val(WarmupTime.Text) > 10 Then
             WarmupTime.Text = 10
-        ElseIf WarmupTime.Text < 2 Then
+        ElseIf Val(WarmupTime.Text) < 2 Then
             WarmupTime.Text = 2
         End If
     End Sub
 
     Private Sub MaintenanceTime_Validating(sender As Object, e As EventArgs) Handles MaintenanceTime.Validating
         ' Clamps to 10..60.
-        If MaintenanceTime.Text > 60 Then
+        If Val(MaintenanceTime.Text) > 60 Then
             MaintenanceTime.Text = 60
-        ElseIf MaintenanceTime.Text < 10 Then
+        ElseIf Val(MaintenanceTime.Text) < 10 Then
             MaintenanceTime.Text = 10
         End If
     End Sub
@@ -132,9 +135,9 @@ Partial Public Class PageGeneralSettings
     ''' Clamps to 20..120.
     ''' </summary>
     Private Sub BuzzerReactTime_Validating(sender As Object, e As EventArgs) Handles BuzzerReactTime.Validating
-        If BuzzerReactTime.Text > 120 Then
+        If Val(BuzzerReactTime.Text) > 120 Then
             BuzzerReactTime.Text = 120
-        ElseIf BuzzerReactTime.Text < 20 Then
+        ElseIf Val(BuzzerReactTime.Text) < 20 Then
             BuzzerReactTime.Text = 20
         End If
     End Sub

@@ -241,13 +241,14 @@ Public Class ConfigJobsTests
             Dim tabs As TabControl = Find(Of TabControl)(f, "TabControlMain")
             tabs.SelectedTab = Find(Of TabPage)(f, "TabPageGeneralSettings")
             Application.DoEvents()
-            For Each box In {"MaintenanceTime", "BuzzerReactTime"}
+            ' An emptied box takes the minimum.
+            For Each box In {"WarmupTime", "MaintenanceTime", "BuzzerReactTime"}
                 Find(Of TextBox)(f, box).Focus()
-                Find(Of TextBox)(f, box).Text = If(box = "MaintenanceTime", "5", "150")
+                Find(Of TextBox)(f, box).Text = If(box = "WarmupTime", "", If(box = "MaintenanceTime", "5", "150"))
             Next
             tabs.SelectedTab = Find(Of TabPage)(f, "TabPageSystemInformation")
             Application.DoEvents()
-            Assert.Equal({10, 120}, {CInt(Data().GetCentrale()("MaintenanceTime")), CInt(Data().GetCentrale()("BuzzerReactTime"))})
+            Assert.Equal({2, 10, 120}, {CInt(Data().GetCentrale()("WarmupTime")), CInt(Data().GetCentrale()("MaintenanceTime")), CInt(Data().GetCentrale()("BuzzerReactTime"))})
         End Using
     End Sub
     <Fact>
