@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Public Class FormUserLog
     Private Sub FormUserLog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim strLogPath As String = FindMSLogPath()
-        If strLogPath = "" Then
+        If strLogPath = "" OrElse Not File.Exists(strLogPath) Then
             MessageBox.Show(My.Resources.strNoLog, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

@@ -56,10 +56,10 @@ Public Class SerialSettings
 
     Private Sub btnOk_Click(sender As System.Object, e As System.EventArgs) Handles btnOk.Click
         Try
-            ' A stored "COM3" becomes 3. No selection or a non-numeric name throws, and the catch
-            ' keeps the dialog open.
+            ' A stored "COM3" becomes 3. No port or speed selected, or a non-numeric name, throws,
+            ' and the catch keeps the dialog open.
             Dim portNumber As Integer = cmbSerialPort.SelectedItem.ToString.ToUpper.Replace("COM", "")
-            Dim baudRate As Integer = cmbSerialSpeed.SelectedItem
+            Dim baudRate As Integer = cmbSerialSpeed.SelectedItem.ToString
 
             ' Clearing first means the saved file always holds exactly one settings row.
             DatasetSerialSettings.Settings.Clear()

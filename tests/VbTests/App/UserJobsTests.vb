@@ -159,6 +159,15 @@ Public Class UserJobsTests
             Assert.Equal("Serial-COM", last("evttype"))
             Assert.StartsWith("Communication type set to", last("event").ToString())
         End Using
+        ' With no log file, the dialog says so and lists nothing.
+        Dim logFile As String = Path.Combine(UserFolder, "mslog.txt")
+        KeepingFiles(Sub()
+                         File.Delete(logFile)
+                         Using log As New FormUserLog()
+                             WithWindows(log, AddressOf log.Show)
+                             Assert.Null(CType(Find(log, "uxGrid1"), DataGridView).DataSource)
+                         End Using
+                     End Sub, logFile)
     End Sub
 
     <Fact>
@@ -170,6 +179,10 @@ Public Class UserJobsTests
                     s.Show()
                     Dim port = CType(Find(s, "cmbSerialPort"), ComboBox)
                     port.SelectedIndex = port.Items.Add("COM3")
+                    ' With no speed chosen, OK says the form is not complete and saves nothing.
+                    CType(Find(s, "cmbSerialSpeed"), ComboBox).SelectedIndex = -1
+                    WithWindows(s, AddressOf CType(Find(s, "btnOk"), Button).PerformClick, Sub(w) If TypeOf w IsNot FormMain Then w.Close())
+                    Assert.NotEqual(DialogResult.OK, s.DialogResult)
                     CType(Find(s, "cmbSerialSpeed"), ComboBox).SelectedItem = "19200"
                     CType(Find(s, "btnOk"), Button).PerformClick()
                     Assert.Equal(DialogResult.OK, s.DialogResult)
