@@ -294,7 +294,8 @@ Namespace DbMgr
                 End If
             End If
 
-            If AutoCloseConnection AndAlso _trans Is Nothing Then conn.Close()
+            ' After an insert the connection stays open, so GetLastId reads the identity of this session.
+            If Not sql.ToUpper.StartsWith("INSERT") AndAlso AutoCloseConnection AndAlso _trans Is Nothing Then conn.Close()
 
             Return n
         End Function
@@ -310,7 +311,7 @@ Namespace DbMgr
                 End If
             End If
 
-            If AutoCloseConnection AndAlso _trans Is Nothing Then cmd.Connection.Close()
+            If Not sql.ToUpper.StartsWith("INSERT") AndAlso AutoCloseConnection AndAlso _trans Is Nothing Then cmd.Connection.Close()
 
             Return n
 

@@ -34,7 +34,7 @@ Public Class Logger
                 Case LogType.LTWarning
                     testo = "WARN  " & msg
             End Select
-            _dbm.Write("insert into tab_Log(Data, Username, Procedura, Testo) values(@d, @s, @s, @s)", Now, user, procedura, testo)
+            _dbm.Write("insert into " & _nomeTabLog & "(Data, Username, Procedura, Testo) values(@d, @s, @s, @s)", Now, user, procedura, testo)
         End If
 
         If _logSuEventLog Then

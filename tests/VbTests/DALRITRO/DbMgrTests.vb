@@ -68,6 +68,10 @@ Public Class DbMgrTests
         db.Write("insert into t(Name) values(@s)", "one")
         db.Write("insert into t(Name) values(@s)", "two")
         Assert.Equal(db.ReadScalar("select Id from t where Name = @s", "two"), CLng(db.GetLastId()))
+        ' With the connection closed after each call, the insert's own session still gives its id.
+        db.AutoCloseConnection = True
+        db.Write("insert into t(Name) values(@s)", "three")
+        Assert.Equal(3, db.GetLastId())
     End Sub
 
     <Theory, MemberData(NameOf(Managers))>

@@ -27,5 +27,11 @@ Public Class ReportLoggerTests
         Assert.Equal(2, lines.Length)
         Assert.Matches("^\d\d\D\d\d\D\d{4} \d\d:\d\d:\d\d WARN  admin      Salva      Disk full$", lines(0))
         Assert.EndsWith(" ERR*" & New String(" "c, 24) & "Port closed", lines(1))
+        ' Logged to a database, the rows go to the table named.
+        Dim db As New DALRITRO.DbMgr.SqLiteDbMgr("Data Source=" & Path.GetTempFileName())
+        db.Write("create table app_log (Data datetime, Username text, Procedura text, Testo text)")
+        log.AbilitaLogSuDb(db, "app_log")
+        log.Log(LogType.LTInfo, "Saved", "admin", "Salva")
+        Assert.Equal("      Saved", db.ReadScalar("select Testo from app_log where Username = @s", "admin"))
     End Sub
 End Class
