@@ -227,14 +227,17 @@ Public Class ModBusGaldalor
     End Function
 
     Private Function BuildLogPacket(ByVal data As UInt16()) As Byte()
+        ' Each register is written high byte first, as it comes on the line.
         Dim ms As New MemoryStream
-        Dim sw As New StreamWriter(ms)
-        sw.Write(data)
+        For Each register As UInt16 In data
+            ms.WriteByte(register >> 8)
+            ms.WriteByte(register And 255)
+        Next
 
-        Dim packet(23) As Byte
+        Dim packet(2 * data.Length - 1) As Byte
+        ms.Position = 0
         ms.Read(packet, 0, ms.Length)
 
-        sw.Close()
         ms.Close()
 
         Return packet

@@ -18,6 +18,8 @@ Public Class ModBusGaldalorTests
             mbg.EnterConfigMode()
             Assert.Equal("1", panel.State("mode"))
             Assert.Equal(ModBusGaldalor.SystemStatus.Power Or ModBusGaldalor.SystemStatus.Alarm1, mbg.GetSystemStatus())
+            ' The alarm log's 14 registers, two bytes each (all zero on the stand-in).
+            Assert.Equal(New Byte(27) {}, mbg.GetSensorAlarmLog())
             mbg.Logout()
             Assert.Equal("0", panel.State("login"))
             mbg.Close()
