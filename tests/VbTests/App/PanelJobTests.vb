@@ -464,6 +464,16 @@ Public Class PanelJobTests
             f.OpenConfig(Config())
             Drive(Sub() MenuItem(f, "BlackMagicFileToolStripMenuItem").PerformClick(), Sub(w) ChooseFile(w, zip))
             Assert.Contains("cfg.7z", Encoding.ASCII.GetString(File.ReadAllBytes(zip)))
+            ' Over a file that is not an archive, its overwrite confirmed, the failed archive is said.
+            File.WriteAllText(zip, "text")
+            Dim boxes As Integer = 0
+            Drive(Sub() MenuItem(f, "BlackMagicFileToolStripMenuItem").PerformClick(),
+                  Sub(w)
+                      If w.GetType().Name <> "MessageBoxForm" Then ChooseFile(w, zip) : Return
+                      boxes += 1
+                      If boxes = 1 Then w.BeginInvoke(Sub() w.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()) Else w.BeginInvoke(Sub() w.Close())
+                  End Sub)
+            Assert.Equal(2, boxes)
             ' A set channel without its maintenance interval: the detectors file cannot be written,
             ' which is said, and no file is made.
             File.Delete(zip)
