@@ -117,8 +117,9 @@ Public Class CtlManageEvents
                 ElseIf tipoRelay = TipoRelayEnum.RelayGenerico Then 'EVENTI GENERICI
                     CaricaTipoGenerico()
                 End If
+                Dim hasLatchColumn As Boolean = _drChan.Table.Columns.Contains("LatchingRelay")
                 ' The stored value is shown unless an LFL event has locked the latch on.
-                If _drChan.Table.Columns.Contains("LatchingRelay") AndAlso Not (tipoRelay = TipoRelayEnum.RelayDiSensore AndAlso contains_LFL) Then
+                If hasLatchColumn AndAlso Not (tipoRelay = TipoRelayEnum.RelayDiSensore AndAlso contains_LFL) Then
                     If Nz(_drChan("LatchingRelay"), False) Then
                         LatchButton1.Latch = LatchState.LatchOn
                     Else
@@ -130,10 +131,10 @@ Public Class CtlManageEvents
                 ' The button state is written back, where the table has the column, so
                 ' LatchingRelay matches what is shown after every load.
                 If LatchButton1.Latch = LatchState.LatchOn Then
-                    If _drChan.Table.Columns.Contains("LatchingRelay") Then _drChan("LatchingRelay") = True
+                    If hasLatchColumn Then _drChan("LatchingRelay") = True
                     lblLatchDescription.Text = lblLatchOn.Text
                 Else
-                    If _drChan.Table.Columns.Contains("LatchingRelay") Then _drChan("LatchingRelay") = False
+                    If hasLatchColumn Then _drChan("LatchingRelay") = False
                     lblLatchDescription.Text = lblLatchingOff.Text
                 End If
 

@@ -234,9 +234,7 @@ Public Class ModBusGaldalor
             ms.WriteByte(register And 255)
         Next
 
-        Dim packet(2 * data.Length - 1) As Byte
-        ms.Position = 0
-        ms.Read(packet, 0, ms.Length)
+        Dim packet As Byte() = ms.ToArray()
 
         ms.Close()
 
