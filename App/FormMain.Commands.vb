@@ -628,10 +628,10 @@ Partial Public Class FormMain
         ' A PARK unit may be converted only to other PARK types, and a non-PARK unit only to types
         ' with a null FormatoConfig.
         Dim formatoFilter As String = CStr(IIf(Nz(TipoCentrale("FormatoConfig"), "") = "PARK", " AND FormatoConfig = 'PARK'", " AND FormatoConfig IS NULL"))
-        ' CopyToDataTable throws InvalidOperationException when no unit type matches. Candidates
-        ' must hold at least the used input and relay channel counts and share the current SIL and
-        ' configuration format.
-        Dim dtCentrali As DataTable = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("MaxInputMod >= " & inputChannels.Length & " AND MaxOutputMod >= " & relayChannels.Length & " AND NOT Disabled AND SIL = " & sil & formatoFilter).CopyToDataTable()
+        ' Candidates must hold at least the used input and relay channel counts and share the
+        ' current SIL and configuration format. When no unit type matches, the list is left empty.
+        Dim candidates() As DataRow = CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Select("MaxInputMod >= " & inputChannels.Length & " AND MaxOutputMod >= " & relayChannels.Length & " AND NOT Disabled AND SIL = " & sil & formatoFilter)
+        Dim dtCentrali As DataTable = If(candidates.Length > 0, candidates.CopyToDataTable(), CurrentData.DatasetConfig.Tables("lkp_TipiCentrale").Clone())
         ' The list is filled, showing the current model, with the pick handler off: only a model
         ' the user picks converts.
         RemoveHandler ConvertConfigToolStripComboBox.SelectedIndexChanged, AddressOf ConvertConfigToolStripComboBox_SelectedIndexChanged

@@ -486,8 +486,8 @@ Public Class MLogWriter
             logRow = dtLog.NewRow
             RigaSplit = Riga.Split(",")
             If RigaSplit.Length = 10 Then
-                ' ix is reset for every line, so every text record gets ID 1.
-                ix = 1
+                ' Text records are numbered in the order they are read: 1, 2, 3...
+                ix = dtLog.Rows.Count + 1
                 ' Any parse failure drops the line without notice.
                 Try
                     logRow("ID") = ix

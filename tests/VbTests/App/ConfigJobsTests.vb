@@ -384,6 +384,21 @@ Public Class ConfigJobsTests
     End Sub
 
     <Fact>
+    Public Sub ConvertConfigWithMoreChannelsThanAnyModelHoldsListsNone()
+        Using f As FormMain = NewConfiguration(False)
+            For addr As Integer = 1 To 17
+                Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), addr, 1, "Gate", 1, "", 6)
+            Next
+            For Each row As DataRow In Data().DatasetConfig.Tables("tab_Channels").Select("ModAddr < 1001")
+                row("Status") = 3
+            Next
+            Dim item = Function(name As String) f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+            CType(item("ConvertConfigToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Empty(CType(item("ConvertConfigToolStripComboBox"), ToolStripComboBox).Items)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RemoteAcknowledgeSetsAThermalModulesInput()
         Using f As FormMain = NewConfiguration(False)
             Data().AddAimModule(CType(Glob("TipoCentrale"), DataRow), 1, 1, "Boiler", 1, "", 45)

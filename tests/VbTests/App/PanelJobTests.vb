@@ -429,6 +429,21 @@ Public Class PanelJobTests
     End Sub
 
     <Fact>
+    Public Sub TextEventLogWrittenOutNumbersItsRecordsInOrder()
+        Dim dir As String = Configuration.GetApplicationVariable("AppDataPath")
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(Path.Combine(dir, "profile.xml"), "<profile />")
+        Dim cfg As String = Path.Combine(_profile, "cfg.xml"), log As String = Path.Combine(_profile, "log.txt")
+        Call New obdelia.MultiSystemDataSet().WriteXml(cfg)
+        Dim line As String = "evt:{0},cpu:2,user:3,type:4,desc:Gas,dev:5,area:6,addr:01203,val:10,date: 24/03/2014 11:45"
+        File.WriteAllLines(log, {String.Format(line, 7), String.Format(line, 8)})
+        Assert.True(New MLogWriter().Write(cfg, log, Path.Combine(_profile, "log.xml")))
+        Dim ds As New DataSet()
+        ds.ReadXml(Path.Combine(_profile, "~log.xml"))
+        Assert.Equal({1, 2}, ds.Tables("Log").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("ID"))))
+    End Sub
+
+    <Fact>
     Public Sub OpenFromSDShowsTheEventsWithTheirUsersAndZonesAndItsConfigurationOnThePages()
         Dim sd As String = Path.Combine(_profile, "sd")
         Using panel As New PanelStandIn("")
